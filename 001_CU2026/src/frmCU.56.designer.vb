@@ -1,0 +1,52 @@
+Partial Class frmCU
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents Label727 As Label
+    Friend WithEvents Label728 As Label
+    Friend WithEvents txtLB001020 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtLB001019 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtLB001013 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkLB001121 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkLB001021 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtDB001477 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label101 As Label
+    Friend WithEvents txtDB001602 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDB001582 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSTATOESTERO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label63 As Label
+    Friend WithEvents txtDB001478 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDB001479 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label845 As Label
+    Friend WithEvents Label846 As Label
+    Friend WithEvents Label847 As Label
+    Friend WithEvents UiTabPageG19 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl32 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdHelpAnnotazioni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtDN001054 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001053 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001052 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001051 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001050 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001049 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001048 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001047 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001046 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001045 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001044 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001043 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001042 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001041 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001040 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001039 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001038 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001037 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001036 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001035 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001034 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001033 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001032 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001031 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001030 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001029 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDN001028 As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmModello
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents BarButtonItemCambiaModello As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemSalva As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemInviaFiile As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemStampaModello As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemElimina As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemRigoIns As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemRigoEdit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemRigoDel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemCancellaElenco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemImportCSV As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarEditItempgbTempo As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemStampaLista As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItemSalva As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RibbonPageModello As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroupModello As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroupPercipienti As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageStampe As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroupTabelle As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemStampaSingoloModello As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemImportaPercipienti As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemImportDaAbaco As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents tabModello As DevExpress.XtraBars.Navigation.TabPane
+    Friend WithEvents UiTabPageDati As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents grpImpegno As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optTIPO_IMPEGNO_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optTIPO_IMPEGNO_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents txtFIRMASTINT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDATAIMPEGNO As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblINTCF As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents grpFirmaSostituto As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtDATAFIRMA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtFIRMAST As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkFIRMA As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents grpRiepilogo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblNL As System.Windows.Forms.Label
+    Friend WithEvents lblCT As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lblNH As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lblNG As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+
+End Class
