@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.Pdf.PdfGraphics over PDFsharp: DrawString records the text, and
 ' AddToPageForeground draws it on the page. Points are world units of 1/96 inch from the page's
-' top-left corner, each the text's top-left. Every font is drawn with DejaVu Sans Mono, a
-' monospace font found on Linux ("Lucida Console" is not).
+' top-left corner, each the text's top-left; line breaks start new lines. Every font is drawn
+' with DejaVu Sans Mono, a monospace font found on Linux ("Lucida Console" is not).
 
 Imports System.IO
 Imports PdfSharp.Drawing
@@ -33,9 +33,14 @@ Namespace DevExpress.Pdf
         Public Sub AddToPageForeground(ByVal page As PdfPage)
             Using G As XGraphics = XGraphics.FromPdfPage(page.Pagina, XGraphicsPdfPageOptions.Append)
                 For Each S As Scritta In Scritte
-                    G.DrawString(S.Testo, New XFont(CaratteriMonospazio.FAMIGLIA, S.Dimensione),
-                                 New XSolidBrush(XColor.FromArgb(S.Colore.A, S.Colore.R, S.Colore.G, S.Colore.B)),
-                                 S.Punto.X * 72 / 96, S.Punto.Y * 72 / 96, XStringFormats.TopLeft)
+                    Dim Carattere As New XFont(CaratteriMonospazio.FAMIGLIA, S.Dimensione)
+                    Dim Pennello As New XSolidBrush(XColor.FromArgb(S.Colore.A, S.Colore.R, S.Colore.G, S.Colore.B))
+                    Dim Y As Double = S.Punto.Y * 72 / 96
+                    ' Line breaks in the text start new lines below the first.
+                    For Each Riga As String In S.Testo.Replace(vbCr, "").Split(CChar(vbLf))
+                        If Riga <> "" Then G.DrawString(Riga, Carattere, Pennello, S.Punto.X * 72 / 96, Y, XStringFormats.TopLeft)
+                        Y += Carattere.GetHeight()
+                    Next
                 Next
             End Using
         End Sub
