@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress WinForms forms and wait forms (XtraForm, RibbonForm base, SplashScreen,
-' SplashScreenManager, WaitForm, SvgImage): plain System.Windows.Forms underneath, with only the
+' SplashScreenManager, WaitForm, ProgressPanel, SvgImage): plain System.Windows.Forms underneath, with only the
 ' members the program and the print library use.
 
 Namespace DevExpress.Utils.Svg
@@ -75,6 +75,20 @@ Namespace DevExpress.XtraWaitForm
 
         Public Overridable Sub ProcessCommand(ByVal cmd As [Enum], ByVal arg As Object)
         End Sub
+    End Class
+
+    ''' <summary>The "please wait" spinner of the start form: it keeps its settings and draws nothing.</summary>
+    Public Class ProgressPanel
+        Inherits Control
+
+        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
+        Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject
+        Public ReadOnly Property AppearanceDescription As New DevExpress.Utils.AppearanceObject
+        Public Property Caption As String
+        Public Property Description As String
+        Public Property ShowCaption As Boolean
+        Public Property ShowDescription As Boolean
+        Public Property ImageHorzOffset As Integer
     End Class
 
 End Namespace
