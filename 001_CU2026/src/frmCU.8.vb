@@ -6,8 +6,8 @@ Partial Public Class frmCU
     ''' <summary>
     ''' Copies the values held in the form's section fields into their on-screen controls. Each
     ''' section is a separate block, and a block runs only when its check box is ticked. The pairs
-    ''' are chkQuadroL for LB, chkQuadroH for AU, chkQuadroG for DB, chkQuadroO for DC, chkQuadroR
-    ''' for DF, and chkQuadroW for DN plus the notes. An unticked section is skipped entirely, so
+    ''' are chkQuadroL for LB, chkQuadroH for AU, and chkQuadroG for DB, DC, DF, and DN plus the
+    ''' notes. An unticked section is skipped entirely, so
     ''' its controls keep whatever they showed before; nothing here clears them.
     ''' </summary>
     Private Sub RiempiCampiGHL()
@@ -966,9 +966,9 @@ Partial Public Class frmCU
 
         'DC==============================================================================================================================================
 
-        If chkQuadroO.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
-            ' Runs only when chkQuadroO is ticked. The month-flag strings decoded below are
+            ' Runs only when chkQuadroG is ticked. The month-flag strings decoded below are
             ' rewritten in their trimmed form while the boxes are filled.
             txtDC001001.Text = DC001001
             chkDC001002.Checked = DC001002
@@ -1572,9 +1572,9 @@ Partial Public Class frmCU
 
         'DF==============================================================================================================================================
 
-        If chkQuadroR.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
-            ' Runs only when chkQuadroR is ticked. The A and B fields, such as A20 and B20, are
+            ' Runs only when chkQuadroG is ticked. The A and B fields, such as A20 and B20, are
             ' pairs that share one number and are always filled together.
             txtDF001801.Text = DF001801
             txtDF001802.Text = DF001802
@@ -1737,9 +1737,9 @@ Partial Public Class frmCU
 
         ' DN, BONUS =====================================================================================================================================
 
-        If chkQuadroW.Checked = True Then
+        If chkQuadroG.Checked = True Then
 
-            ' Runs only when chkQuadroW is ticked.
+            ' Runs only when chkQuadroG is ticked.
             txtDN001001.Text = DN001001
             txtDN001002.Text = DN001002
             txtDN001003.Text = DN001003
@@ -1798,7 +1798,7 @@ Partial Public Class frmCU
             txtDN001055.Text = DN001055
             txtDN001056.Text = DN001056
 
-            ' The notes field sits inside the DN block, so it is loaded only when chkQuadroW is
+            ' The notes field sits inside the DN block, so it is loaded only when chkQuadroG is
             ' ticked.
             txtANNOTAZIONI.Text = ANNOTAZIONI
         End If

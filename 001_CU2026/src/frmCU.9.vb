@@ -17,7 +17,7 @@ Partial Public Class frmCU
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     '***************************************************
-    Private Sub SvuotaCampiGHL(G As Boolean, H As Boolean, L As Boolean)
+    Private Sub SvuotaCampiGHL(Optional G As Boolean = False, Optional H As Boolean = False, Optional L As Boolean = False)
         '***************************************************
         If L Then
 
