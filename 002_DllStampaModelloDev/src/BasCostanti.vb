@@ -19,11 +19,15 @@ Public Module BasCostanti
     ''' <summary>
     ''' Pads a value on the left to Larghezza characters, so that it ends at the right edge of its
     ''' boxes in the monospaced font. A number is first written with Decimali decimals in the
-    ''' current culture ("1234,50"); other text is padded as it is. Empty or Nothing gives "".
+    ''' current culture ("1234,50"); other text is padded as it is. Empty, Nothing or a zero
+    ''' amount gives "", so the boxes stay blank.
     ''' </summary>
     Public Function FormattaADestra(ByVal Valore As String, ByVal Larghezza As Integer, ByVal Decimali As Integer) As String
         If Trim(Valore) = "" Then Return ""
-        If IsNumeric(Valore) Then Valore = Format(CDec(Valore), "0." & New String("0"c, Decimali))
+        If IsNumeric(Valore) Then
+            If CDec(Valore) = 0 Then Return ""
+            Valore = Format(CDec(Valore), "0." & New String("0"c, Decimali))
+        End If
         Return Valore.PadLeft(Larghezza)
     End Function
 
