@@ -80,15 +80,15 @@ Partial Public Class clsStampaModelloOrdinario
             Dato(N) = FormattaADestra(Dato(N), 11, 2)
         Next N
         'Totale
-        Dato(88) = FormattaADestra(Dato(86), 11, 2)
+        Dato(88) = FormattaADestra(Dato(88), 11, 2)
 
         '   estremi di notifica o comunicazione
         Y = 76
 
         ' The slashes are stripped so each date fits its boxes. A value like "03/2021" becomes
         ' "032021" and prints as "03" and "2021".
-        Dato(76) = Replace(Dato(74), "/", "")
-        Dato(77) = Replace(Dato(75), "/", "")
+        Dato(76) = Replace(Dato(76), "/", "")
+        Dato(77) = Replace(Dato(77), "/", "")
 
         ' In test mode "XX" is printed in both boxes whatever the data holds.
         If Prova = True Then
