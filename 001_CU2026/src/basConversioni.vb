@@ -14,7 +14,7 @@ Public Module basConversioni
 
         On Error GoTo errore
 
-        Dim Schema As String = IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Database", "DatiCU2026.sql"))
+        Dim Schema As String = IO.File.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "Database", "DatiCU2026.sql"))
         Schema = Regex.Replace(Schema, "--[^\n]*", "")
 
         Dim Tabelle As New List(Of String)
