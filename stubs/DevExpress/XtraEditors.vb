@@ -47,7 +47,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             ' The designer sets EditValue before the mask: show the text in the mask's format.
-            MyBase.Text = Text
+            Mostra()
             If Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far Then TextAlign = HorizontalAlignment.Right
             If Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center Then TextAlign = HorizontalAlignment.Center
         End Sub
@@ -60,8 +60,12 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-            MyBase.Text = Text
+            Mostra()
             MyBase.OnLeave(e)
+        End Sub
+
+        Private Sub Mostra()
+            If MyBase.Text <> Text Then MyBase.Text = Text
         End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)

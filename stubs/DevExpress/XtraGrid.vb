@@ -273,26 +273,51 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ''' <summary>
-        ''' Raises the view's PrintInitialize with a new PrintingSystemBase, then opens a print
-        ''' preview of the shown columns and rows in a window of its own and returns at once.
+        ''' Raises the view's PrintInitialize with a new PrintingSystemBase, then shows the pages of
+        ''' the shown columns and rows (A4, landscape if the handler asks for it) in a window of its
+        ''' own, with a button that prints them, and returns at once. The pages are drawn here, not by
+        ''' a print preview control, so no printer is needed to see them.
         ''' </summary>
         Public Sub ShowRibbonPrintPreview()
             Dim ps As New DevExpress.XtraPrinting.PrintingSystemBase
             Dim vista = TryCast(mVista, DevExpress.XtraGrid.Views.Grid.GridView)
             If vista IsNot Nothing Then vista.AvviaStampa(ps)
-            Dim documento As New System.Drawing.Printing.PrintDocument
-            documento.DefaultPageSettings.Landscape = ps.PageSettings.Landscape
+            Dim formato As Size = If(ps.PageSettings.Landscape, New Size(1123, 794), New Size(794, 1123))
+            Dim pagine As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
             Dim prossima As Integer = 0
-            AddHandler documento.BeginPrint, Sub() prossima = 0
-            AddHandler documento.PrintPage, Sub(s, e) prossima = StampaPagina(e, prossima)
-            Dim anteprima As New PrintPreviewDialog With {.Document = documento}
+            Do
+                Dim pagina As New Bitmap(formato.Width, formato.Height)
+                Using g As Graphics = Graphics.FromImage(pagina)
+                    g.Clear(Color.White)
+                    prossima = StampaPagina(g, New Rectangle(48, 48, formato.Width - 96, formato.Height - 96), prossima)
+                End Using
+                pagine.Controls.Add(New PictureBox With {.Image = pagina, .SizeMode = PictureBoxSizeMode.AutoSize, .BorderStyle = BorderStyle.FixedSingle})
+            Loop While prossima < Griglia.Rows.Count
+
+            Dim stampa As New ToolStripButton("Stampa")
+            AddHandler stampa.Click,
+                Sub()
+                    Dim documento As New System.Drawing.Printing.PrintDocument
+                    documento.DefaultPageSettings.Landscape = ps.PageSettings.Landscape
+                    Dim riga As Integer = 0
+                    AddHandler documento.PrintPage,
+                        Sub(s, e)
+                            riga = StampaPagina(e.Graphics, e.MarginBounds, riga)
+                            e.HasMorePages = riga < Griglia.Rows.Count
+                        End Sub
+                    Using scelta As New PrintDialog With {.Document = documento}
+                        If scelta.ShowDialog() = DialogResult.OK Then documento.Print()
+                    End Using
+                End Sub
+            Dim anteprima As New Form With {.Text = "Anteprima di stampa", .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterScreen}
+            anteprima.Controls.Add(pagine)
+            anteprima.Controls.Add(New ToolStrip(stampa))
             anteprima.Show()
         End Sub
 
-        ''' <summary>Prints the column captions and as many rows as fit from the given one; returns the next row.</summary>
-        Private Function StampaPagina(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal prima As Integer) As Integer
-            Dim area As Rectangle = e.MarginBounds
-            Dim altezza As Single = Griglia.Font.GetHeight(e.Graphics) + 4
+        ''' <summary>Draws the column captions and as many rows as fit from the given one; returns the next row.</summary>
+        Private Function StampaPagina(ByVal g As Graphics, ByVal area As Rectangle, ByVal prima As Integer) As Integer
+            Dim altezza As Single = Griglia.Font.GetHeight(g) + 4
             Dim totale As Integer = 0
             For Each c As DataGridViewColumn In Griglia.Columns
                 totale += c.Width
@@ -308,13 +333,12 @@ Namespace DevExpress.XtraGrid
                         Dim valore As Object = Griglia.Rows(riga).Cells(c.Index).Value
                         testo = If(TypeOf valore Is Boolean, If(CBool(valore), "X", ""), Convert.ToString(valore))
                     End If
-                    e.Graphics.DrawString(testo, Griglia.Font, Brushes.Black, New RectangleF(x, y, larghezza, altezza))
+                    g.DrawString(testo, Griglia.Font, Brushes.Black, New RectangleF(x, y, larghezza, altezza))
                     x += larghezza
                 Next
                 y += altezza
                 riga = If(riga < prima, prima, riga + 1)
             Loop While riga < Griglia.Rows.Count AndAlso y + altezza <= area.Bottom
-            e.HasMorePages = riga < Griglia.Rows.Count
             Return riga
         End Function
 
