@@ -225,12 +225,23 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
             Set(ByVal value As RibbonPage)
                 SelectedTab = value.Scheda
+                Notifica()
             End Set
         End Property
 
+        ' The tab control tells of a change only once it has a window: the event is raised here
+        ' on every change, shown or not.
+        Private mUltima As Integer = -1
+
+        Private Sub Notifica()
+            If SelectedIndex = mUltima Then Exit Sub
+            mUltima = SelectedIndex
+            RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+        End Sub
+
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent SelectedPageChanged(Me, e)
+            Notifica()
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
@@ -363,6 +374,7 @@ Namespace DevExpress.XtraBars.Navigation
             End Get
             Set(ByVal value As NavigationPageBase)
                 SelectedTab = value
+                Notifica()
             End Set
         End Property
 
@@ -372,12 +384,23 @@ Namespace DevExpress.XtraBars.Navigation
             End Get
             Set(ByVal value As Integer)
                 SelectedIndex = value
+                Notifica()
             End Set
         End Property
 
+        ' The tab control tells of a change only once it has a window: the event is raised here
+        ' on every change, shown or not.
+        Private mUltima As Integer = -1
+
+        Private Sub Notifica()
+            If SelectedIndex = mUltima Then Exit Sub
+            mUltima = SelectedIndex
+            RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs())
+        End Sub
+
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs())
+            Notifica()
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit

@@ -50,7 +50,7 @@ Namespace DevExpress.XtraTab
             Set(ByVal value As XtraTabPage)
                 If value IsNot Nothing AndAlso TabPages.Contains(value) Then
                     mInAttesa = Nothing
-                    SelectedTab = value
+                    If value.PageEnabled Then SelectedTab = value
                 Else
                     mInAttesa = value
                 End If
