@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' Test archives: a new SQLite file made from the program's schema, and a declaration to print.
 ''' </summary>

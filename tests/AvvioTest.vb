@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 Public Class AvvioTest
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Answers the message boxes a print shows on this thread: a timer that ticks inside the box's
 ''' modal loop notes the box's title and closes it with No, so an error box stops the print.

@@ -1,6 +1,3 @@
-Imports UglyToad.PdfPig
-Imports DllStampaModelloDev
-
 Public Class StampaTest
 
     Private Shared Function Testo(ByVal Pdf As PdfDocument, ByVal Pagina As Integer) As String

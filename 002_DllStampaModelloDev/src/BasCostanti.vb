@@ -1,5 +1,3 @@
-Imports DevExpress.Pdf
-
 ''' <summary>
 ''' Helpers shared by the page methods of both print classes.
 ''' </summary>

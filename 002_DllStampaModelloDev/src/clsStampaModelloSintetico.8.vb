@@ -1,6 +1,3 @@
-Imports System.IO
-Imports DevExpress.Pdf
-
 Partial Public Class clsStampaModelloSintetico
 
     Private Base As ADODB.Connection

@@ -1,5 +1,3 @@
-Imports DevExpress.Pdf
-
 Partial Public Class clsStampaModelloSintetico
 
     ''' <summary>

@@ -2,9 +2,6 @@
 ' AttachDbFileName= in the connection string is the SQLite database; the other keys are ignored.
 ' Jet SQL that SQLite does not read (#MM/dd/yyyy# dates, DELETE * FROM) is rewritten before it runs.
 
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Public Class Connection
 

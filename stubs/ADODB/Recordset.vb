@@ -2,7 +2,6 @@
 ' AddNew/Update write the current row back to the table of a "SELECT * FROM table ..." query
 ' (INSERT for a new row, reading back its autonumber; UPDATE by rowid for a changed one).
 
-Imports System.Text.RegularExpressions
 
 Public Class Recordset
 

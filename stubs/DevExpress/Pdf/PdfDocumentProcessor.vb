@@ -1,7 +1,6 @@
 ' Stand-in for DevExpress.Pdf.PdfDocumentProcessor, PdfDocument and PdfPage, handing on to PDFsharp:
 ' load a template, save, close, and append every page of a saved file to this document.
 
-Imports PdfSharp.Pdf.IO
 
 Namespace DevExpress.Pdf
 

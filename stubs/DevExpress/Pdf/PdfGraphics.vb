@@ -3,9 +3,6 @@
 ' top-left corner, each the text's top-left; line breaks start new lines. Every font is drawn
 ' with DejaVu Sans Mono, a monospace font found on Linux ("Lucida Console" is not).
 
-Imports System.IO
-Imports PdfSharp.Drawing
-Imports PdfSharp.Fonts
 
 Namespace DevExpress.Pdf
 
