@@ -1,7 +1,7 @@
 Partial Public Class frmModello
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Sub RibbonControl_SelectedPageChanged(sender As Object, e As EventArgs) Handles RibbonControl.SelectedPageChanged
+    Private Sub RibbonControl_SelectedPageChanged(sender As Object, e As EventArgs) Handles RibbonControl.SelectedPageChanged, RibbonControl.Click
         ' Only the export utilities page switches tabs; any other ribbon page leaves tabModello
         ' unchanged, so the earlier tab is never restored.
         If RibbonControl.SelectedPage Is RibbonPageUtilitaEsportazioni Then

@@ -346,6 +346,7 @@ Partial Public Class frmModello
                     rs.Fields("DatoAnomalo").Value = RowD.Item("DatoAnomalo")
 
                     rs.Fields("ORDINEINTERNO").Value = RowD.Item("ORDINEINTERNO")
+                    rs.Fields("FLAGCONFERMA").Value = RowD.Item("FLAGCONFERMA")
 
                     rs.Fields("NMODULIG").Value = RowD.Item("NMODULIG")
                     rs.Fields("NMODULIH").Value = RowD.Item("NMODULIH")
