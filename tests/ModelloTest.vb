@@ -193,4 +193,294 @@ Public Class ModelloTest
         End Try
     End Sub
 
+    <Fact>
+    Public Sub NuovoRigoDaFrmCUEdEliminato()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.tabModello.SelectedPage = Modello.UiTabPageD
+            Dim Aperta As String = ""
+            ' frmCU answered as its OK does: the recipient goes to the model, then it closes.
+            ConFrmCU(Sub() Modello.BarButtonItemRigoIns.PerformClick(),
+                     Sub()
+                         Aperta = GetSetting("CU2026", "Run", "CUAperta", "")
+                         AggiungiPercipiente(Modello, "VRDGPP70A01H501X", "VERDI", False, False, True)
+                     End Sub)
+            Assert.Equal("Si", Aperta)
+            Assert.Equal("", GetSetting("CU2026", "Run", "CUAperta", ""))
+            Assert.True(Modello.TimerAutoSalvataggio.Enabled)
+            Assert.Equal(3, Griglia(Modello).Rows.Count)
+            Assert.Equal(3L, Modello.GridViewPercipienti.GetRowCellValue(2, "PROGRESSIVO"))
+            Assert.Equal("2", Modello.lblNL.Text)
+
+            Seleziona(Modello, 2)
+            Using Messaggi As New Risposte(DialogResult.Yes)
+                Modello.BarButtonItemRigoDel.PerformClick()
+                Assert.Equal({"Eliminazione percipienti"}, Messaggi.Titoli)
+            End Using
+            Assert.Equal(2, Griglia(Modello).Rows.Count)
+            Assert.Equal("1", Modello.lblNL.Text)
+            Assert.Equal(1, Modello.dsL.Tables("L").Rows.Count)
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ModificaRigoDalMenuEDalDoppioClic()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.tabModello.SelectedPage = Modello.UiTabPageD
+            Seleziona(Modello, 1)
+            Dim Caricato As String = ""
+            ConFrmCU(Sub() Modello.ToolStripMenuItemModificaRigo.PerformClick(),
+                     Sub()
+                         Caricato = Dato(2)
+                         Dato(3) = "LUCIA"
+                         AU001006 = "1"
+                         Modello.AggiungiRiga(True, 1, 0, 0, False, 2)
+                     End Sub)
+            Assert.Equal("BIANCHI", Caricato)
+            Assert.Equal("LUCIA", Modello.GridViewPercipienti.GetRowCellValue(1, "NOME"))
+            Assert.Equal(2, Modello.dsH.Tables("H").Select("", "", DataViewRowState.CurrentRows).Length)
+
+            Seleziona(Modello, 0)
+            ConFrmCU(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Modello.GridControlPercipienti, {EventArgs.Empty}),
+                     Sub() Caricato = Dato(2))
+            Assert.Equal("ROSSI", Caricato)
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RigoEliminatoNonRiscrittoDalSalva()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.tabModello.SelectedPage = Modello.UiTabPageD
+            Seleziona(Modello, 0)
+            Using New Risposte(DialogResult.No)
+                Modello.ToolStripMenuItemEliminaRigo.PerformClick()
+            End Using
+            Assert.Equal(2, Griglia(Modello).Rows.Count)
+            Using New Risposte(DialogResult.Yes)
+                Modello.ToolStripMenuItemEliminaRigo.PerformClick()
+                Modello.BarButtonItemSalva.PerformClick()
+            End Using
+            Assert.Equal(1, Conta("D WHERE CF = 'BNCLCU85M41D612X'"))
+            Assert.Equal(1, Conta("D"))
+            Assert.Equal(1, Conta("H WHERE PROGRESSIVO = 2"))
+            For Each Tabella In {"G1", "G2", "G3", "G4", "L", "H WHERE PROGRESSIVO = 1"}
+                Assert.Equal(0, Conta(Tabella))
+            Next
+            Assert.Equal(1, Conta("AB_FRONTESPIZIO WHERE NG = 0 AND NH = 1 AND NL = 0"))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancellaElencoPercipienti()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.tabModello.SelectedPage = Modello.UiTabPageD
+            Using New Risposte(DialogResult.Yes)
+                Modello.BarButtonItemCancellaElenco.PerformClick()
+                Assert.Equal(0, Griglia(Modello).Rows.Count)
+                Assert.Equal({"0", "0", "0"}, {Modello.lblNG.Text, Modello.lblNH.Text, Modello.lblNL.Text})
+                Modello.BarButtonItemSalva.PerformClick()
+            End Using
+            For Each Tabella In {"D", "G1", "G2", "G3", "G4", "H", "L"}
+                Assert.Equal(0, Conta(Tabella))
+            Next
+            Assert.Equal(1, Conta("AB_FRONTESPIZIO"))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SelezionaTuttiDaEntrambiIPulsanti()
+        Try
+            Dim Modello = ModelloSalvato()
+            For Each Pulsante In {Modello.BarButtonItemSelectAll, Modello.BarButtonItemSelectAll2}
+                Modello.tabModello.SelectedPage = Modello.UiTabPageDati
+                Griglia(Modello).ClearSelection()
+                Pulsante.PerformClick()
+                Assert.Same(Modello.UiTabPageD, Modello.tabModello.SelectedPage)
+                Assert.Equal({0, 1}, Modello.GridViewPercipienti.GetSelectedRows())
+            Next
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PercipienteAnomaloInRosso()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.dsD.Tables("D").Rows(1)("DatoAnomalo") = True
+            Dim Colori As New Dictionary(Of Integer, String)
+            AddHandler Griglia(Modello).CellFormatting, Sub(s, e) Colori(e.RowIndex) = e.CellStyle.ForeColor.Name
+            For Riga As Integer = 0 To 1
+                Dim Valore = Griglia(Modello).Rows(Riga).Cells(0).FormattedValue
+            Next
+            Assert.NotEqual("Red", Colori(0))
+            Assert.Equal("Red", Colori(1))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SalvataggioAutomaticoAttendeFrmCUESalvaUnaVolta()
+        ApriProgramma()
+        Try
+            Dim Modello = ApriModello(0)
+            AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", False, True, False)
+            Assert.True(Modello.TimerAutoSalvataggio.Enabled)
+            ' A minute, shortened.
+            Modello.TimerAutoSalvataggio.Interval = 100
+            SaveSetting("CU2026", "Run", "CUAperta", "Si")
+            Attendi(400)
+            Assert.Equal(0, Conta("D"))
+            Assert.True(Modello.TimerAutoSalvataggio.Enabled)
+            SaveSetting("CU2026", "Run", "CUAperta", "")
+            Attendi(400)
+            Assert.Equal("1", Modello.lblID.Text)
+            Assert.Equal(1, Conta("D"))
+            Assert.Equal(1, Conta("H"))
+            Assert.False(Modello.TimerAutoSalvataggio.Enabled)
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StampeDelModelloSiFermanoAlControlloDemo()
+        ApriProgramma()
+        Try
+            Dim Modello = ApriModello(0)
+            Modello.txtDATAFIRMA.Text = "15/02/2026"
+            AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", False, True, False)
+            Using Messaggi As New Risposte(DialogResult.No)
+                ' Saved first, then stopped by VersioneDemo: no print dialog, no folder, no message.
+                Modello.BarButtonItemStampaModello.PerformClick()
+                Assert.Equal("1", Modello.lblID.Text)
+                Assert.Equal(1, Conta("D"))
+                Modello.BarButtonItemStampaSingoloModello.PerformClick()
+                Assert.Empty(Messaggi.Titoli)
+            End Using
+            Assert.Equal(1, Conta("AB_FRONTESPIZIO"))
+            Assert.True(Modello.Enabled)
+            Assert.False(Modello.TimerErroreiClassi.Enabled)
+            Assert.Equal({"Certificazione Unica 2026"}, Application.OpenForms.Cast(Of Form).Select(Function(f) f.Text))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StampaElencoPercipientiInAnteprimaOrizzontale()
+        Try
+            Dim Modello = ModelloSalvato()
+            Modello.BarButtonItemStampaLista.PerformClick()
+            Dim Anteprima As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Anteprima di stampa")
+            Dim Pagina = CType(Anteprima.Controls(0).Controls(0), PictureBox).Image
+            Assert.True(Pagina.Width > Pagina.Height)
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ControllaDatiRifiutaFrontespizioECTErrati()
+        ApriProgramma()
+        Try
+            Dim Modello = ApriModello(0)
+            Using Messaggi As New Risposte(DialogResult.OK)
+                ' Signed without a date, then with an impossible one.
+                Modello.tabModello.SelectedPage = Modello.UiTabPageD
+                Modello.BarButtonItemSalva.PerformClick()
+                Assert.Same(Modello.UiTabPageDati, Modello.tabModello.SelectedPage)
+                Modello.txtDATAFIRMA.Text = "31/02/2026"
+                Modello.BarButtonItemSalva.PerformClick()
+                Modello.txtDATAFIRMA.Text = "15/02/2026"
+                ' CT: a requester other than the company, then sections A and B together.
+                Modello.chkFISCONLINE.Checked = True
+                Modello.txtCTCF.Text = "RSSMRA80A01H501U"
+                Modello.BarButtonItemSalva.PerformClick()
+                Assert.Same(Modello.UiTabPageCT, Modello.tabModello.SelectedPage)
+                Modello.txtCTCF.Text = Modello.lblCF.Text
+                Modello.txtINTCF.Text = "RSSMRA80A01H501U"
+                Modello.BarButtonItemSalva.PerformClick()
+                Assert.Equal(4, Messaggi.Titoli.Count)
+                Assert.Equal(0, Conta("AB_FRONTESPIZIO"))
+                Assert.Equal("0", Modello.lblID.Text)
+
+                Modello.txtINTCF.Text = ""
+                Modello.BarButtonItemSalva.PerformClick()
+                Assert.Equal(4, Messaggi.Titoli.Count)
+            End Using
+            Assert.Equal(1, Conta("AB_FRONTESPIZIO"))
+            Assert.Equal(1, Conta("CT WHERE FISCONLINE = 1"))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FiltroStampaOrdinamentoERaggruppamentiDaD()
+        Try
+            Dim Modello = ModelloSalvato()
+            Base.Execute("UPDATE D SET ORDINEINTERNO = ? WHERE PROGRESSIVO = 1", "SEDE")
+            Dim Filtro = CU2026.My.MyProject.Forms.frmFitroStampa
+            Filtro.Show()
+            Filtro.optOrdineCI.Checked = True
+            Assert.Equal({"Tutti", "SEDE"}, Filtro.cmbRaggruppamento.Items.Cast(Of Object).Select(Function(v) v.ToString()))
+            Filtro.cmbRaggruppamento.EditValue = "SEDE"
+            Filtro.OK_Button.PerformClick()
+            Assert.True(Filtro.IsDisposed)
+            Assert.Equal({"ORDINEINTERNO", "SEDE"}, {CampoDOrdinamentoStampa, CampoOrdinamentoDaStampare})
+            Assert.True(StampaOrdinario)
+
+            Filtro = CU2026.My.MyProject.Forms.frmFitroStampa
+            Filtro.Show()
+            Filtro.optOrdineCognome.Checked = True
+            Filtro.OK_Button.PerformClick()
+            Assert.Equal({"COGNOME", ""}, {CampoDOrdinamentoStampa, CampoOrdinamentoDaStampare})
+            Filtro = CU2026.My.MyProject.Forms.frmFitroStampa
+            Filtro.Show()
+            Filtro.Cancel_Button.PerformClick()
+            Assert.Equal("", CampoDOrdinamentoStampa)
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ErroreDellaLibreriaDiStampaRestituisceIlModello()
+        Try
+            Dim Modello = ModelloSalvato()
+            SaveSetting("CU2026", "Run", "ChiudiXErrore", "")
+            ' As during a print: the form disabled, the wait form up, the timer on.
+            Modello.Enabled = False
+            Modello.SplashScreenManagerAttesa.ShowWaitForm()
+            Modello.TimerErroreiClassi.Interval = 50
+            Modello.TimerErroreiClassi.Enabled = True
+            Attendi(200)
+            Assert.False(Modello.Enabled)
+            ' An unknown sort column stops the library on an error, answered No.
+            Using New Risposte(DialogResult.No)
+                Call New DllStampaModelloDev.clsStampaModelloOrdinario().IniziaStampa(Archivio.Modelli("Ordinario"), "1", StringaConnessioneDB, "AZ1", 0, "NESSUNA", "")
+            End Using
+            Attendi(200)
+            Assert.True(Modello.Enabled)
+            Assert.False(Modello.SplashScreenManagerAttesa.IsSplashFormVisible)
+            Assert.False(Modello.TimerErroreiClassi.Enabled)
+            Assert.Equal("", GetSetting("CU2026", "Run", "ChiudiXErrore", ""))
+        Finally
+            ChiudiTutto()
+        End Try
+    End Sub
+
 End Class
