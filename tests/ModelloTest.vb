@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports CU2026
-
 ''' <summary>
 ''' The declaration screen (frmModello) behind the licence check, opened as frmGestioneModello opens
 ''' it and driven through its ribbon buttons.
@@ -15,19 +12,19 @@ Public Class ModelloTest
         Implements IDisposable
 
         Public ReadOnly Titoli As New List(Of String)
-        Private ReadOnly Risposta As DialogResult
-        Private WithEvents Orologio As New Timer With {.Interval = 100}
+        Private ReadOnly Risposta As MsgBoxResult
+        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 100}
 
-        Public Sub New(ByVal Risposta As DialogResult)
+        Public Sub New(ByVal Risposta As MsgBoxResult)
             Me.Risposta = Risposta
             Orologio.Start()
         End Sub
 
         Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+            For Each Finestra In Finestre()
                 If Finestra.Modal AndAlso Not TypeOf Finestra Is frmCU Then
                     Titoli.Add(Finestra.Text)
-                    Finestra.DialogResult = If(Finestra.Text = "Gestione errori", DialogResult.Yes, Risposta)
+                    Finestra.DialogResult = If(Finestra.Text = "Gestione errori", MsgBoxResult.Yes, Risposta)
                 End If
             Next
         End Sub
@@ -38,12 +35,17 @@ Public Class ModelloTest
 
     End Class
 
+    ''' <summary>The forms open on this thread.</summary>
+    Private Shared Function Finestre() As List(Of Windows.Forms.Form)
+        Return Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
+    End Function
+
     ''' <summary>Runs Comando, which opens frmCU modally; Azione runs inside the dialog, then frmCU is closed.</summary>
     Private Shared Sub ConFrmCU(ByVal Comando As Action, ByVal Azione As Action)
-        Using Orologio As New Timer With {.Interval = 100}
+        Using Orologio As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler Orologio.Tick,
                 Sub()
-                    For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    For Each Finestra In Finestre()
                         If Finestra.Modal AndAlso TypeOf Finestra Is frmCU Then
                             Orologio.Stop()
                             Azione()
@@ -70,9 +72,9 @@ Public Class ModelloTest
     Private Shared Sub ChiudiTutto()
         SaveSetting("CU2026", "Run", "CUAperta", "")
         SaveSetting("CU2026", "Run", "ChiudiXErrore", "")
-        Using New Risposte(DialogResult.No)
+        Using New Risposte(MsgBoxResult.No)
             For Volta As Integer = 1 To 2
-                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                For Each Finestra In Finestre()
                     If Not Finestra.IsDisposed Then Finestra.Close()
                 Next
             Next
@@ -110,7 +112,7 @@ Public Class ModelloTest
         Modello.txtDATAFIRMA.Text = "15/02/2026"
         AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", True, True, True)
         AggiungiPercipiente(Modello, "BNCLCU85M41D612X", "BIANCHI", False, True, False)
-        Using Messaggi As New Risposte(DialogResult.No)
+        Using Messaggi As New Risposte(MsgBoxResult.No)
             Modello.BarButtonItemSalva.PerformClick()
             Assert.Empty(Messaggi.Titoli)
         End Using
@@ -123,8 +125,8 @@ Public Class ModelloTest
     End Function
 
     ''' <summary>The rows of the grid as drawn (the DataGridView inside the grid stand-in).</summary>
-    Private Shared Function Griglia(ByVal Modello As frmModello) As DataGridView
-        Return CType(Modello.GridControlPercipienti.Controls(0), DataGridView)
+    Private Shared Function Griglia(ByVal Modello As frmModello) As Windows.Forms.DataGridView
+        Return CType(Modello.GridControlPercipienti.Controls(0), Windows.Forms.DataGridView)
     End Function
 
     Private Shared Sub Seleziona(ByVal Modello As frmModello, ByVal Riga As Integer)
@@ -137,7 +139,7 @@ Public Class ModelloTest
         ApriProgramma()
         Try
             Dim Modello = ApriModello(0)
-            Using Messaggi As New Risposte(DialogResult.Yes)
+            Using Messaggi As New Risposte(MsgBoxResult.Yes)
                 Modello.txtDATAFIRMA.Text = "15/02/2026"
                 Modello.txtCTCF.Text = Modello.lblCF.Text
                 Modello.txtCELLULARE.Text = "3331234567"
@@ -179,7 +181,7 @@ Public Class ModelloTest
     Public Sub EliminaModelloCancellaOgniTabella()
         Try
             Dim Modello = ModelloSalvato()
-            Using Messaggi As New Risposte(DialogResult.Yes)
+            Using Messaggi As New Risposte(MsgBoxResult.Yes)
                 Modello.BarButtonItemElimina.PerformClick()
                 Assert.Equal({"Certificazione Unica 2026"}, Messaggi.Titoli)
             End Using
@@ -213,7 +215,7 @@ Public Class ModelloTest
             Assert.Equal("2", Modello.lblNL.Text)
 
             Seleziona(Modello, 2)
-            Using Messaggi As New Risposte(DialogResult.Yes)
+            Using Messaggi As New Risposte(MsgBoxResult.Yes)
                 Modello.BarButtonItemRigoDel.PerformClick()
                 Assert.Equal({"Eliminazione percipienti"}, Messaggi.Titoli)
             End Using
@@ -244,7 +246,7 @@ Public Class ModelloTest
             Assert.Equal(2, Modello.dsH.Tables("H").Select("", "", DataViewRowState.CurrentRows).Length)
 
             Seleziona(Modello, 0)
-            ConFrmCU(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Modello.GridControlPercipienti, {EventArgs.Empty}),
+            ConFrmCU(Sub() GetType(Windows.Forms.Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Modello.GridControlPercipienti, {EventArgs.Empty}),
                      Sub() Caricato = Dato(2))
             Assert.Equal("ROSSI", Caricato)
         Finally
@@ -258,11 +260,11 @@ Public Class ModelloTest
             Dim Modello = ModelloSalvato()
             Modello.tabModello.SelectedPage = Modello.UiTabPageD
             Seleziona(Modello, 0)
-            Using New Risposte(DialogResult.No)
+            Using New Risposte(MsgBoxResult.No)
                 Modello.ToolStripMenuItemEliminaRigo.PerformClick()
             End Using
             Assert.Equal(2, Griglia(Modello).Rows.Count)
-            Using New Risposte(DialogResult.Yes)
+            Using New Risposte(MsgBoxResult.Yes)
                 Modello.ToolStripMenuItemEliminaRigo.PerformClick()
                 Modello.BarButtonItemSalva.PerformClick()
             End Using
@@ -283,7 +285,7 @@ Public Class ModelloTest
         Try
             Dim Modello = ModelloSalvato()
             Modello.tabModello.SelectedPage = Modello.UiTabPageD
-            Using New Risposte(DialogResult.Yes)
+            Using New Risposte(MsgBoxResult.Yes)
                 Modello.BarButtonItemCancellaElenco.PerformClick()
                 Assert.Equal(0, Griglia(Modello).Rows.Count)
                 Assert.Equal({"0", "0", "0"}, {Modello.lblNG.Text, Modello.lblNH.Text, Modello.lblNL.Text})
@@ -321,6 +323,7 @@ Public Class ModelloTest
             Modello.dsD.Tables("D").Rows(1)("DatoAnomalo") = True
             Dim Colori As New Dictionary(Of Integer, String)
             AddHandler Griglia(Modello).CellFormatting, Sub(s, e) Colori(e.RowIndex) = e.CellStyle.ForeColor.Name
+            ' Reading a cell's shown value formats it, as drawing the grid does.
             For Riga As Integer = 0 To 1
                 Dim Valore = Griglia(Modello).Rows(Riga).Cells(0).FormattedValue
             Next
@@ -362,7 +365,7 @@ Public Class ModelloTest
             Dim Modello = ApriModello(0)
             Modello.txtDATAFIRMA.Text = "15/02/2026"
             AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", False, True, False)
-            Using Messaggi As New Risposte(DialogResult.No)
+            Using Messaggi As New Risposte(MsgBoxResult.No)
                 ' Saved first, then stopped by VersioneDemo: no print dialog, no folder, no message.
                 Modello.BarButtonItemStampaModello.PerformClick()
                 Assert.Equal("1", Modello.lblID.Text)
@@ -373,7 +376,7 @@ Public Class ModelloTest
             Assert.Equal(1, Conta("AB_FRONTESPIZIO"))
             Assert.True(Modello.Enabled)
             Assert.False(Modello.TimerErroreiClassi.Enabled)
-            Assert.Equal({"Certificazione Unica 2026"}, Application.OpenForms.Cast(Of Form).Select(Function(f) f.Text))
+            Assert.Equal({"Certificazione Unica 2026"}, Finestre().Select(Function(f) f.Text))
         Finally
             ChiudiTutto()
         End Try
@@ -384,8 +387,8 @@ Public Class ModelloTest
         Try
             Dim Modello = ModelloSalvato()
             Modello.BarButtonItemStampaLista.PerformClick()
-            Dim Anteprima As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Anteprima di stampa")
-            Dim Pagina = CType(Anteprima.Controls(0).Controls(0), PictureBox).Image
+            Dim Anteprima = Finestre().Single(Function(f) f.Text = "Anteprima di stampa")
+            Dim Pagina = CType(Anteprima.Controls(0).Controls(0), Windows.Forms.PictureBox).Image
             Assert.True(Pagina.Width > Pagina.Height)
         Finally
             ChiudiTutto()
@@ -397,8 +400,8 @@ Public Class ModelloTest
         ApriProgramma()
         Try
             Dim Modello = ApriModello(0)
-            Using Messaggi As New Risposte(DialogResult.OK)
-                ' Signed without a date, then with an impossible one.
+            Using Messaggi As New Risposte(MsgBoxResult.Ok)
+                ' A new declaration is ticked as signed: without a date, then with an impossible one.
                 Modello.tabModello.SelectedPage = Modello.UiTabPageD
                 Modello.BarButtonItemSalva.PerformClick()
                 Assert.Same(Modello.UiTabPageDati, Modello.tabModello.SelectedPage)
@@ -470,7 +473,7 @@ Public Class ModelloTest
             Attendi(200)
             Assert.False(Modello.Enabled)
             ' An unknown sort column stops the library on an error, answered No.
-            Using New Risposte(DialogResult.No)
+            Using New Risposte(MsgBoxResult.No)
                 Call New DllStampaModelloDev.clsStampaModelloOrdinario().IniziaStampa(Archivio.Modelli("Ordinario"), "1", StringaConnessioneDB, "AZ1", 0, "NESSUNA", "")
             End Using
             Attendi(200)
