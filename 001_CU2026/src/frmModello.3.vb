@@ -75,6 +75,9 @@ Partial Public Class frmModello
                     Dispose()
                     On Error GoTo 0
             End Select
+            ' A close that was called off also calls off "Crea file", so a later close goes back
+            ' to the list of declarations.
+            If e.Cancel Then InviaFile = False
         End If
     End Sub
 
