@@ -160,9 +160,7 @@ Errore:
             If Not IsDBNull(rs.Fields("INTCODSEDEENTRATEL").Value) Then txtINTCODSEDEENTRATEL.Text = rs.Fields("INTCODSEDEENTRATEL").Value
             If Not IsDBNull(rs.Fields("INTCELLULARE").Value) Then txtINTCELLULARE.Text = rs.Fields("INTCELLULARE").Value
             If Not IsDBNull(rs.Fields("INTEMAIL").Value) Then txtINTEMAIL.Text = rs.Fields("INTEMAIL").Value
-            ' This overwrites the FIRMA value read from AB_FRONTESPIZIO, so when a CT row exists
-            ' its FIRMASOSTITUTO wins.
-            chkFIRMA.Checked = rs.Fields("FIRMASOSTITUTO").Value
+            chkFIRMASOSTITUTO.Checked = rs.Fields("FIRMASOSTITUTO").Value
 
             ' "X" marks that the CT section holds data for this declaration.
             lblCT.Text = "X"
