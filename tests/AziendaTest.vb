@@ -1,4 +1,3 @@
-
 Public Class AziendaTest
 
     ''' <summary>Makes row Riga of the grid the only one selected, as a click on it would.</summary>

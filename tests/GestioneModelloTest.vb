@@ -1,4 +1,3 @@
-
 Public Class GestioneModelloTest
 
     <Fact>
