@@ -293,7 +293,7 @@ myErr:
         SalvaH()
         Modifica = True
         udNModuliH.Maximum = udNModuliH.Maximum + 1
-        udNModuliH.Text = udNModuliH.Maximum
+        udNModuliH.Value = udNModuliH.Maximum
     End Sub
 
     ''' <summary>
@@ -322,10 +322,10 @@ myErr:
         ' selected.
         If udNModuliH.Maximum > 1 Then
             udNModuliH.Maximum = udNModuliH.Maximum - 1
-            udNModuliH.Text = udNModuliH.Maximum
+            udNModuliH.Value = udNModuliH.Maximum
         Else
             udNModuliH.Maximum = 1
-            udNModuliH.Text = 1
+            udNModuliH.Value = 1
         End If
         ' Called directly so the shown page is reloaded even when the counter value does not
         ' change, as when only page 1 remains.
@@ -351,7 +351,7 @@ myErr:
         SalvaL()
         Modifica = True
         udNModuliL.Maximum = udNModuliL.Maximum + 1
-        udNModuliL.Text = udNModuliL.Maximum
+        udNModuliL.Value = udNModuliL.Maximum
     End Sub
 
     ''' <summary>
@@ -374,10 +374,10 @@ myErr:
         Next
         If udNModuliL.Maximum > 1 Then
             udNModuliL.Maximum = udNModuliL.Maximum - 1
-            udNModuliL.Text = udNModuliL.Maximum
+            udNModuliL.Value = udNModuliL.Maximum
         Else
             udNModuliL.Maximum = 1
-            udNModuliL.Text = 1
+            udNModuliL.Value = 1
         End If
         udNModuliL_ValueChanged(Nothing, Nothing)
         Exit Sub

@@ -109,7 +109,7 @@ Errore:
             Modifica = True
 
             udNModuliG.Maximum = udNModuliG.Maximum + 1
-            udNModuliG.Text = udNModuliG.Maximum
+            udNModuliG.Value = udNModuliG.Maximum
         End If
     End Sub
 
@@ -119,6 +119,8 @@ Errore:
 
         frmModello.EliminaRecordG1(ProgressivoCU, udNModuliG.Value)
         frmModello.EliminaRecordG2(ProgressivoCU, udNModuliG.Value)
+        frmModello.EliminaRecordG3(ProgressivoCU, udNModuliG.Value)
+        frmModello.EliminaRecordG4(ProgressivoCU, udNModuliG.Value)
 
         ' Aggiorna il progressivo
         Dim DatiBinding1 As New BindingSource
@@ -149,13 +151,24 @@ Errore:
             Next i
         End With
 
+        ' G3 and G4 are renumbered the same way, so the four parts of each module stay together.
+        For Each DatiBinding As BindingSource In {New BindingSource(frmModello.dsG3, "G3"), New BindingSource(frmModello.dsG4, "G4")}
+            DatiBinding.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+            For i As Integer = 0 To DatiBinding.Count - 1
+                Dim drv As DataRowView = DatiBinding.Item(i)
+                drv.BeginEdit()
+                drv("MODULO") = i + 1
+                drv.EndEdit()
+            Next i
+        Next
+
         ' At least one module always remains. Deleting the only one leaves module 1 selected.
         If udNModuliG.Maximum > 1 Then
             udNModuliG.Maximum = udNModuliG.Maximum - 1
             udNModuliG.Value = udNModuliG.Maximum
         Else
             udNModuliG.Maximum = 1
-            udNModuliG.Text = "1"
+            udNModuliG.Value = 1
         End If
 
         ' Called directly so the display reloads even when the selected value did not change.

@@ -132,6 +132,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each r As DataGridViewRow In GridControl.Griglia.SelectedRows
                 scelte.Add(r.Index)
             Next
+            ' As in the original, rows that reach an empty grid focus, and so select, the top one.
+            If scelte.Count = 0 AndAlso GridControl.Griglia.CurrentRow Is Nothing AndAlso Righe.Count > 0 Then scelte.Add(0)
             scelte.Sort()
             Return scelte.ToArray()
         End Function

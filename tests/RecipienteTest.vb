@@ -1,0 +1,219 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports CU2026
+
+''' <summary>
+''' The recipient screen (frmCU) as frmModello opens it: frmModello's default instance is open on a
+''' new model, a New frmCU gets Rigo(...), and its handlers run as the screen calls them.
+''' </summary>
+Public Class RecipienteTest
+
+    ''' <summary>
+    ''' Answers the message boxes with a timer that ticks inside their modal loop: notes each box's
+    ''' text and answers Yes or No as Risposta says; any other modal form goes to AltraFinestra.
+    ''' </summary>
+    Private Class Risposte
+        Implements IDisposable
+
+        Public ReadOnly Testi As New List(Of String)
+        Public Risposta As DialogResult
+        Public AltraFinestra As Action(Of Form)
+        Private WithEvents Orologio As New Timer With {.Interval = 100}
+
+        Public Sub New(ByVal r As DialogResult)
+            Risposta = r
+            Orologio.Start()
+        End Sub
+
+        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
+            For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not Finestra.Modal OrElse Finestra.IsDisposed Then Continue For
+                Dim Testo As FieldInfo = Finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If Testo IsNot Nothing Then
+                    Testi.Add(CStr(Testo.GetValue(Finestra)))
+                    Finestra.DialogResult = If(Testi.Last().StartsWith("Errore "), DialogResult.Yes, Risposta)
+                ElseIf AltraFinestra IsNot Nothing Then
+                    AltraFinestra(Finestra)
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Orologio.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Runs a private handler of the form, as its event would.</summary>
+    Private Shared Sub Esegui(ByVal f As Object, ByVal Nome As String, ParamArray Argomenti() As Object)
+        f.GetType().GetMethod(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Argomenti)
+    End Sub
+
+    ''' <summary>frmModello's default instance, the one frmCU calls back.</summary>
+    Private Shared ReadOnly Property Modello As frmModello
+        Get
+            Return CU2026.My.MyProject.Forms.frmModello
+        End Get
+    End Property
+
+    ''' <summary>frmModello's default instance on a new model, as frmGestioneModello opens it.</summary>
+    Private Shared Sub ApriModello(Optional ByVal Tipo As String = "0")
+        ApriProgramma()
+        Base.Execute("INSERT INTO [_COMUNI] (CODICE, COMUNE, PR) VALUES (?, ?, ?)", "H501", "ROMA", "RM")
+        Modello.CreaColonne(Tipo, 0)
+        Modello.RichiamaModelloEsistente(0)
+        Modello.Show()
+        Modello.tabModello.SelectedPage = Modello.UiTabPageD
+        Attendi(100)
+    End Sub
+
+    ''' <summary>A new recipient on the screen, as NuovoRigo opens it.</summary>
+    Private Shared Function NuovoRecipiente(Optional ByVal Tipo As String = "0") As frmCU
+        Modello.SvuotaDati(True, True, True, True)
+        Dim f As New frmCU
+        f.Rigo(False, False, False, False, 0L, Tipo)
+        f.txtCF.Text = "RSSMRA80A01H501U"
+        f.txtCOGNOME.Text = "ROSSI"
+        f.txtNOME.Text = "MARIO"
+        f.cmbSESSO.EditValue = "M"
+        f.txtDATANASCITA.Text = "01/01/1980"
+        f.txtCOMUNENASCITA.Text = "ROMA"
+        f.txtPRNASCITA.Text = "RM"
+        Return f
+    End Function
+
+    ''' <summary>The row of module Modulo of recipient Progressivo in a section's data set, or Nothing.</summary>
+    Private Shared Function Riga(ByVal ds As DataSet, ByVal Tabella As String, ByVal Progressivo As Long, ByVal Modulo As Long) As DataRow
+        Return ds.Tables(Tabella).Select("PROGRESSIVO=" & Progressivo & " AND MODULO=" & Modulo).FirstOrDefault()
+    End Function
+
+    Private Shared Sub ChiudiModello()
+        Modello.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NuovoPercipienteConGHLArrivaAlModelloEAlleTabelle()
+        ApriModello()
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente()
+            f.chkQuadroG.Checked = True
+            f.chkQuadroH.Checked = True
+            f.chkQuadroL.Checked = True
+            f.txtDB001001.Text = "30000"
+            f.txtDB001008.Text = "01/01/2025"
+            f.txtDB001009.Text = "31/12/2025"
+            f.cmbAU001001.EditValue = "A"
+            f.txtAU001004.Text = "1000"
+            f.txtAU001008.Text = "1000"
+            f.txtLB001001.Text = "500"
+            f.chkLB001002.Checked = True
+            f.cmbLB001004.EditValue = "2025"
+            f.txtLB001005.Text = "365"
+            f.txtLB001008.Text = "H501"
+            f.txtLB001010.Text = "VIA ROMA 1"
+            f.txtLB001019.Text = "500"
+            f.txtLB001020.Text = "105"
+            f.cmdOk.PerformClick()
+            Assert.Empty(R.Testi)
+            Assert.True(f.IsDisposed)
+        End Using
+        Dim D As DataRow = Modello.dsD.Tables("D").Rows(0)
+        Assert.Equal({"RSSMRA80A01H501U", "ROSSI", "M", "01/01/1980"}, {D("CF"), D("COGNOME"), D("SESSO"), D("DATANASCITA")})
+        Assert.Equal({True, True, True, False}, {D("QUADROG"), D("QUADROH"), D("QUADROL"), D("DatoAnomalo")})
+        Assert.Equal("ROSSI", Modello.GridViewPercipienti.GetRowCellValue(0, "COGNOME"))
+        Assert.Equal(30000D, CDec(Riga(Modello.dsG1, "G1", 1, 1)("DB001001")))
+        Assert.NotNull(Riga(Modello.dsG2, "G2", 1, 1))
+        Assert.NotNull(Riga(Modello.dsG3, "G3", 1, 1))
+        Assert.NotNull(Riga(Modello.dsG4, "G4", 1, 1))
+        Assert.Equal(1000D, CDec(Riga(Modello.dsH, "H", 1, 1)("AU001004")))
+        Assert.Equal("VIA ROMA 1", Riga(Modello.dsL, "L", 1, 1)("LB001010"))
+
+        Using R As New Risposte(DialogResult.No)
+            Modello.txtDATAFIRMA.Text = "15/03/2026"
+            Modello.BarButtonItemSalva.PerformClick()
+            Assert.Empty(R.Testi)
+        End Using
+        For Each Tabella As String In {"D", "G1", "G2", "G3", "G4", "H", "L"}
+            Assert.Equal(1L, CLng(Base.Execute("SELECT COUNT(*) FROM " & Tabella & " WHERE PROGRESSIVO=1").Fields(0).Value))
+        Next
+        Assert.Equal(1000D, CDec(Base.Execute("SELECT AU001004 FROM H").Fields(0).Value))
+        ChiudiModello()
+    End Sub
+
+    ''' <summary>The MODULO numbers of recipient 1 in a section's data set, in order.</summary>
+    Private Shared Function Moduli(ByVal ds As DataSet, ByVal Tabella As String) As Long()
+        Return ds.Tables(Tabella).Select("PROGRESSIVO=1", "MODULO").Select(Function(r) CLng(r("MODULO"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ModuliGAggiuntiScorsiEdEliminati()
+        ApriModello()
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente()
+            f.chkQuadroG.Checked = True
+            For Each Importo As String In {"100", "200", "300"}
+                f.txtDB001001.Text = Importo
+                f.txtDB001008.Text = "01/01/2025"
+                f.txtDC001012.Text = Importo
+                f.cmbDB001390.EditValue = "2"
+                Esegui(f, "cmdNuovoModuloG_Click", Nothing, EventArgs.Empty)
+            Next
+            ' Three modules stored, the fourth on show and empty.
+            Assert.Equal({4D, 4D}, {f.udNModuliG.Maximum, f.udNModuliG.Value})
+            Assert.Equal(0D, CDec(f.txtDB001001.Text))
+            f.udNModuliG.Value = 2
+            Assert.Equal(200D, CDec(f.txtDB001001.Text))
+
+            Esegui(f, "cmdEliminaModuloG_Click", Nothing, EventArgs.Empty)
+            Assert.Equal(3D, f.udNModuliG.Maximum)
+            For Each Tabella As String In {"G1", "G2", "G3", "G4"}
+                Assert.Equal({1L, 2L}, Moduli(CType(CallByName(Modello, "ds" & Tabella, CallType.Get), DataSet), Tabella))
+            Next
+            Assert.Equal(300D, CDec(Riga(Modello.dsG1, "G1", 1, 2)("DB001001")))
+            Assert.Equal(300D, CDec(Riga(Modello.dsG3, "G3", 1, 2)("DC001012")))
+            f.udNModuliG.Value = 1
+            Assert.Equal(100D, CDec(f.txtDB001001.Text))
+            Assert.Empty(R.Testi)
+            f.Dispose()
+        End Using
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub EsistenteRiapreConISuoiModuli()
+        ApriModello()
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente()
+            f.chkQuadroH.Checked = True
+            f.cmbAU001001.EditValue = "A"
+            For Each Importo As String In {"1000", "500"}
+                If Importo = "500" Then Esegui(f, "cmdNuovoModuloH_Click", Nothing, EventArgs.Empty)
+                f.txtAU001004.Text = Importo
+                f.txtAU001008.Text = Importo
+            Next
+            f.cmdOk.PerformClick()
+            Modello.txtDATAFIRMA.Text = "15/03/2026"
+            Modello.BarButtonItemSalva.PerformClick()
+            Dim ID As Long = CLng(Modello.lblID.Text)
+            ChiudiModello()
+
+            Modello.CreaColonne("0", 0)
+            Modello.RichiamaModelloEsistente(ID)
+            Modello.Show()
+            Attendi(100)
+            Dim Visto As String = ""
+            R.AltraFinestra = Sub(Finestra)
+                                  Dim c As frmCU = TryCast(Finestra, frmCU)
+                                  If c Is Nothing Then Exit Sub
+                                  Visto = String.Join("|", c.txtCOGNOME.Text, c.udNModuliH.Maximum, c.udNModuliH.Value, CDec(c.txtAU001004.Text), GetSetting("CU2026", "Run", "CUAperta", ""))
+                                  c.Close()
+                              End Sub
+            Modello.tabModello.SelectedPage = Modello.UiTabPageD
+            Modello.BarButtonItemRigoEdit.PerformClick()
+            Assert.Equal("ROSSI|2|2|500,00|Si", Visto)
+            Assert.Equal("", GetSetting("CU2026", "Run", "CUAperta", ""))
+            Assert.Empty(R.Testi)
+        End Using
+        ChiudiModello()
+    End Sub
+
+End Class
