@@ -69,6 +69,7 @@ Public Class RecipienteTest
     ''' <summary>A new recipient on the screen, as NuovoRigo opens it.</summary>
     Private Shared Function NuovoRecipiente(Optional ByVal Tipo As String = "0") As frmCU
         Modello.SvuotaDati(True, True, True, True)
+        If Tipo <> "0" Then Dato(28) = "1"
         Dim f As New frmCU
         f.Rigo(False, False, False, False, 0L, Tipo)
         f.txtCF.Text = "RSSMRA80A01H501U"
@@ -161,7 +162,7 @@ Public Class RecipienteTest
             Assert.Equal({4D, 4D}, {f.udNModuliG.Maximum, f.udNModuliG.Value})
             Assert.Equal(0D, CDec(f.txtDB001001.Text))
             f.udNModuliG.Value = 2
-            Assert.Equal(200D, CDec(f.txtDB001001.Text))
+            Assert.Equal({200D, 200D}, {CDec(f.txtDB001001.Text), CDec(f.txtDC001012.Text)})
 
             Esegui(f, "cmdEliminaModuloG_Click", Nothing, EventArgs.Empty)
             Assert.Equal(3D, f.udNModuliG.Maximum)
@@ -172,6 +173,18 @@ Public Class RecipienteTest
             Assert.Equal(300D, CDec(Riga(Modello.dsG3, "G3", 1, 2)("DC001012")))
             f.udNModuliG.Value = 1
             Assert.Equal(100D, CDec(f.txtDB001001.Text))
+
+            ' L: two modules stored, the first removed, the second becomes module 1.
+            f.chkQuadroL.Checked = True
+            For Each Indirizzo As String In {"VIA UNO", "VIA DUE"}
+                f.txtLB001010.Text = Indirizzo
+                Esegui(f, "cmdNuovoModuloL_Click", Nothing, EventArgs.Empty)
+            Next
+            f.udNModuliL.Value = 1
+            Esegui(f, "cmdEliminaModuloL_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({1L}, Moduli(Modello.dsL, "L"))
+            Assert.Equal("VIA DUE", Riga(Modello.dsL, "L", 1, 1)("LB001010"))
+            Assert.Equal(2D, f.udNModuliL.Maximum)
             Assert.Empty(R.Testi)
             f.Dispose()
         End Using
@@ -213,6 +226,186 @@ Public Class RecipienteTest
             Assert.Equal("", GetSetting("CU2026", "Run", "CUAperta", ""))
             Assert.Empty(R.Testi)
         End Using
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub CodiceFiscaleEComuneRiempionoIDati()
+        ApriModello()
+        Base.Execute("INSERT INTO [_PAESI_INTERNAZIONALI] (CODICE, DESCRIZIONE) VALUES (?, ?)", "087", "SVIZZERA")
+        Dim f As New frmCU
+        f.Rigo(False, False, False, False, 0L, "0")
+        f.cmbECODICESTATO.EditValue = "087"
+        Assert.Equal("SVIZZERA(087)", f.cmbECODICESTATO.Text)
+        f.txtCF.Text = "RSSMRA80A41H501Y"
+        Esegui(f, "txtCF_LostFocus", f.txtCF, EventArgs.Empty)
+        Assert.Equal({"F", "01/01/1980", "ROMA", "RM"}, {f.cmbSESSO.EditValue, f.txtDATANASCITA.Text, f.txtCOMUNENASCITA.Text, f.txtPRNASCITA.Text})
+        f.txtCOMUNE2025.Text = "Roma"
+        Esegui(f, "txtComune_LostFocus", f.txtCOMUNE2025, EventArgs.Empty)
+        Assert.Equal({"RM", "H501"}, {f.txtPR2025.Text, f.txtCODICECOMUNE2025.Text})
+        f.Dispose()
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub AnnotazioniDallaTabellaC()
+        ApriModello()
+        Base.Execute("INSERT INTO [_TCANNOTAZIONI] (CODICE, DESCRIZIONE) VALUES (?, ?), (?, ?)", "AA", "Redditi esteri", "AB", "Rimborsi")
+        Using R As New Risposte(DialogResult.OK)
+            Dim f As frmCU = NuovoRecipiente()
+            f.txtDN001001.Text = "AB"
+            Esegui(f, "txtDN0010XX_DoubleClick", f.txtDN001001, EventArgs.Empty)
+            Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
+            f.txtDN001002.Text = "ZZ"
+            Esegui(f, "txtDN0010XX_DoubleClick", f.txtDN001002, EventArgs.Empty)
+            Assert.Equal({"Codice assente in Tabella C annotazioni"}, R.Testi)
+            Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
+
+            Dim Righe As New List(Of String)
+            R.AltraFinestra = Sub(Finestra)
+                                  Dim Ricerca As frmRicerca = TryCast(Finestra, frmRicerca)
+                                  If Ricerca Is Nothing Then Exit Sub
+                                  For Each Riga As DataGridViewRow In Ricerca.grdRicerca.Rows
+                                      Righe.Add(Riga.Cells(0).Value & " " & Riga.Cells(1).Value)
+                                  Next
+                                  Ricerca.cmdChiudi.PerformClick()
+                              End Sub
+            Esegui(f, "cmdHelpAnnotazioni_Click", f.cmdHelpAnnotazioni, EventArgs.Empty)
+            Assert.Equal({"AA Redditi esteri", "AB Rimborsi"}, Righe)
+            f.Dispose()
+        End Using
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub SezioniMesiECampo8()
+        ApriModello("1")
+        Dim f As frmCU = NuovoRecipiente("1")
+        f.chkQuadroG.Checked = True
+        f.chkQuadroH.Checked = True
+        Assert.Equal({True, True, False}, {f.tabG.PageEnabled, f.tabH.PageEnabled, f.tabL.PageEnabled})
+        f.chkDC001008_3.Checked = True
+        f.chkDC001007.Checked = True
+        Assert.Equal({False, False}, {f.chkDC001008_3.Checked, f.chkDC001008_3.Enabled})
+        f.chkDC001007.Checked = False
+        Assert.True(f.chkDC001008_3.Enabled)
+        f.txtAU001004.Text = "1000"
+        f.txtAU001005.Text = "200"
+        f.txtAU001007.Text = "50"
+        Esegui(f, "txtAU00100457_KeyUp", f.txtAU001007, New KeyEventArgs(Keys.D0))
+        Assert.Equal(750D, CDec(f.txtAU001008.Text))
+        f.optTipoInvio_2.Checked = True
+        Assert.Equal({False, False, False, False}, {f.chkQuadroG.Checked, f.chkQuadroG.Enabled, f.tabG.PageEnabled, f.tabH.PageEnabled})
+        f.Dispose()
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub AnnullaLasciaIlModelloComEra()
+        ApriModello()
+        SaveSetting("CU2026", "Run", "CUAperta", "Si")
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente()
+            f.Show()
+            f.cmdCancel.PerformClick()
+            Assert.False(f.IsDisposed)
+            R.Risposta = DialogResult.Yes
+            f.cmdCancel.PerformClick()
+            Assert.True(f.IsDisposed)
+            Assert.Equal({"Annullare le modifiche in corso?", "Annullare le modifiche in corso?"}, R.Testi)
+        End Using
+        Assert.Equal("", Dato(0))
+        Assert.Equal(0, Modello.dsD.Tables("D").Rows.Count)
+        Assert.Equal("", GetSetting("CU2026", "Run", "CUAperta", ""))
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub CodiceFiscaleVuotoRifiutatoErratoSegnatoAnomalo()
+        ApriModello()
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente()
+            f.tabCertificazione.SelectedTabPage = f.tabL
+            f.txtCF.Text = ""
+            f.cmdOk.PerformClick()
+            f.txtCF.Text = "RSSMRA80A01H501A"
+            f.cmdOk.PerformClick()
+            Assert.Equal({"Campo 1 - Codice Fiscale obbligatorio.", "Campo 1 - Codice fiscale formalmente errato. Continuare?"}, R.Testi)
+            Assert.False(f.IsDisposed)
+            Assert.Same(f.tabPercipiente, f.tabCertificazione.SelectedTabPage)
+            Assert.Equal(0, Modello.dsD.Tables("D").Rows.Count)
+            R.Risposta = DialogResult.Yes
+            f.cmdOk.PerformClick()
+            Assert.True(f.IsDisposed)
+        End Using
+        Assert.Equal({"RSSMRA80A01H501A", True}, {Modello.dsD.Tables("D").Rows(0)("CF"), Modello.dsD.Tables("D").Rows(0)("DatoAnomalo")})
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub QuadroLUnitaInteraEParzialeAlternative()
+        ApriModello()
+        Using R As New Risposte(DialogResult.Yes)
+            Dim f As frmCU = NuovoRecipiente()
+            f.chkQuadroL.Checked = True
+            f.txtLB001001.Text = "500"
+            f.chkLB001002.Checked = True
+            f.chkLB001003.Checked = True
+            f.cmdOk.PerformClick()
+            Assert.Equal({"Campo 2 Unità immobiliare intera e 3 Unità immobiliare parziale sono alternativi."}, R.Testi)
+            Assert.Same(f.tabL, f.tabCertificazione.SelectedTabPage)
+            Assert.Same(f.UiTabPageL1, f.UiTabPageL.SelectedTabPage)
+            Assert.Equal(0, Modello.dsL.Tables("L").Rows.Count)
+            f.chkLB001003.Checked = False
+            f.txtLB001005.Text = "400"
+            f.cmdOk.PerformClick()
+            Assert.Equal("Campo 4 - Anno del contratto obbligatorio", R.Testi.Last())
+            f.cmbLB001004.EditValue = "2025"
+            f.cmdOk.PerformClick()
+            Assert.Equal("Campo 5 - Durata del contratto non può essere superiore a 365 gg", R.Testi.Last())
+            Assert.False(f.IsDisposed)
+            f.Dispose()
+        End Using
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub ProtocolliDiUnaSostitutiva()
+        ApriModello("1")
+        Using R As New Risposte(DialogResult.No)
+            Dim f As frmCU = NuovoRecipiente("1")
+            f.cmdOk.PerformClick()
+            Assert.Equal({"Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?"}, R.Testi)
+            f.txtPROTOCOLLO_SOST_ANN.Text = "26031512345678901"
+            f.cmdOk.PerformClick()
+            Assert.Equal("Campo protocollo non corretto. Previsti 6 numeri. Continuare?", R.Testi.Last())
+            f.txtPROTOCOLLO.Text = "123"
+            f.cmdOk.PerformClick()
+            Assert.Equal(2, R.Testi.Count)
+            Assert.True(f.IsDisposed)
+        End Using
+        Dim D As DataRow = Modello.dsD.Tables("D").Rows(0)
+        Assert.Equal({"1", "26031512345678901", "123000", False}, {D("TIPOINVIO"), D("PROTOCOLLO_SOST_ANN"), D("PROTOCOLLO"), D("DatoAnomalo")})
+        ChiudiModello()
+    End Sub
+
+    <Fact>
+    Public Sub Campo8HAZeroCreaUnModuloConLaDifferenza()
+        ApriModello()
+        Using R As New Risposte(DialogResult.Yes)
+            Dim f As frmCU = NuovoRecipiente()
+            f.chkQuadroH.Checked = True
+            f.cmbAU001001.EditValue = "A"
+            f.txtAU001004.Text = "1000"
+            f.txtAU001005.Text = "200"
+            f.cmdOk.PerformClick()
+            Assert.Equal({"L'ammontare lordo corrisposto (campo 4) è superiore alla somma del campo 5 più campo 7. Vuoi generare un nuovo modulo con la differenza?"}, R.Testi)
+            Assert.True(f.IsDisposed)
+        End Using
+        Assert.Equal({1L, 2L}, Moduli(Modello.dsH, "H"))
+        Assert.Equal(800D, CDec(Riga(Modello.dsH, "H", 1, 2)("AU001007")))
+        Assert.Equal(1, Modello.dsD.Tables("D").Rows.Count)
+        Assert.Equal(2L, CLng(Modello.dsD.Tables("D").Rows(0)("NMODULIH")))
         ChiudiModello()
     End Sub
 

@@ -441,7 +441,7 @@ Partial Public Class frmCU
             ' Presence tests on groups of amounts add the fields up and treat the group as filled
             ' when the sum is nonzero. This relies on the amounts being non-negative. Here, date 8
             ' is required as soon as any of amounts 1, 2 or 3 is present.
-            If Replace(txtDB001008.Text, "__/__/____", "") = "" Then
+            If txtDB001008.Text = "" Then
                 If (CDecVS(txtDB001001.Text) + CDecVS(txtDB001002.Text) + CDecVS(txtDB001003.Text)) <> 0 Then
                     If MsgBox("Campo 8 Data inizio obbligatorio se compilato il Campo 1, 2 o 3. Continuare?", vbQuestion + vbYesNo + vbDefaultButton2, "Controllo") = vbNo Then
                         tabCertificazione.SelectedTabPage = tabG
@@ -456,7 +456,7 @@ Partial Public Class frmCU
             End If
 
             ' Field 4 on its own also requires date 8, with its own message.
-            If Replace(txtDB001008.Text, "__/__/____", "") = "" Then
+            If txtDB001008.Text = "" Then
                 If (CDecVS(txtDB001004.Text)) <> 0 Then
                     If MsgBox("Campo 8 Data inizio obbligatorio se compilato il Campo 4 Altri redditi assimilati. Continuare?", vbQuestion + vbYesNo + vbDefaultButton2, "Controllo") = vbNo Then
                         tabCertificazione.SelectedTabPage = tabG
@@ -1037,7 +1037,7 @@ Partial Public Class frmCU
                         DatoAnomaloDettagli = True
                     End If
                 End If
-                If Replace(txtDB001415.Text, "__/__/____", "") <> "" Then
+                If txtDB001415.Text <> "" Then
                     If MsgBox("Il campo 415 è obbligatorio se è presente almeno un campo da 411. Continuare?", vbQuestion + vbYesNo + vbDefaultButton2, "Controllo") = vbNo Then
                         tabCertificazione.SelectedTabPage = tabG
                         UiTabPageG.SelectedTabPage = UiTabPageG5
@@ -1094,7 +1094,7 @@ Partial Public Class frmCU
 
 
             ' Date 415 is checked for format only when something has been typed.
-            If Replace(txtDB001415.Text, "__/__/____", "") <> "" Then
+            If txtDB001415.Text <> "" Then
                 If IsDate(txtDB001415.Text) = False Then
                     If MsgBox("Il campo 415 non è una data valida. Continuare?", vbQuestion + vbYesNo + vbDefaultButton2, "Controllo") = vbNo Then
                         tabCertificazione.SelectedTabPage = tabG

@@ -12,7 +12,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>
     ''' A text box whose Text is formatted by its mask, as the program reads it: a numeric mask gives
     ''' the number in the mask's .NET format ("n" gives "1.234,50"), a simple mask gives the full mask
-    ''' text with its literals and placeholders ("__/__/____" when empty).
+    ''' text with its literals and placeholders ("__/__/____" when empty and focused, "" when empty and not).
     ''' </summary>
     Public Class TextEdit
         Inherits TextBox
@@ -28,7 +28,10 @@ Namespace DevExpress.XtraEditors
 
         Public Shadows Property Text As String
             Get
-                Return Properties.Formatta(MyBase.Text)
+                Dim Testo As String = Properties.Formatta(MyBase.Text)
+                ' As the original's display text, an empty simple mask shows nothing while the editor is not focused.
+                If Not Focused AndAlso Not Properties.UseMaskAsDisplayFormat AndAlso Testo = Properties.Formatta("") AndAlso Testo <> Properties.Formatta("0") Then Return ""
+                Return Testo
             End Get
             Set(ByVal value As String)
                 MyBase.Text = Properties.Formatta(value)
