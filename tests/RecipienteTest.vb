@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports CU2026
-
 ''' <summary>
 ''' The recipient screen (frmCU) as frmModello opens it: frmModello's default instance is open on a
 ''' new model, a New frmCU gets Rigo(...), and its handlers run as the screen calls them.
@@ -16,22 +12,22 @@ Public Class RecipienteTest
         Implements IDisposable
 
         Public ReadOnly Testi As New List(Of String)
-        Public Risposta As DialogResult
-        Public AltraFinestra As Action(Of Form)
-        Private WithEvents Orologio As New Timer With {.Interval = 100}
+        Public Risposta As Windows.Forms.DialogResult
+        Public AltraFinestra As Action(Of Windows.Forms.Form)
+        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 100}
 
-        Public Sub New(ByVal r As DialogResult)
+        Public Sub New(ByVal r As Windows.Forms.DialogResult)
             Risposta = r
             Orologio.Start()
         End Sub
 
         Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+            For Each Finestra As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
                 If Not Finestra.Modal OrElse Finestra.IsDisposed Then Continue For
-                Dim Testo As FieldInfo = Finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Dim Testo As Reflection.FieldInfo = Finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 If Testo IsNot Nothing Then
                     Testi.Add(CStr(Testo.GetValue(Finestra)))
-                    Finestra.DialogResult = If(Testi.Last().StartsWith("Errore "), DialogResult.Yes, Risposta)
+                    Finestra.DialogResult = If(Testi.Last().StartsWith("Errore "), Windows.Forms.DialogResult.Yes, Risposta)
                 ElseIf AltraFinestra IsNot Nothing Then
                     AltraFinestra(Finestra)
                 End If
@@ -43,9 +39,9 @@ Public Class RecipienteTest
         End Sub
     End Class
 
-    ''' <summary>Runs a private handler of the form, as its event would.</summary>
-    Private Shared Sub Esegui(ByVal f As Object, ByVal Nome As String, ParamArray Argomenti() As Object)
-        f.GetType().GetMethod(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Argomenti)
+    ''' <summary>Raises a control's event, as the user would, through its protected On... method.</summary>
+    Private Shared Sub Evento(ByVal Controllo As Object, ByVal Nome As String, ParamArray Argomenti() As Object)
+        Controllo.GetType().GetMethod(Nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controllo, Argomenti)
     End Sub
 
     ''' <summary>frmModello's default instance, the one frmCU calls back.</summary>
@@ -83,7 +79,7 @@ Public Class RecipienteTest
     End Function
 
     ''' <summary>The row of module Modulo of recipient Progressivo in a section's data set, or Nothing.</summary>
-    Private Shared Function Riga(ByVal ds As DataSet, ByVal Tabella As String, ByVal Progressivo As Long, ByVal Modulo As Long) As DataRow
+    Private Shared Function Riga(ByVal ds As Data.DataSet, ByVal Tabella As String, ByVal Progressivo As Long, ByVal Modulo As Long) As Data.DataRow
         Return ds.Tables(Tabella).Select("PROGRESSIVO=" & Progressivo & " AND MODULO=" & Modulo).FirstOrDefault()
     End Function
 
@@ -94,7 +90,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub NuovoPercipienteConGHLArrivaAlModelloEAlleTabelle()
         ApriModello()
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroG.Checked = True
             f.chkQuadroH.Checked = True
@@ -117,7 +113,7 @@ Public Class RecipienteTest
             Assert.Empty(R.Testi)
             Assert.True(f.IsDisposed)
         End Using
-        Dim D As DataRow = Modello.dsD.Tables("D").Rows(0)
+        Dim D As Data.DataRow = Modello.dsD.Tables("D").Rows(0)
         Assert.Equal({"RSSMRA80A01H501U", "ROSSI", "M", "01/01/1980"}, {D("CF"), D("COGNOME"), D("SESSO"), D("DATANASCITA")})
         Assert.Equal({True, True, True, False}, {D("QUADROG"), D("QUADROH"), D("QUADROL"), D("DatoAnomalo")})
         Assert.Equal("ROSSI", Modello.GridViewPercipienti.GetRowCellValue(0, "COGNOME"))
@@ -128,7 +124,7 @@ Public Class RecipienteTest
         Assert.Equal(1000D, CDec(Riga(Modello.dsH, "H", 1, 1)("AU001004")))
         Assert.Equal("VIA ROMA 1", Riga(Modello.dsL, "L", 1, 1)("LB001010"))
 
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Modello.txtDATAFIRMA.Text = "15/03/2026"
             Modello.BarButtonItemSalva.PerformClick()
             Assert.Empty(R.Testi)
@@ -140,15 +136,15 @@ Public Class RecipienteTest
         ChiudiModello()
     End Sub
 
-    ''' <summary>The MODULO numbers of recipient 1 in a section's data set, in order.</summary>
-    Private Shared Function Moduli(ByVal ds As DataSet, ByVal Tabella As String) As Long()
-        Return ds.Tables(Tabella).Select("PROGRESSIVO=1", "MODULO").Select(Function(r) CLng(r("MODULO"))).ToArray()
+    ''' <summary>The MODULO numbers of recipient 1 in a section's table, in order.</summary>
+    Private Shared Function Moduli(ByVal Tabella As Data.DataTable) As Long()
+        Return Tabella.Select("PROGRESSIVO=1", "MODULO").Select(Function(r) CLng(r("MODULO"))).ToArray()
     End Function
 
     <Fact>
     Public Sub ModuliGAggiuntiScorsiEdEliminati()
         ApriModello()
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroG.Checked = True
             For Each Importo As String In {"100", "200", "300"}
@@ -156,7 +152,7 @@ Public Class RecipienteTest
                 f.txtDB001008.Text = "01/01/2025"
                 f.txtDC001012.Text = Importo
                 f.cmbDB001390.EditValue = "2"
-                Esegui(f, "cmdNuovoModuloG_Click", Nothing, EventArgs.Empty)
+                Evento(f.cmdNuovoModuloG, "OnClick", EventArgs.Empty)
             Next
             ' Three modules stored, the fourth on show and empty.
             Assert.Equal({4D, 4D}, {f.udNModuliG.Maximum, f.udNModuliG.Value})
@@ -164,10 +160,10 @@ Public Class RecipienteTest
             f.udNModuliG.Value = 2
             Assert.Equal({200D, 200D}, {CDec(f.txtDB001001.Text), CDec(f.txtDC001012.Text)})
 
-            Esegui(f, "cmdEliminaModuloG_Click", Nothing, EventArgs.Empty)
+            Evento(f.cmdEliminaModuloG, "OnClick", EventArgs.Empty)
             Assert.Equal(3D, f.udNModuliG.Maximum)
-            For Each Tabella As String In {"G1", "G2", "G3", "G4"}
-                Assert.Equal({1L, 2L}, Moduli(CType(CallByName(Modello, "ds" & Tabella, CallType.Get), DataSet), Tabella))
+            For Each Tabella As Data.DataTable In {Modello.dsG1.Tables("G1"), Modello.dsG2.Tables("G2"), Modello.dsG3.Tables("G3"), Modello.dsG4.Tables("G4")}
+                Assert.Equal({1L, 2L}, Moduli(Tabella))
             Next
             Assert.Equal(300D, CDec(Riga(Modello.dsG1, "G1", 1, 2)("DB001001")))
             Assert.Equal(300D, CDec(Riga(Modello.dsG3, "G3", 1, 2)("DC001012")))
@@ -178,11 +174,11 @@ Public Class RecipienteTest
             f.chkQuadroL.Checked = True
             For Each Indirizzo As String In {"VIA UNO", "VIA DUE"}
                 f.txtLB001010.Text = Indirizzo
-                Esegui(f, "cmdNuovoModuloL_Click", Nothing, EventArgs.Empty)
+                Evento(f.cmdNuovoModuloL, "OnClick", EventArgs.Empty)
             Next
             f.udNModuliL.Value = 1
-            Esegui(f, "cmdEliminaModuloL_Click", Nothing, EventArgs.Empty)
-            Assert.Equal({1L}, Moduli(Modello.dsL, "L"))
+            Evento(f.cmdEliminaModuloL, "OnClick", EventArgs.Empty)
+            Assert.Equal({1L}, Moduli(Modello.dsL.Tables("L")))
             Assert.Equal("VIA DUE", Riga(Modello.dsL, "L", 1, 1)("LB001010"))
             Assert.Equal(2D, f.udNModuliL.Maximum)
             Assert.Empty(R.Testi)
@@ -194,15 +190,15 @@ Public Class RecipienteTest
     <Fact>
     Public Sub EsistenteRiapreConISuoiModuli()
         ApriModello()
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroH.Checked = True
             f.cmbAU001001.EditValue = "A"
-            For Each Importo As String In {"1000", "500"}
-                If Importo = "500" Then Esegui(f, "cmdNuovoModuloH_Click", Nothing, EventArgs.Empty)
-                f.txtAU001004.Text = Importo
-                f.txtAU001008.Text = Importo
-            Next
+            f.txtAU001004.Text = "1000"
+            f.txtAU001008.Text = "1000"
+            Evento(f.cmdNuovoModuloH, "OnClick", EventArgs.Empty)
+            f.txtAU001004.Text = "500"
+            f.txtAU001008.Text = "500"
             f.cmdOk.PerformClick()
             Modello.txtDATAFIRMA.Text = "15/03/2026"
             Modello.BarButtonItemSalva.PerformClick()
@@ -238,11 +234,13 @@ Public Class RecipienteTest
         f.cmbECODICESTATO.EditValue = "087"
         Assert.Equal("SVIZZERA(087)", f.cmbECODICESTATO.Text)
         f.txtCF.Text = "RSSMRA80A41H501Y"
-        Esegui(f, "txtCF_LostFocus", f.txtCF, EventArgs.Empty)
+        Evento(f.txtCF, "OnLostFocus", EventArgs.Empty)
         Assert.Equal({"F", "01/01/1980", "ROMA", "RM"}, {f.cmbSESSO.EditValue, f.txtDATANASCITA.Text, f.txtCOMUNENASCITA.Text, f.txtPRNASCITA.Text})
         f.txtCOMUNE2025.Text = "Roma"
-        Esegui(f, "txtComune_LostFocus", f.txtCOMUNE2025, EventArgs.Empty)
-        Assert.Equal({"RM", "H501"}, {f.txtPR2025.Text, f.txtCODICECOMUNE2025.Text})
+        Evento(f.txtCOMUNE2025, "OnLostFocus", EventArgs.Empty)
+        f.txtLB001406.Text = "ROMA"
+        Evento(f.txtLB001406, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal({"RM", "H501", "RM", "H501"}, {f.txtPR2025.Text, f.txtCODICECOMUNE2025.Text, f.txtLB001407.Text, f.txtLB001408.Text})
         f.Dispose()
         ChiudiModello()
     End Sub
@@ -251,13 +249,13 @@ Public Class RecipienteTest
     Public Sub AnnotazioniDallaTabellaC()
         ApriModello()
         Base.Execute("INSERT INTO [_TCANNOTAZIONI] (CODICE, DESCRIZIONE) VALUES (?, ?), (?, ?)", "AA", "Redditi esteri", "AB", "Rimborsi")
-        Using R As New Risposte(DialogResult.OK)
+        Using R As New Risposte(Windows.Forms.DialogResult.OK)
             Dim f As frmCU = NuovoRecipiente()
             f.txtDN001001.Text = "AB"
-            Esegui(f, "txtDN0010XX_DoubleClick", f.txtDN001001, EventArgs.Empty)
+            Evento(f.txtDN001001, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
             f.txtDN001002.Text = "ZZ"
-            Esegui(f, "txtDN0010XX_DoubleClick", f.txtDN001002, EventArgs.Empty)
+            Evento(f.txtDN001002, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal({"Codice assente in Tabella C annotazioni"}, R.Testi)
             Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
 
@@ -265,12 +263,12 @@ Public Class RecipienteTest
             R.AltraFinestra = Sub(Finestra)
                                   Dim Ricerca As frmRicerca = TryCast(Finestra, frmRicerca)
                                   If Ricerca Is Nothing Then Exit Sub
-                                  For Each Riga As DataGridViewRow In Ricerca.grdRicerca.Rows
+                                  For Each Riga As Windows.Forms.DataGridViewRow In Ricerca.grdRicerca.Rows
                                       Righe.Add(Riga.Cells(0).Value & " " & Riga.Cells(1).Value)
                                   Next
                                   Ricerca.cmdChiudi.PerformClick()
                               End Sub
-            Esegui(f, "cmdHelpAnnotazioni_Click", f.cmdHelpAnnotazioni, EventArgs.Empty)
+            Evento(f.cmdHelpAnnotazioni, "OnClick", EventArgs.Empty)
             Assert.Equal({"AA Redditi esteri", "AB Rimborsi"}, Righe)
             f.Dispose()
         End Using
@@ -292,7 +290,7 @@ Public Class RecipienteTest
         f.txtAU001004.Text = "1000"
         f.txtAU001005.Text = "200"
         f.txtAU001007.Text = "50"
-        Esegui(f, "txtAU00100457_KeyUp", f.txtAU001007, New KeyEventArgs(Keys.D0))
+        Evento(f.txtAU001007, "OnKeyUp", New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.D0))
         Assert.Equal(750D, CDec(f.txtAU001008.Text))
         f.optTipoInvio_2.Checked = True
         Assert.Equal({False, False, False, False}, {f.chkQuadroG.Checked, f.chkQuadroG.Enabled, f.tabG.PageEnabled, f.tabH.PageEnabled})
@@ -304,12 +302,12 @@ Public Class RecipienteTest
     Public Sub AnnullaLasciaIlModelloComEra()
         ApriModello()
         SaveSetting("CU2026", "Run", "CUAperta", "Si")
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.Show()
             f.cmdCancel.PerformClick()
             Assert.False(f.IsDisposed)
-            R.Risposta = DialogResult.Yes
+            R.Risposta = Windows.Forms.DialogResult.Yes
             f.cmdCancel.PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Equal({"Annullare le modifiche in corso?", "Annullare le modifiche in corso?"}, R.Testi)
@@ -323,7 +321,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub CodiceFiscaleVuotoRifiutatoErratoSegnatoAnomalo()
         ApriModello()
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.tabCertificazione.SelectedTabPage = f.tabL
             f.txtCF.Text = ""
@@ -334,7 +332,7 @@ Public Class RecipienteTest
             Assert.False(f.IsDisposed)
             Assert.Same(f.tabPercipiente, f.tabCertificazione.SelectedTabPage)
             Assert.Equal(0, Modello.dsD.Tables("D").Rows.Count)
-            R.Risposta = DialogResult.Yes
+            R.Risposta = Windows.Forms.DialogResult.Yes
             f.cmdOk.PerformClick()
             Assert.True(f.IsDisposed)
         End Using
@@ -345,7 +343,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub QuadroLUnitaInteraEParzialeAlternative()
         ApriModello()
-        Using R As New Risposte(DialogResult.Yes)
+        Using R As New Risposte(Windows.Forms.DialogResult.Yes)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroL.Checked = True
             f.txtLB001001.Text = "500"
@@ -372,7 +370,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub ProtocolliDiUnaSostitutiva()
         ApriModello("1")
-        Using R As New Risposte(DialogResult.No)
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente("1")
             f.cmdOk.PerformClick()
             Assert.Equal({"Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?"}, R.Testi)
@@ -384,7 +382,7 @@ Public Class RecipienteTest
             Assert.Equal(2, R.Testi.Count)
             Assert.True(f.IsDisposed)
         End Using
-        Dim D As DataRow = Modello.dsD.Tables("D").Rows(0)
+        Dim D As Data.DataRow = Modello.dsD.Tables("D").Rows(0)
         Assert.Equal({"1", "26031512345678901", "123000", False}, {D("TIPOINVIO"), D("PROTOCOLLO_SOST_ANN"), D("PROTOCOLLO"), D("DatoAnomalo")})
         ChiudiModello()
     End Sub
@@ -392,7 +390,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub Campo8HAZeroCreaUnModuloConLaDifferenza()
         ApriModello()
-        Using R As New Risposte(DialogResult.Yes)
+        Using R As New Risposte(Windows.Forms.DialogResult.Yes)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroH.Checked = True
             f.cmbAU001001.EditValue = "A"
@@ -402,7 +400,7 @@ Public Class RecipienteTest
             Assert.Equal({"L'ammontare lordo corrisposto (campo 4) è superiore alla somma del campo 5 più campo 7. Vuoi generare un nuovo modulo con la differenza?"}, R.Testi)
             Assert.True(f.IsDisposed)
         End Using
-        Assert.Equal({1L, 2L}, Moduli(Modello.dsH, "H"))
+        Assert.Equal({1L, 2L}, Moduli(Modello.dsH.Tables("H")))
         Assert.Equal(800D, CDec(Riga(Modello.dsH, "H", 1, 2)("AU001007")))
         Assert.Equal(1, Modello.dsD.Tables("D").Rows.Count)
         Assert.Equal(2L, CLng(Modello.dsD.Tables("D").Rows(0)("NMODULIH")))

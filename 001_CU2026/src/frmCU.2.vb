@@ -254,7 +254,7 @@ errLocale:
     ''' A value is filled in only when its field is empty. Values loaded from Dato or typed by hand
     ''' are kept until a key press in the municipality name clears them.
     ''' </summary>
-    Private Sub txtComune_LostFocus(sender As Object, e As EventArgs) Handles txtCOMUNENASCITA.LostFocus, txtCOMUNE2026.LostFocus, txtCOMUNE2025.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus
+    Private Sub txtComune_LostFocus(sender As Object, e As EventArgs) Handles txtCOMUNENASCITA.LostFocus, txtCOMUNE2026.LostFocus, txtCOMUNE2025.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus, txtLB001206.LostFocus, txtLB001306.LostFocus, txtLB001406.LostFocus
         On Error GoTo errLocale
         Dim t As DevExpress.XtraEditors.TextEdit = CType(sender, DevExpress.XtraEditors.TextEdit)
         Select Case sender.Name
