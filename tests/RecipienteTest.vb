@@ -188,6 +188,23 @@ Public Class RecipienteTest
     End Sub
 
     <Fact>
+    Public Sub NuovoPercipienteConModuloAggiuntoNonSovrascriveIlSelezionato()
+        ApriModello()
+        Using R As New Risposte(Windows.Forms.DialogResult.No)
+            NuovoRecipiente().cmdOk.PerformClick()
+            Dim f As frmCU = NuovoRecipiente()
+            f.txtCOGNOME.Text = "VERDI"
+            f.chkQuadroG.Checked = True
+            f.txtDB001008.Text = "01/01/2025"
+            Evento(f.cmdNuovoModuloG, "OnClick", EventArgs.Empty)
+            f.cmdOk.PerformClick()
+            Assert.Empty(R.Testi)
+        End Using
+        Assert.Equal({"ROSSI", "VERDI"}, Modello.dsD.Tables("D").Rows.Cast(Of Data.DataRow).Select(Function(D) CStr(D("COGNOME"))))
+        ChiudiModello()
+    End Sub
+
+    <Fact>
     Public Sub EsistenteRiapreConISuoiModuli()
         ApriModello()
         Using R As New Risposte(Windows.Forms.DialogResult.No)

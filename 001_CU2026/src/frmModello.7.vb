@@ -118,16 +118,14 @@ Partial Public Class frmModello
 
 
         Else
-            ' In edit mode the grid row is taken from the selection, while the section records use
-            ' aProgressivoInModifica. With no selection the method exits before any section record
-            ' is touched.
-            Dim selectedRows As Integer()
-            selectedRows = GridViewPercipienti.GetSelectedRows()
+            ' In edit mode the D row is the one of aProgressivoInModifica, like the section records.
+            ' Without it the method exits before any section record is touched.
+            Dim selectedRows As DataRow() = dsD.Tables("D").Select("PROGRESSIVO=" & aProgressivoInModifica)
             If selectedRows.Length = 0 Then
                 Exit Sub
             End If
 
-            Dim Riga As DataRowView = CType(GridViewPercipienti.GetRow(selectedRows(0)), DataRowView)
+            Dim Riga As DataRow = selectedRows(0)
 
 
             Riga.BeginEdit()
