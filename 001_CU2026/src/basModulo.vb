@@ -59,19 +59,54 @@ Public Module basModulo
     End Function
 
     ''' <summary>
-    ''' Not yet working: it is to open BaseAbaco on the Abaco Enterprise archive. Until then it
-    ''' reports the archive as not found.
+    ''' Opens BaseAbaco on the Abaco Enterprise archive: the file of the Connessione setting of
+    ''' AbaAziendale, or of AbacoUI when its CartellaProgramma is set (the settings from which
+    ''' ImportQuadroH_Da_Abaco takes TipoServer). False when the file is not set, not there or does
+    ''' not open.
     ''' </summary>
     Public Function ApriDBAbaco() As Boolean
-        ApriDBAbaco = False
+        Dim Programma As String = "AbaAziendale"
+        If GetSetting("AbacoUI", "Costanti", "CartellaProgramma", "") <> "" Then Programma = "AbacoUI"
+
+        Dim Archivio As String = GetSetting(Programma, "Costanti", "Connessione", "")
+        If Trim(Archivio) = "" OrElse IO.File.Exists(Archivio) = False Then Return False
+
+        BaseAbaco = New ADODB.Connection
+        If UCase(GetSetting(Programma, "Costanti", "TipoServer", "ACCESS")) = "ACCESS" Then
+            BaseAbaco.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Archivio & ";Persist Security Info=False;"
+        Else
+            BaseAbaco.ConnectionString = "Provider=SQLNCLI11;Server=(LocalDB)\MSSQLLocalDB;Trusted_Connection=yes;AttachDbFileName=" & Archivio
+        End If
+        Try
+            BaseAbaco.Open()
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
     End Function
 
     ''' <summary>
-    ''' Not yet working: it is to tell whether an Abaco payee stays out of the CU. Until then
-    ''' every payee is imported.
+    ''' Whether the payee CodiceAna is marked in the Abaco archive's Anagrafiche (NonSoggettoCU) as
+    ''' not subject to the CU. BaseAbaco is open.
     ''' </summary>
     Public Function AnaForAbacoNonSoggettoCU(ByVal CodiceAna As String) As Boolean
-        AnaForAbacoNonSoggettoCU = False
+        Dim rs As ADODB.Recordset = BaseAbaco.Execute("SELECT NonSoggettoCU FROM Anagrafiche WHERE CodiceAna=?", CodiceAna)
+        If Not rs.EOF Then
+            If Not IsDBNull(rs.Fields("NonSoggettoCU").Value) Then AnaForAbacoNonSoggettoCU = rs.Fields("NonSoggettoCU").Value
+        End If
+        rs.Close()
+    End Function
+
+    ''' <summary>
+    ''' Whether the Abaco Enterprise archive holds the company CodiceAZ (its withholding movements,
+    ''' MovRA, carry the company's code): frmInputAzienda sets AziendaAbaco with it.
+    ''' </summary>
+    Public Function AziendaInAbaco(ByVal CodiceAZ As String) As Boolean
+        If ApriDBAbaco() = False Then Return False
+        Dim rs As ADODB.Recordset = BaseAbaco.Execute("SELECT COUNT(*) AS N FROM MovRA WHERE CODICEAZ=?", CodiceAZ)
+        AziendaInAbaco = rs.Fields("N").Value > 0
+        rs.Close()
+        BaseAbaco.Close()
     End Function
 
 End Module

@@ -18,7 +18,7 @@ Partial Public Class frmModello
     ''' Shows in the status bar how many recipients carry anomalous data (DatoAnomalo), or nothing
     ''' when none does.
     ''' </summary>
-    Private Sub AccendiLBLAnomalie()
+    Friend Sub AccendiLBLAnomalie()
         Dim Anomali As Integer = 0
         If dsD.Tables("D") IsNot Nothing Then
             For Each Riga As DataRow In dsD.Tables("D").Rows
@@ -60,20 +60,6 @@ Partial Public Class frmModello
     ''' <summary>Prints the recipients list across the page when Orizzontale is True.</summary>
     Private Sub ImpostaAnteprimaListe(ByVal ps As DevExpress.XtraPrinting.PrintingSystemBase, ByVal Orizzontale As Boolean)
         ps.PageSettings.Landscape = Orizzontale
-    End Sub
-
-    ''' <summary>
-    ''' Not yet working: it is to import the recipients of the previous year's CU2025 archive.
-    ''' Until then it does nothing.
-    ''' </summary>
-    Private Sub ImportD_DaCU2025()
-    End Sub
-
-    ''' <summary>
-    ''' Not yet working: it is to store one H module of a payee imported from Abaco under the given
-    ''' progressive (with the D row when Modifica is False). Until then it does nothing.
-    ''' </summary>
-    Private Sub SalvaH_Da_Abaco(ByVal Progressivo As Long, ByVal ModuloH As Long, ByVal Modifica As Boolean)
     End Sub
 
 End Class
