@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ' Brings an archive made by an older release up to the schema shipped with the program.
 
 Public Module basConversioni

@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 ' What a codice fiscale tells of its holder (sex, birth date, birth place), and the province and
 ' cadastral code of a comune, read from the table of comuni (_COMUNI: CODICE, the cadastral code,
 ' Z... for a foreign state; COMUNE; PR, EE for a foreign state).

@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 ' The program's shared state and small SQL helpers. It is a module of the root namespace, so its
 ' members are reached unqualified from every file, even where a file's own Imports hold a name
 ' such as DevExpress.XtraGrid.Views.Base.

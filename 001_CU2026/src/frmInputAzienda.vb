@@ -88,9 +88,8 @@ Errore:
         Dim Righe() As Integer = GridViewAziende.GetSelectedRows()
         If Righe.Length = 0 Then Exit Sub
         CodAnaAzienda = GridViewAziende.GetRowCellValue(Righe(0), "CodiceAZ")
-        ' For now no company is taken as one of Abaco Enterprise: the import from Abaco decides how
-        ' that is known.
-        AziendaAbaco = False
+        ' The company is one of Abaco Enterprise when that archive holds its movements.
+        AziendaAbaco = AziendaInAbaco(CodAnaAzienda)
         frmGestioneModello.Show()
         Me.Close()
     End Sub
