@@ -23,45 +23,6 @@ Public Class ImportazioniTest
         CU2026.My.MyProject.Forms.frmModello = Nothing
     End Sub
 
-    ''' <summary>
-    ''' Answers the modal windows shown on this thread, once each time: frmImportaCSV with the file of
-    ''' FileCSV and its Importa button, any other window (message boxes, the folder dialog) with OK.
-    ''' Records their titles.
-    ''' </summary>
-    Private Class Risposte
-        Implements IDisposable
-
-        Public ReadOnly Titoli As New List(Of String)
-        Public FileCSV As String
-        Private ReadOnly Fatte As New HashSet(Of Windows.Forms.Form)
-        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 200}
-
-        Public Sub New()
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            ' A dialog shown again (the folder dialog keeps its window) is answered again.
-            Fatte.RemoveWhere(Function(f) Not f.Visible)
-            For Each Finestra As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
-                If Not Finestra.Modal OrElse Not Fatte.Add(Finestra) Then Continue For
-                Titoli.Add(Finestra.Text)
-                Dim Importa = TryCast(Finestra, CU2026.frmImportaCSV)
-                If Importa IsNot Nothing Then
-                    Importa.txtFile.Text = FileCSV
-                    ' Clicked after this tick: no tick comes while a handler of the timer runs.
-                    Importa.BeginInvoke(New Windows.Forms.MethodInvoker(AddressOf Importa.OK_Button.PerformClick))
-                Else
-                    Finestra.DialogResult = Windows.Forms.DialogResult.OK
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-        End Sub
-    End Class
-
     ''' <summary>A table's rows of a declaration, all columns but ID, in PROGRESSIVO and MODULO order.</summary>
     Private Shared Function Righe(ByVal Tabella As String, ByVal ID As Long) As List(Of String)
         Dim Elenco As New List(Of String)
@@ -101,7 +62,7 @@ Public Class ImportazioniTest
         Dim Cartella As String = NuovaCartella()
 
         ApriModello(1)
-        Using R As New Risposte
+        Using R As New RispostaMessaggi(Windows.Forms.DialogResult.OK)
             Modello.GridViewPercipienti.SelectAll()
             Modello.FolderBrowserDialogFileCSV.SelectedPath = Cartella
             Modello.BarButtonItemExportCSV_G.PerformClick()
@@ -129,9 +90,18 @@ Public Class ImportazioniTest
         Assert.Contains(";1;1500;", L(1))
 
         ApriModello(2)
-        Using R As New Risposte
+        Dim FileCSV As String = ""
+        ' frmImportaCSV gets the file and its Importa button, clicked after this tick: no tick comes while
+        ' a handler of the timer runs. Any other window is answered OK.
+        Using R As New RispostaMessaggi(Windows.Forms.DialogResult.OK) With {
+                .AltraFinestra = Sub(Finestra)
+                                     Dim Importa = TryCast(Finestra, CU2026.frmImportaCSV)
+                                     If Importa Is Nothing Then Finestra.DialogResult = Windows.Forms.DialogResult.OK : Exit Sub
+                                     Importa.txtFile.Text = FileCSV
+                                     Importa.BeginInvoke(New Windows.Forms.MethodInvoker(AddressOf Importa.OK_Button.PerformClick))
+                                 End Sub}
             For Each Quadro As String In {"G", "H", "L"}
-                R.FileCSV = Path.Combine(Cartella, "CU2026_AZ1_" & Quadro & ".csv")
+                FileCSV = Path.Combine(Cartella, "CU2026_AZ1_" & Quadro & ".csv")
                 Modello.BarButtonItemImportCSV.PerformClick()
             Next
             ' Each file: the form, then its message with the number imported.
@@ -170,7 +140,7 @@ Public Class ImportazioniTest
         SaveSetting("CU2025", "Costanti", "Connessione", Stringa.Split(";"c)(1).Substring("Data Source=".Length))
         Try
             ApriModello(1)
-            Using R As New Risposte
+            Using R As New RispostaMessaggi(Windows.Forms.DialogResult.OK)
                 Modello.BarButtonItemImportaPercipienti.PerformClick()
                 Assert.Empty(R.Titoli)
             End Using
@@ -239,7 +209,7 @@ Public Class ImportazioniTest
             Assert.False(CU2026.AziendaInAbaco("AZ9"))
             CU2026.AziendaAbaco = True
             ApriModello(1)
-            Using R As New Risposte
+            Using R As New RispostaMessaggi(Windows.Forms.DialogResult.OK)
                 Modello.BarButtonItemImportDaAbaco.PerformClick()
                 Assert.Empty(R.Titoli)
             End Using

@@ -4,37 +4,6 @@
 ''' </summary>
 Public Class ModelloTest
 
-    ''' <summary>
-    ''' Answers the message boxes shown on this thread with the given answer, noting their titles;
-    ''' the program's error box is answered Yes (go on), as No would end the run.
-    ''' </summary>
-    Private Class Risposte
-        Implements IDisposable
-
-        Public ReadOnly Titoli As New List(Of String)
-        Private ReadOnly Risposta As MsgBoxResult
-        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 100}
-
-        Public Sub New(ByVal Risposta As MsgBoxResult)
-            Me.Risposta = Risposta
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each Finestra In Finestre()
-                If Finestra.Modal AndAlso Not TypeOf Finestra Is frmCU Then
-                    Titoli.Add(Finestra.Text)
-                    Finestra.DialogResult = If(Finestra.Text = "Gestione errori", MsgBoxResult.Yes, Risposta)
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-        End Sub
-
-    End Class
-
     ''' <summary>The forms open on this thread.</summary>
     Private Shared Function Finestre() As List(Of Windows.Forms.Form)
         Return Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
@@ -42,18 +11,11 @@ Public Class ModelloTest
 
     ''' <summary>Runs Comando, which opens frmCU modally; Azione runs inside the dialog, then frmCU is closed.</summary>
     Private Shared Sub ConFrmCU(ByVal Comando As Action, ByVal Azione As Action)
-        Using Orologio As New Windows.Forms.Timer With {.Interval = 100}
-            AddHandler Orologio.Tick,
-                Sub()
-                    For Each Finestra In Finestre()
-                        If Finestra.Modal AndAlso TypeOf Finestra Is frmCU Then
-                            Orologio.Stop()
-                            Azione()
-                            Finestra.Close()
-                        End If
-                    Next
-                End Sub
-            Orologio.Start()
+        Using New RispostaMessaggi With {.AltraFinestra = Sub(Finestra)
+                                                              If Not TypeOf Finestra Is frmCU Then Exit Sub
+                                                              Azione()
+                                                              Finestra.Close()
+                                                          End Sub}
             Comando()
         End Using
     End Sub
@@ -72,7 +34,7 @@ Public Class ModelloTest
     Private Shared Sub ChiudiTutto()
         SaveSetting("CU2026", "Run", "CUAperta", "")
         SaveSetting("CU2026", "Run", "ChiudiXErrore", "")
-        Using New Risposte(MsgBoxResult.No)
+        Using RispostaMessaggi.Proseguendo(MsgBoxResult.No)
             For Volta As Integer = 1 To 2
                 For Each Finestra In Finestre()
                     If Not Finestra.IsDisposed Then Finestra.Close()
@@ -112,7 +74,7 @@ Public Class ModelloTest
         Modello.txtDATAFIRMA.Text = "15/02/2026"
         AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", True, True, True)
         AggiungiPercipiente(Modello, "BNCLCU85M41D612X", "BIANCHI", False, True, False)
-        Using Messaggi As New Risposte(MsgBoxResult.No)
+        Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.No)
             Modello.BarButtonItemSalva.PerformClick()
             Assert.Empty(Messaggi.Titoli)
         End Using
@@ -139,7 +101,7 @@ Public Class ModelloTest
         ApriProgramma()
         Try
             Dim Modello = ApriModello(0)
-            Using Messaggi As New Risposte(MsgBoxResult.Yes)
+            Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.Yes)
                 Modello.txtDATAFIRMA.Text = "15/02/2026"
                 Modello.txtCTCF.Text = Modello.lblCF.Text
                 Modello.txtCELLULARE.Text = "3331234567"
@@ -181,7 +143,7 @@ Public Class ModelloTest
     Public Sub EliminaModelloCancellaOgniTabella()
         Try
             Dim Modello = ModelloSalvato()
-            Using Messaggi As New Risposte(MsgBoxResult.Yes)
+            Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.Yes)
                 Modello.BarButtonItemElimina.PerformClick()
                 Assert.Equal({"Certificazione Unica 2026"}, Messaggi.Titoli)
             End Using
@@ -215,7 +177,7 @@ Public Class ModelloTest
             Assert.Equal("2", Modello.lblNL.Text)
 
             Seleziona(Modello, 2)
-            Using Messaggi As New Risposte(MsgBoxResult.Yes)
+            Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.Yes)
                 Modello.BarButtonItemRigoDel.PerformClick()
                 Assert.Equal({"Eliminazione percipienti"}, Messaggi.Titoli)
             End Using
@@ -260,11 +222,11 @@ Public Class ModelloTest
             Dim Modello = ModelloSalvato()
             Modello.tabModello.SelectedPage = Modello.UiTabPageD
             Seleziona(Modello, 0)
-            Using New Risposte(MsgBoxResult.No)
+            Using RispostaMessaggi.Proseguendo(MsgBoxResult.No)
                 Modello.ToolStripMenuItemEliminaRigo.PerformClick()
             End Using
             Assert.Equal(2, Griglia(Modello).Rows.Count)
-            Using New Risposte(MsgBoxResult.Yes)
+            Using RispostaMessaggi.Proseguendo(MsgBoxResult.Yes)
                 Modello.ToolStripMenuItemEliminaRigo.PerformClick()
                 Modello.BarButtonItemSalva.PerformClick()
             End Using
@@ -285,7 +247,7 @@ Public Class ModelloTest
         Try
             Dim Modello = ModelloSalvato()
             Modello.tabModello.SelectedPage = Modello.UiTabPageD
-            Using New Risposte(MsgBoxResult.Yes)
+            Using RispostaMessaggi.Proseguendo(MsgBoxResult.Yes)
                 Modello.BarButtonItemCancellaElenco.PerformClick()
                 Assert.Equal(0, Griglia(Modello).Rows.Count)
                 Assert.Equal({"0", "0", "0"}, {Modello.lblNG.Text, Modello.lblNH.Text, Modello.lblNL.Text})
@@ -365,7 +327,7 @@ Public Class ModelloTest
             Dim Modello = ApriModello(0)
             Modello.txtDATAFIRMA.Text = "15/02/2026"
             AggiungiPercipiente(Modello, "RSSMRA80A01H501U", "ROSSI", False, True, False)
-            Using Messaggi As New Risposte(MsgBoxResult.No)
+            Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.No)
                 ' Saved first, then stopped by VersioneDemo: no print dialog, no folder, no message.
                 Modello.BarButtonItemStampaModello.PerformClick()
                 Assert.Equal("1", Modello.lblID.Text)
@@ -400,7 +362,7 @@ Public Class ModelloTest
         ApriProgramma()
         Try
             Dim Modello = ApriModello(0)
-            Using Messaggi As New Risposte(MsgBoxResult.Ok)
+            Using Messaggi = RispostaMessaggi.Proseguendo(MsgBoxResult.Ok)
                 ' A new declaration is ticked as signed: without a date, then with an impossible one.
                 Modello.tabModello.SelectedPage = Modello.UiTabPageD
                 Modello.BarButtonItemSalva.PerformClick()
@@ -473,7 +435,7 @@ Public Class ModelloTest
             Attendi(200)
             Assert.False(Modello.Enabled)
             ' An unknown sort column stops the library on an error, answered No.
-            Using New Risposte(MsgBoxResult.No)
+            Using RispostaMessaggi.Proseguendo(MsgBoxResult.No)
                 Call New DllStampaModelloDev.clsStampaModelloOrdinario().IniziaStampa(Archivio.Modelli("Ordinario"), "1", StringaConnessioneDB, "AZ1", 0, "NESSUNA", "")
             End Using
             Attendi(200)

@@ -4,41 +4,6 @@
 ''' </summary>
 Public Class RecipienteTest
 
-    ''' <summary>
-    ''' Answers the message boxes with a timer that ticks inside their modal loop: notes each box's
-    ''' text and answers Yes or No as Risposta says; any other modal form goes to AltraFinestra.
-    ''' </summary>
-    Private Class Risposte
-        Implements IDisposable
-
-        Public ReadOnly Testi As New List(Of String)
-        Public Risposta As Windows.Forms.DialogResult
-        Public AltraFinestra As Action(Of Windows.Forms.Form)
-        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 100}
-
-        Public Sub New(ByVal r As Windows.Forms.DialogResult)
-            Risposta = r
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each Finestra As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
-                If Not Finestra.Modal OrElse Finestra.IsDisposed Then Continue For
-                Dim Testo As Reflection.FieldInfo = Finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                If Testo IsNot Nothing Then
-                    Testi.Add(CStr(Testo.GetValue(Finestra)))
-                    Finestra.DialogResult = If(Testi.Last().StartsWith("Errore "), Windows.Forms.DialogResult.Yes, Risposta)
-                ElseIf AltraFinestra IsNot Nothing Then
-                    AltraFinestra(Finestra)
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-        End Sub
-    End Class
-
     ''' <summary>Raises a control's event, as the user would, through its protected On... method.</summary>
     Private Shared Sub Evento(ByVal Controllo As Object, ByVal Nome As String, ParamArray Argomenti() As Object)
         Controllo.GetType().GetMethod(Nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controllo, Argomenti)
@@ -90,7 +55,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub NuovoPercipienteConGHLArrivaAlModelloEAlleTabelle()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroG.Checked = True
             f.chkQuadroH.Checked = True
@@ -124,7 +89,7 @@ Public Class RecipienteTest
         Assert.Equal(1000D, CDec(Riga(Modello.dsH, "H", 1, 1)("AU001004")))
         Assert.Equal("VIA ROMA 1", Riga(Modello.dsL, "L", 1, 1)("LB001010"))
 
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Modello.txtDATAFIRMA.Text = "15/03/2026"
             Modello.BarButtonItemSalva.PerformClick()
             Assert.Empty(R.Testi)
@@ -144,7 +109,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub ModuliGAggiuntiScorsiEdEliminati()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroG.Checked = True
             For Each Importo As String In {"100", "200", "300"}
@@ -190,7 +155,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub NuovoPercipienteConModuloAggiuntoNonSovrascriveIlSelezionato()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             NuovoRecipiente().cmdOk.PerformClick()
             Dim f As frmCU = NuovoRecipiente()
             f.txtCOGNOME.Text = "VERDI"
@@ -207,7 +172,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub EsistenteRiapreConISuoiModuli()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroH.Checked = True
             f.cmbAU001001.EditValue = "A"
@@ -266,7 +231,7 @@ Public Class RecipienteTest
     Public Sub AnnotazioniDallaTabellaC()
         ApriModello()
         Base.Execute("INSERT INTO [_TCANNOTAZIONI] (CODICE, DESCRIZIONE) VALUES (?, ?), (?, ?)", "AA", "Redditi esteri", "AB", "Rimborsi")
-        Using R As New Risposte(Windows.Forms.DialogResult.OK)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.OK)
             Dim f As frmCU = NuovoRecipiente()
             f.txtDN001001.Text = "AB"
             Evento(f.txtDN001001, "OnDoubleClick", EventArgs.Empty)
@@ -319,7 +284,7 @@ Public Class RecipienteTest
     Public Sub AnnullaLasciaIlModelloComEra()
         ApriModello()
         SaveSetting("CU2026", "Run", "CUAperta", "Si")
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.Show()
             f.cmdCancel.PerformClick()
@@ -338,7 +303,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub CodiceFiscaleVuotoRifiutatoErratoSegnatoAnomalo()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente()
             f.tabCertificazione.SelectedTabPage = f.tabL
             f.txtCF.Text = ""
@@ -360,7 +325,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub QuadroLUnitaInteraEParzialeAlternative()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.Yes)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.Yes)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroL.Checked = True
             f.txtLB001001.Text = "500"
@@ -387,7 +352,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub ProtocolliDiUnaSostitutiva()
         ApriModello("1")
-        Using R As New Risposte(Windows.Forms.DialogResult.No)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.No)
             Dim f As frmCU = NuovoRecipiente("1")
             f.cmdOk.PerformClick()
             Assert.Equal({"Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?"}, R.Testi)
@@ -407,7 +372,7 @@ Public Class RecipienteTest
     <Fact>
     Public Sub Campo8HAZeroCreaUnModuloConLaDifferenza()
         ApriModello()
-        Using R As New Risposte(Windows.Forms.DialogResult.Yes)
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.Yes)
             Dim f As frmCU = NuovoRecipiente()
             f.chkQuadroH.Checked = True
             f.cmbAU001001.EditValue = "A"

@@ -28,10 +28,11 @@ Public Class RichiamoInvioTest
         Base.Execute("INSERT INTO H (ID, CodiceAz, PROGRESSIVO, CF, MODULO, AU001004, AU001006) VALUES (?, ?, ?, ?, ?, ?, ?)", 1, "AZ1", 1, "RSSMRA80A01H501U", 1, 500D, "20")
 
         Dim Modello As CU2026.frmModello = ApriModello("1", 0)
-        Using Risposte As New RispostaModale(Function(Finestra)
-                                                  If TypeOf Finestra Is CU2026.frmRicercaCU Then CType(Finestra, CU2026.frmRicercaCU).cmdRichiama.PerformClick()
-                                                  Return System.Windows.Forms.DialogResult.Cancel
-                                              End Function)
+        Using Risposte As New RispostaMessaggi(System.Windows.Forms.DialogResult.Cancel) With {
+                .AltraFinestra = Sub(Finestra)
+                                     If TypeOf Finestra Is CU2026.frmRicercaCU Then CType(Finestra, CU2026.frmRicercaCU).cmdRichiama.PerformClick()
+                                     Finestra.DialogResult = System.Windows.Forms.DialogResult.Cancel
+                                 End Sub}
             Modello.BarButtonItemRichiamaD.PerformClick()
             Assert.Equal({"Richiama certificazione da modificare/annullare"}, Risposte.Titoli)
         End Using
@@ -60,7 +61,8 @@ Public Class RichiamoInvioTest
         Dim Modello As CU2026.frmModello = ApriModello("0", 1)
         Dim Cartella As String = NuovaCartella()
         ' "Salvo le modifiche?" (titled as frmModello) is answered No; the folder and the final message OK.
-        Using Risposte As New RispostaModale(Function(Finestra) If(Finestra.Text = "Certificazione Unica 2026", System.Windows.Forms.DialogResult.No, System.Windows.Forms.DialogResult.OK))
+        Using Risposte As New RispostaMessaggi(System.Windows.Forms.DialogResult.OK)
+            Risposte.PerTitolo("Certificazione Unica 2026") = System.Windows.Forms.DialogResult.No
             Modello.BarButtonItemInviaFiile.PerformClick()
             Dim Invio As CU2026.frmInvioTelematico = CU2026.My.MyProject.Forms.frmInvioTelematico
             Assert.True(Invio.Visible)
@@ -87,11 +89,11 @@ Public Class RichiamoInvioTest
     Public Sub CreaFileAnnullatoNonApreIlFileAllaChiusuraSeguente()
         ApriProgramma()
         Dim Modello As CU2026.frmModello = ApriModello("0", 0)
-        Using Risposte As New RispostaModale(Function(Finestra) System.Windows.Forms.DialogResult.Cancel)
+        Using New RispostaMessaggi(System.Windows.Forms.DialogResult.Cancel)
             Modello.BarButtonItemInviaFiile.PerformClick()
         End Using
         Assert.False(Modello.IsDisposed)
-        Using Risposte As New RispostaModale(Function(Finestra) System.Windows.Forms.DialogResult.No)
+        Using New RispostaMessaggi
             Modello.BarButtonItemCambiaModello.PerformClick()
         End Using
         Assert.True(Modello.IsDisposed)
@@ -111,37 +113,6 @@ Public Class RichiamoInvioTest
         Assert.Equal("Licenza non presente - Versione dimostrativa", Info.lblLicenza.Text)
         Info.Dispose()
         Modello.Dispose()
-    End Sub
-
-End Class
-
-''' <summary>
-''' Answers the modal windows opened on this thread: a timer ticking inside their modal loop notes
-''' each one's title and closes it with the answer Risposta gives.
-''' </summary>
-Friend Class RispostaModale
-    Implements IDisposable
-
-    Public ReadOnly Titoli As New List(Of String)
-    Private ReadOnly Risposta As Func(Of System.Windows.Forms.Form, System.Windows.Forms.DialogResult)
-    Private WithEvents Orologio As New System.Windows.Forms.Timer With {.Interval = 200}
-
-    Public Sub New(ByVal Risposta As Func(Of System.Windows.Forms.Form, System.Windows.Forms.DialogResult))
-        Me.Risposta = Risposta
-        Orologio.Start()
-    End Sub
-
-    Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-        For Each Finestra As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form).ToList()
-            If Finestra.Modal AndAlso Finestra.Visible Then
-                Titoli.Add(Finestra.Text)
-                Finestra.DialogResult = Risposta(Finestra)
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Orologio.Dispose()
     End Sub
 
 End Class
