@@ -201,7 +201,6 @@ Public Class ImportazioniTest
     Public Sub ImportazioneQuadroHDaAbacoEnterprise()
         ApriProgramma()
         CU2026.Base.Execute("INSERT INTO AB_FRONTESPIZIO (CodiceAZ) VALUES ('AZ1')")
-        CU2026.Base.Execute("INSERT INTO _COMUNI (CODICE, COMUNE, PR) VALUES ('H501', 'ROMA', 'RM')")
         Dim Prima As String = GetSetting("AbaAziendale", "Costanti", "Connessione", "")
         SaveSetting("AbaAziendale", "Costanti", "Connessione", CreaArchivioAbaco())
         Try

@@ -19,7 +19,6 @@ Public Class RecipienteTest
     ''' <summary>frmModello's default instance on a new model, as frmGestioneModello opens it.</summary>
     Private Shared Sub ApriModello(Optional ByVal Tipo As String = "0")
         ApriProgramma()
-        Base.Execute("INSERT INTO [_COMUNI] (CODICE, COMUNE, PR) VALUES (?, ?, ?)", "H501", "ROMA", "RM")
         Modello.CreaColonne(Tipo, 0)
         Modello.RichiamaModelloEsistente(0)
         Modello.Show()
@@ -210,19 +209,25 @@ Public Class RecipienteTest
     <Fact>
     Public Sub CodiceFiscaleEComuneRiempionoIDati()
         ApriModello()
-        Base.Execute("INSERT INTO [_PAESI_INTERNAZIONALI] (CODICE, DESCRIZIONE) VALUES (?, ?)", "087", "SVIZZERA")
         Dim f As New frmCU
         f.Rigo(False, False, False, False, 0L, "0")
-        f.cmbECODICESTATO.EditValue = "087"
-        Assert.Equal("SVIZZERA(087)", f.cmbECODICESTATO.Text)
+        f.cmbECODICESTATO.EditValue = "071"
+        f.cmbDB001377.EditValue = "094"
+        Assert.Equal({"SVIZZERA(071)", "GERMANIA(094)"}, {f.cmbECODICESTATO.Text, f.cmbDB001377.Text})
         f.txtCF.Text = "RSSMRA80A41H501Y"
         Evento(f.txtCF, "OnLostFocus", EventArgs.Empty)
         Assert.Equal({"F", "01/01/1980", "ROMA", "RM"}, {f.cmbSESSO.EditValue, f.txtDATANASCITA.Text, f.txtCOMUNENASCITA.Text, f.txtPRNASCITA.Text})
+        f.txtCOMUNENASCITA.Text = ""
+        f.txtPRNASCITA.Text = ""
+        f.txtDATANASCITA.Text = ""
+        f.txtCF.Text = "MLLHNS70E20Z133M"
+        Evento(f.txtCF, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal({"M", "20/05/1970", "SVIZZERA", "EE"}, {f.cmbSESSO.EditValue, f.txtDATANASCITA.Text, f.txtCOMUNENASCITA.Text, f.txtPRNASCITA.Text})
         f.txtCOMUNE2025.Text = "Roma"
         Evento(f.txtCOMUNE2025, "OnLostFocus", EventArgs.Empty)
-        f.txtLB001406.Text = "ROMA"
+        f.txtLB001406.Text = "TORINO"
         Evento(f.txtLB001406, "OnLostFocus", EventArgs.Empty)
-        Assert.Equal({"RM", "H501", "RM", "H501"}, {f.txtPR2025.Text, f.txtCODICECOMUNE2025.Text, f.txtLB001407.Text, f.txtLB001408.Text})
+        Assert.Equal({"RM", "H501", "TO", "L219"}, {f.txtPR2025.Text, f.txtCODICECOMUNE2025.Text, f.txtLB001407.Text, f.txtLB001408.Text})
         f.Dispose()
         ChiudiModello()
     End Sub
@@ -230,16 +235,15 @@ Public Class RecipienteTest
     <Fact>
     Public Sub AnnotazioniDallaTabellaC()
         ApriModello()
-        Base.Execute("INSERT INTO [_TCANNOTAZIONI] (CODICE, DESCRIZIONE) VALUES (?, ?), (?, ?)", "AA", "Redditi esteri", "AB", "Rimborsi")
         Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.OK)
             Dim f As frmCU = NuovoRecipiente()
-            f.txtDN001001.Text = "AB"
+            f.txtDN001001.Text = "AD"
             Evento(f.txtDN001001, "OnDoubleClick", EventArgs.Empty)
-            Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
-            f.txtDN001002.Text = "ZZ"
+            Assert.Equal(Environment.NewLine & "Redditi erogati da altri soggetti", f.txtANNOTAZIONI.Text)
+            f.txtDN001002.Text = "XX"
             Evento(f.txtDN001002, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal({"Codice assente in Tabella C annotazioni"}, R.Testi)
-            Assert.Equal(Environment.NewLine & "Rimborsi", f.txtANNOTAZIONI.Text)
+            Assert.Equal(Environment.NewLine & "Redditi erogati da altri soggetti", f.txtANNOTAZIONI.Text)
 
             Dim Righe As New List(Of String)
             R.AltraFinestra = Sub(Finestra)
@@ -251,7 +255,8 @@ Public Class RecipienteTest
                                   Ricerca.cmdChiudi.PerformClick()
                               End Sub
             Evento(f.cmdHelpAnnotazioni, "OnClick", EventArgs.Empty)
-            Assert.Equal({"AA Redditi esteri", "AB Rimborsi"}, Righe)
+            Assert.Contains("AD Redditi erogati da altri soggetti", Righe)
+            Assert.Equal(CLng(Base.Execute("SELECT COUNT(*) AS N FROM [_TCANNOTAZIONI]").Fields("N").Value), Righe.Count)
             f.Dispose()
         End Using
         ChiudiModello()

@@ -13,14 +13,17 @@ Public Class RegoleTest
 
     <Fact>
     Public Sub DatiAnagraficiDalCodiceFiscale()
+        ' The comuni and foreign states are those the shipped schema fills.
         ApriProgramma()
-        CU2026.Base.Execute("INSERT INTO [_COMUNI] (CODICE, COMUNE, PR) VALUES (?, ?, ?)", "H501", "ROMA", "RM")
         Assert.Equal("M", CU2026.SessoDaCodiceFiscale("RSSMRA80A01H501U"))
         Assert.Equal("F", CU2026.SessoDaCodiceFiscale("RSSMRA80A41H501Y"))
         Assert.Equal("01/01/1980", CU2026.DataNascitaDaCodiceFicale("RSSMRA80A01H501U"))
         Assert.Equal("ROMA", CU2026.ComuneNascitaDaCodiceFiscale("RSSMRA80A01H501U"))
         Assert.Equal("RM", CU2026.ProvinciaDaComune("Roma"))
         Assert.Equal("H501", CU2026.CodiceComuneDaComune("ROMA"))
+        Assert.Equal({"TO", "L219"}, {CU2026.ProvinciaDaComune("TORINO"), CU2026.CodiceComuneDaComune("TORINO")})
+        Assert.Equal({"MILANO", "15/03/1975"}, {CU2026.ComuneNascitaDaCodiceFiscale("VRDGPP75C15F205S"), CU2026.DataNascitaDaCodiceFicale("VRDGPP75C15F205S")})
+        Assert.Equal({"SVIZZERA", "EE"}, {CU2026.ComuneNascitaDaCodiceFiscale("MLLHNS70E20Z133M"), CU2026.ProvinciaDaComune("SVIZZERA")})
         Assert.Equal("", CU2026.ProvinciaDaComune("ATLANTIDE"))
     End Sub
 
