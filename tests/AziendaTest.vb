@@ -7,6 +7,20 @@ Public Class AziendaTest
         Righe.Rows(Riga).Selected = True
     End Sub
 
+    ''' <summary>
+    ''' A double click of the left button on row Riga, as the window system sends it to the grid:
+    ''' down, up, double click, up, at the middle of the row's first cell.
+    ''' </summary>
+    Friend Shared Sub DoppioClic(ByVal Griglia As DevExpress.XtraGrid.GridControl, ByVal Riga As Integer)
+        Dim Righe As DataGridView = CType(Griglia.Controls(0), DataGridView)
+        Dim Cella As Drawing.Rectangle = Righe.GetCellDisplayRectangle(0, Riga, False)
+        Dim Punto As New IntPtr((Cella.Y + Cella.Height \ 2) << 16 Or (Cella.X + Cella.Width \ 2))
+        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each Messaggio As Integer In {&H201, &H202, &H203, &H202}
+            WndProc.Invoke(Righe, {Message.Create(Righe.Handle, Messaggio, New IntPtr(If(Messaggio = &H202, 0, 1)), Punto)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub AziendaAggiuntaCambiataESceltaApreIModelli()
         ApriProgramma()
@@ -30,8 +44,9 @@ Public Class AziendaTest
         Assert.True(rs.Fields("RCASIPARTICOLARI").Value)
         Assert.False(rs.Fields("Persona").Value)
 
-        ScegliRiga(Azienda.GridControlAziende, 1)
-        Azienda.cmdScegli.PerformClick()
+        ' A double click on AZ2 chooses it.
+        DoppioClic(Azienda.GridControlAziende, 1)
+        Attendi()
         Assert.Equal("AZ2", CU2026.CodAnaAzienda)
         Assert.True(Azienda.IsDisposed)
         Dim Gestione = Application.OpenForms.OfType(Of CU2026.frmGestioneModello).Single()

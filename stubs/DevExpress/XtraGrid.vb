@@ -185,7 +185,8 @@ Namespace DevExpress.XtraGrid
     ''' <summary>
     ''' A read-only grid bound to DataSource/DataMember. It shows only the main view's columns with
     ''' Visible = True, in VisibleIndex order; a double click on it raises DoubleClick with the
-    ''' GridControl as sender; the view's RowStyle colours each row as it is drawn.
+    ''' GridControl as sender, once the grid's own mouse handling is over (a handler may close and
+    ''' dispose the form); the view's RowStyle colours each row as it is drawn.
     ''' </summary>
     Public Class GridControl
         Inherits Panel
@@ -199,7 +200,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New()
             Controls.Add(Griglia)
-            AddHandler Griglia.DoubleClick, Sub() OnDoubleClick(EventArgs.Empty)
+            AddHandler Griglia.DoubleClick, Sub() BeginInvoke(New Action(Sub() OnDoubleClick(EventArgs.Empty)))
             AddHandler Griglia.CellFormatting, AddressOf ColoraRiga
         End Sub
 
