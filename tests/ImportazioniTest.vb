@@ -119,6 +119,42 @@ Public Class ImportazioniTest
     End Sub
 
     ''' <summary>
+    ''' An empty file and a file whose header lacks PROGRESSIVO, CF and MODULO are refused with one
+    ''' message each, and nothing is imported.
+    ''' </summary>
+    <Fact>
+    Public Sub FileCSVNonDellEsportazioneRifiutato()
+        ApriProgramma()
+        CU2026.Base.Execute("INSERT INTO AB_FRONTESPIZIO (CodiceAZ, TIPOINVIO) VALUES ('AZ1', '0')")
+        Dim Cartella As String = NuovaCartella()
+        Dim Vuoto As String = Path.Combine(Cartella, "vuoto.csv")
+        File.WriteAllText(Vuoto, "")
+        Dim Altro As String = Path.Combine(Cartella, "altro.csv")
+        File.WriteAllLines(Altro, {"Codice fiscale;Cognome;Nome;Reddito", "RSSMRA80A01H501U;ROSSI;MARIO;1000"})
+
+        ApriModello(1)
+        Dim FileCSV As String = ""
+        ' The file is refused, then the form is closed with Annulla.
+        Using R = RispostaMessaggi.Proseguendo(Windows.Forms.DialogResult.OK)
+            R.AltraFinestra = Sub(Finestra)
+                                  Dim Importa = TryCast(Finestra, CU2026.frmImportaCSV)
+                                  Importa.txtFile.Text = FileCSV
+                                  Importa.BeginInvoke(New Windows.Forms.MethodInvoker(Sub()
+                                                                                          Importa.OK_Button.PerformClick()
+                                                                                          Importa.Cancel_Button.PerformClick()
+                                                                                      End Sub))
+                              End Sub
+            For Each FileCSV In {Vuoto, Altro}
+                Modello.BarButtonItemImportCSV.PerformClick()
+            Next
+            Assert.Equal(2, R.Testi.Count)
+            Assert.All(R.Testi, Sub(t) Assert.StartsWith("Il file non è un CSV dell'esportazione", t))
+        End Using
+        Assert.Equal(0, Modello.dsD.Tables("D").Rows.Count)
+        ChiudiModello()
+    End Sub
+
+    ''' <summary>
     ''' Last year's archive holds ROSSI in two declarations of the company, BIANCHI, and VERDI of
     ''' another company: ROSSI and BIANCHI come in once each, personal data only.
     ''' </summary>

@@ -21,6 +21,7 @@ Public Class frmImportaCSV
             Exit Sub
         End If
         Dim Importati As Integer = ImportaCSV(txtFile.Text)
+        If Importati < 0 Then Exit Sub
         MsgBox("Percipienti importati: " & Importati, MsgBoxStyle.Information, Me.Text)
         Me.Close()
     End Sub
@@ -34,7 +35,8 @@ Public Class frmImportaCSV
     ''' (the same PROGRESSIVO, one after the other) are its modules of the file's section: H or L
     ''' when the file has their columns, G otherwise. A new recipient comes with its first module
     ''' through AggiungiRiga, the others follow with AggiungiModulo; a recipient already in the list
-    ''' (the same codice fiscale) gets them after its own modules of that section.
+    ''' (the same codice fiscale) gets them after its own modules of that section. -1 when the file
+    ''' is refused.
     ''' </summary>
     Private Function ImportaCSV(ByVal NomeFile As String) As Integer
         On Error GoTo Errore
@@ -57,6 +59,12 @@ Public Class frmImportaCSV
                 Righe.Add(Lettore.ReadFields())
             Loop
         End Using
+
+        ' A file with no data line, or whose header lacks the columns that place each line, is refused.
+        If Righe.Count < 2 OrElse Array.IndexOf(Righe(0), "PROGRESSIVO") < 0 OrElse Array.IndexOf(Righe(0), "CF") < 0 OrElse Array.IndexOf(Righe(0), "MODULO") < 0 Then
+            MsgBox("Il file non è un CSV dell'esportazione: servono l'intestazione con PROGRESSIVO, CF e MODULO e almeno una riga di dati.", MsgBoxStyle.Exclamation, "Controllo")
+            Return -1
+        End If
 
         Dim Campi As New List(Of String)(Righe(0))
         Dim Quadro As String = "G"
