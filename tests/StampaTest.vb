@@ -7,6 +7,10 @@ Public Class StampaTest
     <Fact>
     Public Sub StampaOrdinarioSulDesktop()
         Dim Stringa As String = CreaDichiarazione()
+        Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
+        Base.Open()
+        Base.Execute("UPDATE G3 SET DC001078=?, DC001081=?", 123.45D, "ABC123")
+        Base.Close()
         Dim Desktop As String = NuovaCartella()
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
         Dim Stampa As New clsStampaModelloOrdinario
@@ -24,6 +28,9 @@ Public Class StampaTest
             Assert.Contains("ROSSI", Testo(Pdf, 4))
             Assert.Contains("30000,50", Testo(Pdf, 5))
             Assert.Contains("RSSMRA80A01H501U", Testo(Pdf, 15))
+            ' The template's page 10: G3 fields DC001078 and DC001081, each in its own place.
+            Assert.Contains("ABC123", Testo(Pdf, 11))
+            Assert.Equal(2, Split(Testo(Pdf, 11), "123,45").Length)
             Assert.Contains("1500", Testo(Pdf, 16))
         End Using
     End Sub

@@ -73,7 +73,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dato(78) = FormattaADestra(Dato(78), 11, 2)
         'Sezione II
         'Varie
-        Dato(81) = FormattaADestra(Dato(78), 11, 2)
+        Dato(81) = FormattaADestra(Dato(81), 11, 2)
         ' The amounts are formatted here because the drawing steps below print these array values
         ' as they stand.
         For N As Integer = 83 To 86
