@@ -24,6 +24,7 @@ Public Class RegoleTest
         Assert.Equal({"TO", "L219"}, {CU2026.ProvinciaDaComune("TORINO"), CU2026.CodiceComuneDaComune("TORINO")})
         Assert.Equal({"MILANO", "15/03/1975"}, {CU2026.ComuneNascitaDaCodiceFiscale("VRDGPP75C15F205S"), CU2026.DataNascitaDaCodiceFicale("VRDGPP75C15F205S")})
         Assert.Equal({"SVIZZERA", "EE"}, {CU2026.ComuneNascitaDaCodiceFiscale("MLLHNS70E20Z133M"), CU2026.ProvinciaDaComune("SVIZZERA")})
+        Assert.Equal({"GERMANIA", "EE"}, {CU2026.ComuneNascitaDaCodiceFiscale("BNCLCU75C12Z112O"), CU2026.ProvinciaDaComune("GERMANIA")})
         Assert.Equal("", CU2026.ProvinciaDaComune("ATLANTIDE"))
     End Sub
 
