@@ -11,6 +11,7 @@ Public Class Connection
     Public Property CommandTimeout As Integer = 30
 
     Friend Sqlite As SqliteConnection
+    Private Transazione As SqliteTransaction
 
     Public Sub Open()
         Dim File As String = ""
@@ -32,6 +33,27 @@ Public Class Connection
     Public Sub Close()
         If Sqlite IsNot Nothing Then Sqlite.Close()
         Sqlite = Nothing
+        Transazione = Nothing
+    End Sub
+
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(Sqlite Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
+
+    Public Sub BeginTrans()
+        Transazione = Sqlite.BeginTransaction()
+    End Sub
+
+    Public Sub CommitTrans()
+        Transazione.Commit()
+        Transazione = Nothing
+    End Sub
+
+    Public Sub RollbackTrans()
+        Transazione.Rollback()
+        Transazione = Nothing
     End Sub
 
     ''' <summary>
@@ -48,6 +70,7 @@ Public Class Connection
     Friend Function Comando(ByVal Sql As String, ByVal Valori() As Object) As SqliteCommand
         Dim Cmd As SqliteCommand = Sqlite.CreateCommand()
         Cmd.CommandText = TraduciJet(Sql)
+        Cmd.Transaction = Transazione
         If Valori IsNot Nothing Then
             For Each V As Object In Valori
                 Dim P As SqliteParameter = Cmd.CreateParameter()

@@ -1,4 +1,5 @@
-' Stand-in for the ADODB enumerations the code passes to Recordset.Open and Connection.CursorLocation.
+' Stand-in for the ADODB enumerations the code passes to Recordset.Open and Connection.CursorLocation,
+' and the State of a Connection or Recordset.
 ' The values are ADO's; the stand-in reads every result into memory, so they change nothing.
 
 Public Enum CursorTypeEnum
@@ -15,4 +16,9 @@ End Enum
 Public Enum CursorLocationEnum
     adUseServer = 2
     adUseClient = 3
+End Enum
+
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
 End Enum

@@ -46,6 +46,12 @@ Public Class Recordset
         _Fields = Nothing
     End Sub
 
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(_Fields Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
+
     Public ReadOnly Property EOF As Boolean
         Get
             Return Posizione >= Tabella.Rows.Count

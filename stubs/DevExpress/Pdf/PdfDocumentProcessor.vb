@@ -5,6 +5,7 @@
 Namespace DevExpress.Pdf
 
     Public Class PdfDocumentProcessor
+        Implements IDisposable
 
         Private Doc As PdfSharp.Pdf.PdfDocument
         Private _Document As PdfDocument
@@ -42,6 +43,10 @@ Namespace DevExpress.Pdf
             For Each Pagina As PdfSharp.Pdf.PdfPage In Origine.Pages
                 _Document.Pages.Add(New PdfPage(Doc.AddPage(Pagina)))
             Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            CloseDocument()
         End Sub
 
         Private Sub Apri(ByVal Documento As PdfSharp.Pdf.PdfDocument)

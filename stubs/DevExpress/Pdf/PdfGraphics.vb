@@ -7,6 +7,7 @@
 Namespace DevExpress.Pdf
 
     Public Class PdfGraphics
+        Implements IDisposable
 
         Private Structure Scritta
             Dim Testo As String
@@ -40,6 +41,10 @@ Namespace DevExpress.Pdf
                     Next
                 Next
             End Using
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Scritte.Clear()
         End Sub
 
     End Class
