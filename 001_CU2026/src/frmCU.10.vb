@@ -116,12 +116,14 @@ Partial Public Class frmCU
             MyTxt.Focus()
         End If
 
+        If MyRs.State <> ADODB.ObjectStateEnum.adStateClosed Then MyRs.Close()
         Exit Sub
 ErrHand:
         System.Windows.Forms.Cursor.Current = Cursors.Default
         If GestioneERRORE(Err.Number, Err.Description, "txtDN0010XX_DoubleClick", False) <> "N" Then
             Resume Next
         End If
+        If Not MyRs Is Nothing AndAlso MyRs.State <> ADODB.ObjectStateEnum.adStateClosed Then MyRs.Close()
     End Sub
 
     Private Sub cmdHelpAnnotazioni_Click(sender As Object, e As EventArgs) Handles cmdHelpAnnotazioni.Click
@@ -130,6 +132,7 @@ ErrHand:
 
         Call H.CortruisciRicerca("_TCANNOTAZIONI", "")
         H.ShowDialog()
+        H.Dispose()
 
     End Sub
 
