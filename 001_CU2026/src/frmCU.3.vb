@@ -196,9 +196,9 @@ Partial Public Class frmCU
             End If
         End If
 
-        If txtDB001021.Text <> "0" Then
-            If Not cmbCATECORIEPARTICOLARI.EditValue <> "Z" Then
-                If Not cmbCATECORIEPARTICOLARI.EditValue <> "Z1" Then
+        If CDecVS(txtDB001021.Text) <> 0 Then
+            If cmbCATECORIEPARTICOLARI.EditValue <> "Z" Then
+                If cmbCATECORIEPARTICOLARI.EditValue <> "Z1" Then
 
                     '20
                     If Trim(txtCOMUNE2025.Text) = "" Then
@@ -1480,8 +1480,9 @@ Partial Public Class frmCU
                 End If
             End If
 
-            ' Spouse data are checked only when the spouse box is ticked. The fiscal code must be
-            ' present and well formed, and the months must be from 1 to 12.
+            ' Spouse data are checked only when the spouse box is ticked; a spouse fiscal code
+            ' without the tick is reported on its own. The fiscal code must be present and well
+            ' formed, and the months must be from 1 to 12.
             If chkDB601001.Checked Then
 
                 If Trim(txtDB601005.Text) = "" Then
@@ -1534,6 +1535,16 @@ Partial Public Class frmCU
                             End If
                         End If
                     End If
+                End If
+            ElseIf Trim(txtDB601005.Text) <> "" Then
+                If MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", vbQuestion + vbYesNo + vbDefaultButton2, "Controllo") = vbNo Then
+                    tabCertificazione.SelectedTabPage = tabG
+                    UiTabPageG.SelectedTabPage = UiTabPageG9
+                    chkDB601001.Focus()
+                    ControllaDati = False
+                    Exit Function
+                Else
+                    DatoAnomaloDettagli = True
                 End If
             End If
 
@@ -2194,7 +2205,7 @@ Partial Public Class frmCU
                 If Trim(txtLB001210.Text) = "" Then
                     MsgBox("Campo 210 - Indirizzo obbligatorio", vbExclamation, "Controllo")
                     tabCertificazione.SelectedTabPage = tabL
-                    UiTabPageL.SelectedTabPage = UiTabPageL2
+                    UiTabPageL.SelectedTabPage = UiTabPageL1
                     txtLB001210.Focus()
                     ControllaDati = False
                     Exit Function
