@@ -825,7 +825,7 @@ On Error GoTo Errore
             DB001563 = txtDB001563.Text
             If DB001563 = "__/__/____" Then DB001563 = ""
 
-            DB001564 = chkDB001444.Checked
+            DB001564 = chkDB001564.Checked
 
             DB001565 = CDecVS(txtDB001565.Text)
             DB001566 = CDecVS(txtDB001566.Text)
