@@ -91,7 +91,7 @@ Partial Public Class frmCU
         ' a read-only lock.
         rsP001291.Open("SELECT * FROM [_PAESI_INTERNAZIONALI] ORDER BY DESCRIZIONE", Base, CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
         ' If the table is empty, both country combos keep only their blank entry.
-        While rsP001291.EOF = False
+        While rsP001291.State = ObjectStateEnum.adStateOpen AndAlso rsP001291.EOF = False
             ' The display text is the description followed by the code in brackets, with no space
             ' between them. For example, DESCRIZIONE "ABC" with CODICE "X1" shows as "ABC(X1)".
             ' The stored value is the code alone.
@@ -511,7 +511,7 @@ Partial Public Class frmCU
             cmbGENNAIO.Properties.Items.Add("13 Spese per istruzione ... (vedi istruzioni)", "13", -1)
             cmbGENNAIO.Properties.Items.Add("14 Spese funebri", "14", -1)
             cmbGENNAIO.Properties.Items.Add("15 Spese per addetti all'assistenza personale", "15", -1)
-            cmbGENNAIO.Properties.Items.Add("16 Spese per attività sportive per ragazzi (palestre, piscine ed altre strutture sportive, -1)", "16", -1)
+            cmbGENNAIO.Properties.Items.Add("16 Spese per attività sportive per ragazzi (palestre, piscine ed altre strutture sportive)", "16", -1)
             cmbGENNAIO.Properties.Items.Add("17 Spese per intermediazione immobiliare", "17", -1)
             cmbGENNAIO.Properties.Items.Add("18 Spese per canoni di locazione sostenute da studenti universitari fuori sede", "18", -1)
             cmbGENNAIO.Properties.Items.Add("20 Erogazioni liberali a favore delle popolazioni colpite da calamità pubbliche o eventi straordinari", "20", -1)
@@ -533,7 +533,7 @@ Partial Public Class frmCU
             cmbGENNAIO.Properties.Items.Add("39 Premi per assicurazioni per rischio di non autosufficienza", "39", -1)
             cmbGENNAIO.Properties.Items.Add("40 Spese sostenute per l'acquisto degli abbonamenti ai servizi di trasporto pubblico locale, regionale e interregionale", "40", -1)
             cmbGENNAIO.Properties.Items.Add("43 Premi relativi alle assicurazioni aventi per oggetto il rischio di eventi calamitosi", "43", -1)
-            cmbGENNAIO.Properties.Items.Add("44 Spese mediche sostenute in favore dei minori o di maggiorenni con Disturbo Specifico dell'Apprendimento (DSA, -1)", "44", -1)
+            cmbGENNAIO.Properties.Items.Add("44 Spese mediche sostenute in favore dei minori o di maggiorenni con Disturbo Specifico dell'Apprendimento (DSA)", "44", -1)
             cmbGENNAIO.Properties.Items.Add("45 Spese di iscrizione annuale e abbonamento di ragazzi a conservatori di musica, altra formazione artistica, musicale...", "45", -1)
             cmbGENNAIO.Properties.Items.Add("46 Interessi per mutui ipotecari ... (vedi istruzioni)", "46", -1)
             cmbGENNAIO.Properties.Items.Add("47 Interessi per prestiti o mutui agrari stipulati da 1 gennaio 2022", "47", -1)
@@ -582,7 +582,7 @@ Partial Public Class frmCU
             cmbGENNAIO.Properties.Items.Add("4 Erogazioni liberali a favore di istituzioni religiose", "4", -1)
             cmbGENNAIO.Properties.Items.Add("5 Spese mediche e di assistenza specifica per persone con disabilità", "5", -1)
             cmbGENNAIO.Properties.Items.Add("6 Contributi versati ai fondi integrativi al Servizio sanitario nazionale", "6", -1)
-            cmbGENNAIO.Properties.Items.Add("7 Contributi, donazioni e le oblazioni erogate alle organizzazioni non governative (ONG, -1) riconosciute idonee, che operano nel campo della cooperazione con i Paesi in via di sviluppo", "7", -1)
+            cmbGENNAIO.Properties.Items.Add("7 Contributi, donazioni e le oblazioni erogate alle organizzazioni non governative (ONG) riconosciute idonee, che operano nel campo della cooperazione con i Paesi in via di sviluppo", "7", -1)
             cmbGENNAIO.Properties.Items.Add("9 Erogazioni liberali in denaro a favore di enti universitari, di ricerca pubblica e di quelli vigilati nonché degli enti parco regionali e nazionali", "9", -1)
             cmbGENNAIO.Properties.Items.Add("10 Somme che in precedenti periodi d'imposta sono state assoggettate a tassazione, anche separata, e che nel 2019 sono state restituite al soggetto erogatore", "10", -1)
             ' These six entries all store the value "21". Only the value is kept, so once saved
@@ -603,7 +603,7 @@ Partial Public Class frmCU
         cmbDB001538.Properties.Items.Add("2 Successioni con prosecuzione dell'attività da parte dell'erede", "2", -1)
         cmbDB001538.Properties.Items.Add("3 Indennità erogate dall'INAIL", "3", -1)
         cmbDB001538.Properties.Items.Add("4 Indennità erogate dall'INPS", "4", -1)
-        cmbDB001538.Properties.Items.Add("5 Redditi corrisposti da altri soggetti e comunicati dall'erogante al sostituto d'imposta (ad esempio, compensi in natura, -1)", "5", -1)
+        cmbDB001538.Properties.Items.Add("5 Redditi corrisposti da altri soggetti e comunicati dall'erogante al sostituto d'imposta (ad esempio, compensi in natura)", "5", -1)
         cmbDB001538.Properties.Items.Add("6 Redditi corrisposti da altri soggetti e dei quali il dipendente ha chiesto di tenere conto nelle operazioni di conguaglio", "6", -1)
         cmbDB001538.Properties.Items.Add("8 Compensi non aventi carattere fisso e continuativo conguagliati a seguito di comunicazione effettuata in base a quanto stabilito dal comma 2 articolo 29 del D.P.R. n. 600/1973", "8", -1)
         cmbDB001538.Properties.Items.Add("9 Operazioni straordinarie con passaggio di dipendenti senza interruzione del rapporto di lavoro senza estinzione del precedente sostituto", "9", -1)
@@ -640,7 +640,7 @@ Partial Public Class frmCU
         cmbAU001001.Properties.Items.Add("I – indennità corrisposte per la cessazione da funzioni notarili;", "I", -1)
         cmbAU001001.Properties.Items.Add("J – compensi corrisposti ai raccoglitori occasionali di tartufi non identificati ai fini dell'imposta sul valore aggiunto, in relazione alla cessione di tartufi;", "J", -1)
         cmbAU001001.Properties.Items.Add("K – assegni di servizio civile di cui all'art.16 del D.lgs. n. 40 del 6 marzo 2019;", "K", -1)
-        cmbAU001001.Properties.Items.Add("L – redditi derivanti dall'utilizzazione economica di opere dell'ingegno, di brevetti industriali e di processi, formule e informazioni relativi a esperienze acquisite in campo industriale, commerciale o scientifico, che sono percepiti dagli aventi causa a titolo gratuito (ad es. eredi e legatari dell'autore e inventore, -1);", "L", -1)
+        cmbAU001001.Properties.Items.Add("L – redditi derivanti dall'utilizzazione economica di opere dell'ingegno, di brevetti industriali e di processi, formule e informazioni relativi a esperienze acquisite in campo industriale, commerciale o scientifico, che sono percepiti dagli aventi causa a titolo gratuito (ad es. eredi e legatari dell'autore e inventore);", "L", -1)
         cmbAU001001.Properties.Items.Add("L1 – redditi derivanti dall'utilizzazione economica di opere dell'ingegno, di brevetti industriali e di processi, formule e informazioni relativi a esperienze acquisite in campo industriale, commerciale o scientifico, che sono percepiti da soggetti che abbiano acquistato a titolo oneroso i diritti alla loro utilizzazione;", "L1", -1)
         cmbAU001001.Properties.Items.Add("M – prestazioni di lavoro autonomo non esercitate abitualmente;", "M", -1)
         cmbAU001001.Properties.Items.Add("M1 – redditi derivanti dall'assunzione di obblighi di fare, di non fare o permettere;", "M1", -1)
@@ -648,8 +648,8 @@ Partial Public Class frmCU
         cmbAU001001.Properties.Items.Add("N – indennità di trasferta, rimborso forfetario di spese, premi e compensi erogati:", "N", -1)
         cmbAU001001.Properties.Items.Add("N2 – redditi derivanti da prestazioni sportive oggetto di contratto diverso da quello di lavoro subordinato o da quello di collaborazione coordinata e continuativa...", "N2", -1)
         cmbAU001001.Properties.Items.Add("N3 – redditi derivanti da prestazioni sportive oggetto di contratto diverso da quello di lavoro subordinato o da quello di collaborazione coordinata e continuativa che prevedono particolari soglie di esenzione...", "N3", -1)
-        cmbAU001001.Properties.Items.Add("O – prestazioni di lavoro autonomo non esercitate abitualmente, per le quali non sussiste l'obbligo di iscrizione alla gestione separata (Circ. INPS n. 104/2001, -1);", "O", -1)
-        cmbAU001001.Properties.Items.Add("O1 – redditi derivanti dall'assunzione di obblighi di fare, di non fare o permettere, per le quali non sussiste l'obbligo di iscrizione alla gestione separata (Circ. INPS n. 104/2001, -1);", "O1", -1)
+        cmbAU001001.Properties.Items.Add("O – prestazioni di lavoro autonomo non esercitate abitualmente, per le quali non sussiste l'obbligo di iscrizione alla gestione separata (Circ. INPS n. 104/2001);", "O", -1)
+        cmbAU001001.Properties.Items.Add("O1 – redditi derivanti dall'assunzione di obblighi di fare, di non fare o permettere, per le quali non sussiste l'obbligo di iscrizione alla gestione separata (Circ. INPS n. 104/2001);", "O1", -1)
         cmbAU001001.Properties.Items.Add("P – compensi corrisposti a soggetti non residenti;", "P", -1)
         cmbAU001001.Properties.Items.Add("Q – provvigioni corrisposte ad agente o rappresentante di commercio monomandatario;", "Q", -1)
         cmbAU001001.Properties.Items.Add("R – provvigioni corrisposte ad agente o rappresentante di commercio plurimandatario;", "R", -1)
@@ -657,7 +657,7 @@ Partial Public Class frmCU
         cmbAU001001.Properties.Items.Add("T – provvigioni corrisposte a mediatore;", "T", -1)
         cmbAU001001.Properties.Items.Add("U – provvigioni corrisposte a procacciatore di affari;", "U", -1)
         cmbAU001001.Properties.Items.Add("V – provvigioni corrisposte a incaricato per le vendite a domicilio;", "V", -1)
-        cmbAU001001.Properties.Items.Add("V1 – redditi derivanti da attività commerciali non esercitate abitualmente (ad esempio, provvigioni corrisposte per prestazioni occasionali ad agente o rappresentante di commercio, mediatore, procacciatore d'affari o incaricato per le vendite a domicilio, -1);", "V1", -1)
+        cmbAU001001.Properties.Items.Add("V1 – redditi derivanti da attività commerciali non esercitate abitualmente (ad esempio, provvigioni corrisposte per prestazioni occasionali ad agente o rappresentante di commercio, mediatore, procacciatore d'affari o incaricato per le vendite a domicilio);", "V1", -1)
         cmbAU001001.Properties.Items.Add("V2 - redditi derivanti dalle prestazioni non esercitate abitualmente rese dagli incaricati alla vendita diretta a domicilio;", "V2", -1)
         cmbAU001001.Properties.Items.Add("W – corrispettivi erogati nel 2025 per prestazioni relative a contratti d'appalto;", "W", -1)
         cmbAU001001.Properties.Items.Add("ZO – titolo diverso dai precedenti.", "ZO", -1)
@@ -667,14 +667,14 @@ Partial Public Class frmCU
         ' Unlike the other combos, this one has no blank entry. "0" is the first choice, so an
         ' empty value cannot be picked from the list.
         cmbAU001006.Properties.Items.Add("0 - Redditi soggetti a ritenuta", "0", -1)
-        cmbAU001006.Properties.Items.Add("2 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato, -1), relativo ai compensi percepiti dai docenti e dai ricercatori in base a quanto stabilito dal ...", "2", -1)
-        cmbAU001006.Properties.Items.Add("4 - somme corrisposte che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati rientrati in Italia dall'estero ...", "4", -1)
-        cmbAU001006.Properties.Items.Add("6 - somme corrisposte che non hanno concorso a formare il reddito imponibile (70% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati, in base a quanto stabilito ...", "6", -1)
-        cmbAU001006.Properties.Items.Add("8 - somme corrisposte che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati, in base a quanto stabilito ...", "8", -1)
-        cmbAU001006.Properties.Items.Add("9 - somme corrisposte che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati che hanno trasferito la residenza ...", "9", -1)
-        cmbAU001006.Properties.Items.Add("13 - somme che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2019 che hanno ...", "13", -1)
-        cmbAU001006.Properties.Items.Add("14 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2019 che hanno ...", "14", -1)
-        cmbAU001006.Properties.Items.Add("15 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato, -1), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2020 che hanno ...", "15", -1)
+        cmbAU001006.Properties.Items.Add("2 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato), relativo ai compensi percepiti dai docenti e dai ricercatori in base a quanto stabilito dal ...", "2", -1)
+        cmbAU001006.Properties.Items.Add("4 - somme corrisposte che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati rientrati in Italia dall'estero ...", "4", -1)
+        cmbAU001006.Properties.Items.Add("6 - somme corrisposte che non hanno concorso a formare il reddito imponibile (70% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati, in base a quanto stabilito ...", "6", -1)
+        cmbAU001006.Properties.Items.Add("8 - somme corrisposte che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati, in base a quanto stabilito ...", "8", -1)
+        cmbAU001006.Properties.Items.Add("9 - somme corrisposte che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati che hanno trasferito la residenza ...", "9", -1)
+        cmbAU001006.Properties.Items.Add("13 - somme che non hanno concorso a formare il reddito imponibile (50% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2019 che hanno ...", "13", -1)
+        cmbAU001006.Properties.Items.Add("14 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2019 che hanno ...", "14", -1)
+        cmbAU001006.Properties.Items.Add("15 - somme che non hanno concorso a formare il reddito imponibile (90% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati rientrati prima del 30 aprile 2020 che hanno ...", "15", -1)
         cmbAU001006.Properties.Items.Add("16 - somme che non hanno concorso a formare il reddito complessivo (50% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati che hanno trasferito la residenza in Italia a decorrere dal periodo d'imposta 2025, ...", "16", -1)
         cmbAU001006.Properties.Items.Add("17 - somme che non hanno concorso a formare il reddito complessivo (60% dell'ammontare erogato), relative ai compensi percepiti dai lavoratori impatriati che hanno trasferito la residenza in Italia a decorrere dal periodo d'imposta 2025, ...", "17", -1)
         cmbAU001006.Properties.Items.Add("20 - nel caso di redditi esentati in tutto o in parte da imposizione in Italia in quanto il percipiente risiede in uno Stato estero con cui è in vigore una convenzione per evitare le doppie imposizioni in materia di imposte dirette;", "20", -1)
