@@ -622,7 +622,7 @@ Partial Public Class frmCU
             txtDB001561.Text = DB001561
             txtDB001562.Text = DB001562
             txtDB001563.Text = DB001563
-            chkDB001564.Text = DB001564
+            chkDB001564.Checked = DB001564
             txtDB001565.Text = DB001565
             txtDB001566.Text = DB001566
             txtDB001567.Text = DB001567
@@ -946,7 +946,7 @@ Partial Public Class frmCU
             txtDB001787.Text = DB001787
             txtDB001788.Text = DB001788
             txtDB001789.Text = DB001789
-            chkDB001790.Text = DB001790
+            chkDB001790.Checked = DB001790
             txtDB001791.Text = DB001791
             txtDB001792.Text = DB001792
             txtDB001793.Text = DB001793
