@@ -95,6 +95,7 @@ Partial Public Class frmModello
 			For cont As Integer = 1 To 21
 				Anagrafica(cont) = ""
 			Next
+			TipoTrib = rs.Fields("TipoTributo").Value & ""
 
 			' Excluded payees produce no row at all.
 			If AnaForAbacoNonSoggettoCU(rs.Fields("CodiceAna").Value) = True Then
@@ -682,6 +683,11 @@ Errore:
 		If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportQuadroH_Da_Abaco", False) <> "N" Then
 			Resume Next
 		End If
+		If rsMovRA.State = ADODB.ObjectStateEnum.adStateOpen Then rsMovRA.Close()
+		If rsAnaPF.State = ADODB.ObjectStateEnum.adStateOpen Then rsAnaPF.Close()
+		If rsAna.State = ADODB.ObjectStateEnum.adStateOpen Then rsAna.Close()
+		If rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
+		If BaseAbaco.State = ADODB.ObjectStateEnum.adStateOpen Then BaseAbaco.Close()
 	End Sub
 
 #End Region
