@@ -77,6 +77,8 @@ Partial Public Class frmModello
         ' through. Both the normal exit and Errore set it back to True.
         Me.Enabled = False
 
+        Base.BeginTrans()
+
         Dim strTIPO As String
 
         ' TIPO_IMPEGNO is "1" unless the second option is checked. No other option state gives
@@ -122,11 +124,13 @@ Partial Public Class frmModello
             Call rs.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & lblID.Text & "", Base, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
 
-            ' If no header has this ID, a new row is added instead of failing. lblID keeps its
-            ' value here, because it is replaced only when it reads "0".
+            ' If no header has this ID, a new row is added instead of failing. lblID is set to
+            ' "0" here, so the new header's ID is read back after Update.
             If rs.EOF Then
 
                 rs.AddNew()
+
+                lblID.Text = "0"
 
             End If
 
@@ -1485,10 +1489,14 @@ Partial Public Class frmModello
                 rs.Fields("AU001004").Value = RowH.Item("AU001004")
                 rs.Fields("AU001005").Value = RowH.Item("AU001005")
 
-                ' This is the only value converted explicitly before storing. CStr of DBNull
-                ' raises an error, so an empty AU001006 sends control to Errore. A number is
+                ' This is the only value converted explicitly before storing. An empty AU001006
+                ' is stored as Null, as the other columns are. A number is
                 ' turned into text using the current culture.
-                rs.Fields("AU001006").Value = CStr(RowH.Item("AU001006"))
+                If IsDBNull(RowH.Item("AU001006")) Then
+                    rs.Fields("AU001006").Value = RowH.Item("AU001006")
+                Else
+                    rs.Fields("AU001006").Value = CStr(RowH.Item("AU001006"))
+                End If
 
                 rs.Fields("AU001007").Value = RowH.Item("AU001007")
                 rs.Fields("AU001008").Value = RowH.Item("AU001008")
@@ -1705,6 +1713,8 @@ Partial Public Class frmModello
         rs.Close()
 
 
+        Base.CommitTrans()
+
         ' On success the form is enabled before the wait form closes, and it is refreshed last so
         ' it repaints once the wait form is gone.
         Me.Enabled = True
@@ -1732,9 +1742,10 @@ Errore:
         End If
         ' GestioneERRORE receives the error number, the description and a location made from the
         ' form caption plus " Salva". Any answer other than "N" resumes at the statement after the
-        ' failing one, and the save carries on from there. "N" reaches End, which stops the whole
-        ' application at once and runs nothing further in this method.
+        ' failing one, and the save carries on from there. "N" rolls back the changes made so far
+        ' and reaches End, which stops the whole application at once.
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " Salva", False) <> "N" Then Resume Next
+        Base.RollbackTrans()
         End
 
     End Sub
