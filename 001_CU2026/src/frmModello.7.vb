@@ -530,7 +530,7 @@ Errore:
     Private Sub txtCTCF_KeyUp(sender As Object, e As KeyEventArgs) Handles txtCTCF.KeyUp
         ' If the first character typed matches the first character of lblCF, the whole of lblCF is
         ' copied into the box. For example, with lblCF "ABC" typing "A" fills in "ABC".
-        If Mid(txtCTCF.Text, 1, 1) = Mid(lblCF.Text, 1, 1) Then
+        If Len(txtCTCF.Text) = 1 AndAlso Mid(txtCTCF.Text, 1, 1) = Mid(lblCF.Text, 1, 1) Then
 
 
             txtCTCF.Text = lblCF.Text
