@@ -153,6 +153,8 @@ Public Class frmStart
 
         SaveSetting("CU2026", "Costanti", "TipoServer", TipoServerDB)
 
+        Me.Enabled = False
+
 
         PrimoControlloLicenza()
 
