@@ -19,9 +19,12 @@ Partial Public Class clsStampaModelloOrdinario
 
         'STAMPA IN DA XY
         Dim processor As New DevExpress.Pdf.PdfDocumentProcessor()
+        Dim graphics As DevExpress.Pdf.PdfGraphics = Nothing
+        Dim Carattere As Font = Nothing
+        Try
         processor.LoadDocument(PathModelli & "\11.pdf")
 
-        Dim graphics As DevExpress.Pdf.PdfGraphics = processor.CreateGraphics()
+        graphics = processor.CreateGraphics()
         Dim Pagine As IList(Of DevExpress.Pdf.PdfPage) = processor.Document.Pages
         ' Drawing only ever targets the last page of the template. If 11.pdf gains pages, every
         ' field lands on whichever page is last.
@@ -32,7 +35,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim b As SolidBrush = CType(Brushes.Black, SolidBrush)
         ' A single 8-point Lucida Console font is used throughout. The X offsets of
         ' multi-character fields assume its fixed character width.
-        Dim Carattere As New Font("Lucida Console", 8, FontStyle.Regular)
+        Carattere = New Font("Lucida Console", 8, FontStyle.Regular)
 
         ' Dichiarare i valori X e Y che vengono presi direttamente dal PDF
         Dim pdfpoint As New PointF
@@ -648,6 +651,12 @@ Partial Public Class clsStampaModelloOrdinario
         ' Saving happens only after the page foreground is set. The processor is handed over as
         ' is, so the output depends on SalvaFile.
         Call SalvaFile(processor)
+
+        Finally
+            If Carattere IsNot Nothing Then Carattere.Dispose()
+            If graphics IsNot Nothing Then graphics.Dispose()
+            processor.Dispose()
+        End Try
 
     End Sub
 
