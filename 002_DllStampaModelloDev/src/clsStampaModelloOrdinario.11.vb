@@ -360,6 +360,8 @@ Partial Public Class clsStampaModelloOrdinario
 
         ' SalvaFile receives the processor holding the filled page.
         SalvaFile(processor)
+        graphics.Dispose()
+        font.Dispose()
 
     End Sub
 
@@ -646,5 +648,7 @@ Partial Public Class clsStampaModelloOrdinario
         graphics.AddToPageForeground(CurrentPage)
 
         SalvaFile(processor)
+        graphics.Dispose()
+        font.Dispose()
     End Sub
 End Class
