@@ -19,13 +19,13 @@ Partial Public Class clsStampaModelloOrdinario
 
         Dim riga As Integer = 0
 
-        Dim processor As DevExpress.Pdf.PdfDocumentProcessor = New DevExpress.Pdf.PdfDocumentProcessor()
+        Using processor As DevExpress.Pdf.PdfDocumentProcessor = New DevExpress.Pdf.PdfDocumentProcessor()
 
         ' The template file name is appended to PathModelli with a backslash separator, so
         ' PathModelli holds the folder only.
         processor.LoadDocument(PathModelli & "\14.pdf")
 
-        Dim g As DevExpress.Pdf.PdfGraphics = processor.CreateGraphics()
+        Using g As DevExpress.Pdf.PdfGraphics = processor.CreateGraphics()
 
         Dim Pagine As IList(Of DevExpress.Pdf.PdfPage) = processor.Document.Pages
         ' Only the last page of the template is stamped. If a page is added after it, every field
@@ -34,7 +34,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim BrushStringa As SolidBrush = Brushes.Black
         ' Lucida Console is monospaced, so padding an amount to a fixed character count
         ' right-aligns it inside its box.
-        Dim Carattere As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using Carattere As New Font("Lucida Console", 8, FontStyle.Regular)
 
         Dim CoordinateScritta As PointF
         Dim puntoconvertito As PointF
@@ -406,6 +406,10 @@ Partial Public Class clsStampaModelloOrdinario
         ' DrawString. SalvaFile comes after it so the saved file holds the stamped text.
         g.AddToPageForeground(pgs)
         SalvaFile(processor)
+
+        End Using
+        End Using
+        End Using
 
     End Sub
 
