@@ -23,11 +23,11 @@ Partial Public Class clsStampaModelloOrdinario
 
         Dim Diff As Integer = 0
 
-        Dim processor As New DevExpress.Pdf.PdfDocumentProcessor
+        Using processor As New DevExpress.Pdf.PdfDocumentProcessor
         ' PathModelli must not end with a backslash, because one is added here before the file
         ' name.
         processor.LoadDocument(PathModelli & "\15.pdf")
-        Dim graphics As DevExpress.Pdf.PdfGraphics = processor.CreateGraphics()
+        Using graphics As DevExpress.Pdf.PdfGraphics = processor.CreateGraphics()
 
         Dim pages As IList(Of PdfPage) = processor.Document.Pages
         ' The text is drawn on the last page of the template, so this is the one that receives the
@@ -38,7 +38,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim brush As SolidBrush = Brushes.Black
         ' Lucida Console is a fixed-width font, so each character takes the same width and digits
         ' line up across rows drawn at the same x.
-        Dim font1 As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
+        Using font1 As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
 
         Dim PuntoNEW As PointF = Nothing
         Dim PuntoCOOR As PointF = Nothing
@@ -563,6 +563,9 @@ Partial Public Class clsStampaModelloOrdinario
         ' The drawn text is attached to the page just above this line. Saving before
         ' AddToPageForeground would write the template without any of the values.
         SalvaFile(processor)
+        End Using
+        End Using
+        End Using
 
     End Sub
 
