@@ -76,8 +76,8 @@ ERRORE:
         Dim StrFile As String = ""
         Try
             ' The name comes from the current time with separators removed, so it depends on the
-            ' date format and has one-second resolution. Two saves in the same second get the same
-            ' name.
+            ' date format and has one-second resolution. A unique suffix keeps saves made in the
+            ' same second apart.
             StrFile = CType(Now, String)
             StrFile = Replace(StrFile, "/", "")
             StrFile = Replace(StrFile, "\", "")
@@ -85,7 +85,7 @@ ERRORE:
             StrFile = Replace(StrFile, ".", "")
             StrFile = Replace(StrFile, ".", "")
             StrFile = Replace(StrFile, " ", "")
-            StrFile = Trim(StrFile) & "PDF" & "00" & ".pdf"
+            StrFile = Trim(StrFile) & "PDF" & "00" & System.Guid.NewGuid().ToString("N") & ".pdf"
             StrFile = StrTmp & "\" & StrFile
             ' A same-named file is deleted first. If that fails, the message is shown and the save
             ' is still attempted.
@@ -102,7 +102,7 @@ ERRORE:
             Do Until File.Exists(StrFile) = True
             Loop
             frmProg.Refresh()
-            ' The page processor is closed before its file is appended. Nothing else releases it.
+            ' The page processor is closed before its file is appended. The caller disposes it.
             Processor.CloseDocument()
             PDFPrincipale.AppendDocument(StrFile)
         Catch ex As Exception
@@ -151,7 +151,7 @@ ERRORE:
         Dim X As Integer
         PDF1 = New PdfDocumentProcessor
         ' With Dato(4) empty, page 1 is not produced or appended at all.
-        If Len(Dato(4)) = 0 Then Exit Sub
+        If Len(Dato(4)) = 0 Then PDF1.Dispose() : Exit Sub
         PDF1.LoadDocument(PathModelli & "\1.pdf")
         Dim g As PdfGraphics = PDF1.CreateGraphics()
         Dim lastPage As PdfPage = PDF1.Document.Pages(PDF1.Document.Pages.Count - 1)
@@ -280,6 +280,9 @@ ERRORE:
 
 
         SalvaFile(PDF1)
+        g.Dispose()
+        textFont.Dispose()
+        PDF1.Dispose()
     End Sub
 
     ''' <summary>
@@ -356,6 +359,9 @@ ERRORE:
 
 
         SalvaFile(PDF2)
+        g.Dispose()
+        textFont.Dispose()
+        PDF2.Dispose()
     End Sub
 
     ''' <summary>
@@ -585,6 +591,9 @@ ERRORE:
 
 
         SalvaFile(PDF3)
+        g.Dispose()
+        textFont.Dispose()
+        PDF3.Dispose()
     End Sub
 
 
