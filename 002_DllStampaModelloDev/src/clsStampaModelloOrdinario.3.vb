@@ -16,10 +16,12 @@ Partial Public Class clsStampaModelloOrdinario
         Dim i As Short
 
         Dim pdfDocumentProcessor As PdfDocumentProcessor
+        Dim pdfGraphics As PdfGraphics = Nothing
+        Dim fonte As Font = Nothing
         pdfDocumentProcessor = New PdfDocumentProcessor()
+        Try
         pdfDocumentProcessor.LoadDocument(PathModelli & "\4.pdf")
 
-        Dim pdfGraphics As PdfGraphics
         pdfGraphics = pdfDocumentProcessor.CreateGraphics()
 
         Dim pdfPage As PdfPage
@@ -33,7 +35,6 @@ Partial Public Class clsStampaModelloOrdinario
         Dim solidBrush As SolidBrush
         solidBrush = Brushes.Black
 
-        Dim fonte As Font
         ' Lucida Console is a fixed-width font. The right-aligned strings built by FormattaADestra
         ' line up in their boxes only because every character has the same width. A proportional
         ' font would push digits out of the columns.
@@ -532,6 +533,11 @@ Partial Public Class clsStampaModelloOrdinario
         pdfGraphics.AddToPageForeground(pdfPage)
 
         SalvaFile(pdfDocumentProcessor)
+        Finally
+            If fonte IsNot Nothing Then fonte.Dispose()
+            If pdfGraphics IsNot Nothing Then pdfGraphics.Dispose()
+            pdfDocumentProcessor.Dispose()
+        End Try
     End Sub
 
 
