@@ -10,7 +10,7 @@ Partial Public Class clsStampaModelloOrdinario
     ''' </summary>
     Public Sub CreaFoglio5(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
 
-        Dim MyPdf As New DevExpress.Pdf.PdfDocumentProcessor
+        Using MyPdf As New DevExpress.Pdf.PdfDocumentProcessor
         ' PathModelli must name the folder holding 5.pdf before this runs, because the separator
         ' and file name are appended here.
         MyPdf.LoadDocument(PathModelli & "\5.pdf")
@@ -19,7 +19,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         Dim PAG_TMP As Long
         ' One graphics object collects every field for the page.
-        Dim gr As DevExpress.Pdf.PdfGraphics = MyPdf.CreateGraphics()
+        Using gr As DevExpress.Pdf.PdfGraphics = MyPdf.CreateGraphics()
 
         Dim Pages As IList(Of DevExpress.Pdf.PdfPage)
         Pages = MyPdf.Document.Pages
@@ -30,7 +30,7 @@ Partial Public Class clsStampaModelloOrdinario
         ' Lucida Console is fixed-width, so the drawn width of a value depends only on its
         ' character count. The right alignment from FormattaADestra relies on that; with a
         ' proportional font the last digits would drift.
-        Dim TestFont As New System.Drawing.Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
+        Using TestFont As New System.Drawing.Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
 
         Dim Point As New PointF
         Dim pointConverted As New PointF
@@ -563,5 +563,8 @@ Partial Public Class clsStampaModelloOrdinario
         gr.AddToPageForeground(pdfPage)
 
         SalvaFile(MyPdf)
+        End Using
+        End Using
+        End Using
     End Sub
 End Class
