@@ -154,7 +154,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dato(441) = FormattaADestra(Dato(441), 13, 2)
         Dato(442) = FormattaADestra(Dato(442), 11, 2)
 
-        Dato(442) = FormattaADestra(Dato(449), 8, 2)
+        Dato(449) = FormattaADestra(Dato(449), 8, 2)
         Dato(451) = FormattaADestra(Dato(451), 8, 2)
         Dato(452) = FormattaADestra(Dato(452), 8, 2)
         Dato(453) = FormattaADestra(Dato(453), 8, 2)
@@ -163,14 +163,13 @@ Partial Public Class clsStampaModelloOrdinario
         Dato(456) = FormattaADestra(Dato(456), 8, 2)
         Dato(457) = FormattaADestra(Dato(457), 8, 2)
 
-        Dato(456) = FormattaADestra(Dato(458), 8, 2)
         Dato(459) = FormattaADestra(Dato(459), 8, 2)
 
         Dato(463) = FormattaADestra(Dato(461), 8, 2)
         Dato(463) = FormattaADestra(Dato(462), 8, 2)
         Dato(463) = FormattaADestra(Dato(463), 8, 2)
 
-        Dato(467) = FormattaADestra(Dato(465), 8, 2)
+        Dato(465) = FormattaADestra(Dato(465), 8, 2)
         Dato(467) = FormattaADestra(Dato(467), 8, 2)
         Dato(468) = FormattaADestra(Dato(468), 8, 2)
         Dato(469) = FormattaADestra(Dato(469), 8, 2)
