@@ -19,12 +19,12 @@ Partial Public Class clsStampaModelloOrdinario
     ''' be formatted again.
     ''' </summary>
     Public Sub CreaFoglio7(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
-        Dim Proc As DevExpress.Pdf.PdfDocumentProcessor = New DevExpress.Pdf.PdfDocumentProcessor()
+        Using Proc As DevExpress.Pdf.PdfDocumentProcessor = New DevExpress.Pdf.PdfDocumentProcessor()
         ' PathModelli is joined to "\7.pdf" directly, so it must name a folder without a trailing
         ' backslash.
         Proc.LoadDocument(PathModelli & "\7.pdf")
         ' Passing the coordinates to the DrawString method, draw text on the page. 
-        Dim graphics As DevExpress.Pdf.PdfGraphics = Proc.CreateGraphics()
+        Using graphics As DevExpress.Pdf.PdfGraphics = Proc.CreateGraphics()
         Dim ElencoPdfPage As System.Collections.Generic.IList(Of DevExpress.Pdf.PdfPage) = Proc.Document.Pages
         ' Text is drawn only on the last page of the template. Any earlier pages are left
         ' unchanged, and a template with no pages makes this index -1 and throws.
@@ -32,7 +32,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim _brush As SolidBrush = Brushes.Black
         ' Lucida Console is monospaced, so strings of the same length take the same width. This
         ' keeps the columns of formatted amounts lined up.
-        Dim _font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using _font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim point As New PointF()
         Dim Pos As New PointF
 
@@ -615,5 +615,8 @@ Partial Public Class clsStampaModelloOrdinario
         ' Saving happens only after the graphics are on the page. An exception in any earlier step
         ' leaves nothing saved.
         SalvaFile(Proc)
+        End Using
+        End Using
+        End Using
     End Sub
 End Class
