@@ -14,15 +14,17 @@ Partial Public Class clsStampaModelloOrdinario
 	Public Sub CreaFoglio8(Dato() As String, PROGRESSIVO As String, MODULO As String,
 						   CF As String, DatoG() As String)
 		Dim PdfProcessor As PdfDocumentProcessor = New PdfDocumentProcessor
-		Dim GRAPH As PdfGraphics
+		Dim GRAPH As PdfGraphics = Nothing
 		Dim ArrayPagine As IList(Of PdfPage)
 		Dim myPage As PdfPage
-		Dim CarattereFoglio8 As System.Drawing.Font
+		Dim CarattereFoglio8 As System.Drawing.Font = Nothing
 		Dim CoordinateFO As PointF,
 			CoordinateWI As PointF
 		Dim Modulo1 As String = "",
 			Modulo2 As String = ""
 		Dim i As Integer
+
+		Try
 
 		' A new processor loads the template on each call, so nothing drawn by an earlier call
 		' carries over into this page.
@@ -100,7 +102,7 @@ Partial Public Class clsStampaModelloOrdinario
 		' matching position. Padding only lines up because the font is monospaced.
 		Dato(704) = FormattaADestra(Dato(704), 11, 2)
 		Dato(711) = FormattaADestra(Dato(711), 11, 2)
-		Dato(723) = FormattaADestra(Dato(723), 11, 2)
+		If Not IsDate(Dato(723)) Then Dato(723) = FormattaADestra(Dato(723), 11, 2)
 
 		Dato(725) = FormattaADestra(Dato(725), 11, 2)
 		Dato(726) = FormattaADestra(Dato(726), 11, 2)
@@ -869,6 +871,12 @@ Partial Public Class clsStampaModelloOrdinario
 		GRAPH.AddToPageForeground(myPage)
 		' Saving runs once, after every field on the page has been drawn.
 		SalvaFile(PdfProcessor)
+
+		Finally
+			If CarattereFoglio8 IsNot Nothing Then CarattereFoglio8.Dispose()
+			If GRAPH IsNot Nothing Then GRAPH.Dispose()
+			PdfProcessor.Dispose()
+		End Try
 
 	End Sub
 
