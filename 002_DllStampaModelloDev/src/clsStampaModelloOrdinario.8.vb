@@ -480,6 +480,8 @@ Partial Public Class clsStampaModelloOrdinario
         g.AddToPageForeground(page)
 
         SalvaFile(Documento)
+        g.Dispose()
+        font.Dispose()
 
     End Sub
 
