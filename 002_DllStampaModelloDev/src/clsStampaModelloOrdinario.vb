@@ -93,6 +93,8 @@ Partial Public Class clsStampaModelloOrdinario
             ' Progressivo 0 adds no filter, so every recipient row is printed.
             If Progressivo <> 0 Then
                 FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " "
+            Else
+                FiltroSingoloprogessivo = ""
             End If
 
 
@@ -174,7 +176,7 @@ Partial Public Class clsStampaModelloOrdinario
                     CreaFoglio2(StringMODELLO_730_3__22, CFAZ)
                     CreaFoglio3(StringMODELLO_730_4__38)
 
-                    CreaFoglio4(StringMODELLO_730_11, "1", "X", "XXX")
+                    CreaFoglio4(StringMODELLO_730_11, "1", "1", "XXX")
                     CreaFoglio5(StringMODELLO_730_12, "1", "1", "XXX")
                     CreaFoglio6(StringMODELLO_730_13, "1", "1", "XXX")
                     CreaFoglio7(StringMODELLO_730_15, "1", "1", "XXX")
@@ -192,6 +194,9 @@ Partial Public Class clsStampaModelloOrdinario
 
                     ' The test path ends here and reads no data. The return value is the one set
                     ' by ControllaEsistenzaModelli.
+                    Base.Close()
+                    Base = Nothing
+                    System.Windows.Forms.Cursor.Current = Cursors.Default
                     Exit Function
                 End If
             End If
@@ -784,7 +789,7 @@ Partial Public Class clsStampaModelloOrdinario
                                 StringMODELLO_730_14(12) = "X"
                             Case "D"
                                 StringMODELLO_730_14(13) = "X"
-                            Case "D"
+                            Case "P"
                                 StringMODELLO_730_14(14) = "X"
                         End Select
                         StringMODELLO_730_14(15) = RsG2.Fields("DB603005").Value
@@ -793,7 +798,7 @@ Partial Public Class clsStampaModelloOrdinario
                             StringMODELLO_730_14(17) = RsG2.Fields("DB603B07").Value
                         Else
                             If CDec(RsG2.Fields("DB603A07").Value) > 0 Then
-                                StringMODELLO_730_14(18) = RsG2.Fields("DB603A07").Value
+                                StringMODELLO_730_14(17) = RsG2.Fields("DB603A07").Value
                             End If
                         End If
 
@@ -947,7 +952,7 @@ Partial Public Class clsStampaModelloOrdinario
                                 StringMODELLO_730_14(66) = "X"
                             Case "D"
                                 StringMODELLO_730_14(67) = "X"
-                            Case "D"
+                            Case "P"
                                 StringMODELLO_730_14(68) = "X"
                         End Select
                         StringMODELLO_730_14(69) = RsG2.Fields("DB609005").Value
@@ -1188,7 +1193,7 @@ Partial Public Class clsStampaModelloOrdinario
 
                         CreaFoglio11(StringMODELLO_730_19, RsG1.Fields("PROGRESSIVO").Value, RsG1.Fields("MODULO").Value, RsStampa.Fields("CF").Value)
 
-                        SvuotaCampi(StringMODELLO_730_20, 1, StringMODELLO_730_1__44.Length)
+                        SvuotaCampi(StringMODELLO_730_20, 1, StringMODELLO_730_20.Length)
 
                         StringMODELLO_730_20(874) = RsG3.Fields("DF001874").Value
                         ' Fields 875, 883, 896 and 897 are stored as A and B parts and are joined
@@ -1598,7 +1603,25 @@ errFrmSceltaModelliDev_Frame2_Click:
             Resume Next
         End If
         System.Windows.Forms.Cursor.Current = Cursors.Default
+        ChiudiRecordset(RsStampa)
+        ChiudiRecordset(RsD)
+        ChiudiRecordset(RsG1)
+        ChiudiRecordset(RsG2)
+        ChiudiRecordset(RsG3)
+        ChiudiRecordset(RsG4)
+        ChiudiRecordset(RsH)
+        ChiudiRecordset(RsL)
+        If Not Base Is Nothing AndAlso Base.State <> 0 Then
+            Base.Close()
+        End If
+        Base = Nothing
     End Function
+
+    Private Sub ChiudiRecordset(ByVal Rs As ADODB.Recordset)
+        If Not Rs Is Nothing AndAlso Rs.State <> 0 Then
+            Rs.Close()
+        End If
+    End Sub
 
     ''' <summary>
     ''' Returns the stored spelling of a column of table D that matches NomeCampo, ignoring case and
