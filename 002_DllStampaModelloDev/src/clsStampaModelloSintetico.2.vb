@@ -519,6 +519,8 @@ Partial Public Class clsStampaModelloSintetico
         ' The file is saved only after the drawing has been attached to the page, so the saved PDF
         ' includes the filled fields.
         SalvaFile(pdfPdfDocumentProcessor)
+        cb.Dispose()
+        myFontNOBold.Dispose()
 
     End Sub
 	
