@@ -16,7 +16,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim pdfProcessor As PdfDocumentProcessor = New PdfDocumentProcessor()
 
         pdfProcessor.LoadDocument(PathModelli & "\3.pdf")
-        Dim gfx As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using gfx As PdfGraphics = pdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
         ' Only the last page of the loaded template is filled, and every coordinate below assumes
         ' that page's layout.
@@ -26,7 +26,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim br As SolidBrush = Brushes.Black
         ' Lucida Console is monospaced, so strings padded by FormattaADestra keep their characters
         ' in fixed columns inside each box.
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim posizione As PointF = New PointF
 
         Dim textLayoutPosition As PointF = New System.Drawing.PointF
@@ -524,6 +524,8 @@ Partial Public Class clsStampaModelloSintetico
         ' SalvaFile receives the processor only after the drawn text has been added to the page
         ' foreground.
         SalvaFile(pdfProcessor)
+        End Using
+        End Using
 
     End Sub
 
