@@ -25,13 +25,13 @@ Partial Public Class clsStampaModelloSintetico
         Dim PROG As String = ""
         Dim RIGA As Short
 
-        Dim pdfProcessor As New PdfDocumentProcessor
+        Using pdfProcessor As New PdfDocumentProcessor
 
         ' A new processor reloads the template 4.pdf from PathModelli on every call, so each call
         ' starts from a blank copy of the form.
         Call pdfProcessor.LoadDocument(PathModelli & "\4.pdf")
 
-        Dim graph As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using graph As PdfGraphics = pdfProcessor.CreateGraphics()
 
         Dim pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
 
@@ -44,7 +44,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim myBrush As SolidBrush = CType(Brushes.Black, SolidBrush)
         ' Lucida Console is monospaced, so text built by FormattaADestra keeps a constant
         ' character pitch inside the boxes.
-        Dim f As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using f As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim p As New PointF
         Dim r As New PointF
 
@@ -848,6 +848,9 @@ Partial Public Class clsStampaModelloSintetico
         ' call would not appear.
         graph.AddToPageForeground(page)
         Call SalvaFile(pdfProcessor)
+        End Using
+        End Using
+        End Using
 
     End Sub
 
