@@ -33,10 +33,13 @@ Partial Public Class clsStampaModelloSintetico
 
 
         Dim PdfProcessor As New PdfDocumentProcessor()
+        Dim G As PdfGraphics = Nothing
+        Dim aFont As Font = Nothing
+        Try
         ' The template name is joined to PathModelli with a backslash, so PathModelli holds the
         ' folder only.
         PdfProcessor.LoadDocument(PathModelli & "\5.pdf")
-        Dim G As PdfGraphics = PdfProcessor.CreateGraphics()
+        G = PdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = PdfProcessor.Document.Pages
         ' Text goes only on the last page of the template. If the template has more pages, the
         ' others are saved unchanged.
@@ -46,7 +49,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim brush As System.Drawing.SolidBrush = Brushes.Black
         ' A fixed-pitch font gives every character the same width, which keeps the
         ' character-by-character boxes and right-aligned amounts in line.
-        Dim aFont As Font = New Font("Lucida Console", 8, FontStyle.Regular)
+        aFont = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim pp As New PointF()
 
         Dim point As New PointF()
@@ -525,6 +528,11 @@ Partial Public Class clsStampaModelloSintetico
         ' the saved page.
         G.AddToPageForeground(Pagina)
         SalvaFile(PdfProcessor)
+        Finally
+            If aFont IsNot Nothing Then aFont.Dispose()
+            If G IsNot Nothing Then G.Dispose()
+            PdfProcessor.Dispose()
+        End Try
 
     End Sub
 
