@@ -19,9 +19,9 @@ Partial Public Class clsStampaModelloSintetico
         'Stampa modello semplice
         'E' come la stampa normale: modello facsimile
 
-        Dim Pdf As New PdfDocumentProcessor
+        Using Pdf As New PdfDocumentProcessor
         Pdf.LoadDocument(PathModelli & "\8.pdf")
-        Dim gr As PdfGraphics = Pdf.CreateGraphics
+        Using gr As PdfGraphics = Pdf.CreateGraphics
         Dim Pagine As IList(Of PdfPage) = Pdf.Document.Pages
         ' Only the last page of the template is drawn on. A template with no pages makes the index
         ' -1 and throws.
@@ -32,7 +32,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim Nero As SolidBrush = Brushes.Black
         ' A monospaced font makes each padded string the same width per character, so the amounts
         ' line up on their right edge.
-        Dim Courier As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using Courier As New Font("Lucida Console", 8, FontStyle.Regular)
 
         Dim pf As PointF = Nothing
         Dim pp As PointF = Nothing
@@ -315,6 +315,10 @@ Partial Public Class clsStampaModelloSintetico
 
         ' The save must follow AddToPageForeground, or the saved file has only the empty template.
         Me.SalvaFile(Pdf)
+
+        End Using
+        End Using
+        End Using
 
     End Sub
 
