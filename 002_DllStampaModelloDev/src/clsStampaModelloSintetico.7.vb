@@ -14,15 +14,15 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio9(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
         Dim CIN As String = ""
         Dim HH As String = ""
-        Dim PdfProcessor As New PdfDocumentProcessor
+        Using PdfProcessor As New PdfDocumentProcessor
         PdfProcessor.LoadDocument(PathModelli & "\9.pdf")
-        Dim pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
+        Using pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = PdfProcessor.Document.Pages
         ' Only the last page receives the text. A template with no pages makes this index -1 and
         ' throws.
         Dim page As PdfPage = pages(pages.Count - 1)
         Dim brush As SolidBrush = Brushes.Black
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim pointF As PointF = New PointF
         Dim pointL As PointF = New PointF
 
@@ -293,7 +293,7 @@ Partial Public Class clsStampaModelloSintetico
         pointF = New PointF(281, 381)
         pointL = BasCostanti.ConvertCoordinates(pointF, page, 96, 96)
         pdfGraphics.DrawString(BasCostanti.DaBooleanAX(Dato(221)), font, brush, pointL)
-        pointF = New PointF(305, 384)
+        pointF = New PointF(305, 381)
         pointL = BasCostanti.ConvertCoordinates(pointF, page, 96, 96)
         pdfGraphics.DrawString(Dato(222), font, brush, pointL)
 
@@ -415,6 +415,9 @@ Partial Public Class clsStampaModelloSintetico
         pdfGraphics.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        End Using
+        End Using
+        End Using
 
     End Sub
     ''' <summary>
@@ -424,13 +427,13 @@ Partial Public Class clsStampaModelloSintetico
     ''' </summary>
     Public Sub CreaFoglio10(ByVal Dato() As String)
 
-        Dim PdfProcessor As New PdfDocumentProcessor
+        Using PdfProcessor As New PdfDocumentProcessor
         PdfProcessor.LoadDocument(PathModelli & "\10.pdf")
-        Dim pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
+        Using pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = PdfProcessor.Document.Pages
         Dim page As PdfPage = pages(pages.Count - 1)
         Dim brush As SolidBrush = Brushes.Black
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim pointF As PointF = New PointF
         Dim pointL As PointF = New PointF
 
@@ -474,6 +477,9 @@ Partial Public Class clsStampaModelloSintetico
         pdfGraphics.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        End Using
+        End Using
+        End Using
 
     End Sub
     ''' <summary>
@@ -483,13 +489,13 @@ Partial Public Class clsStampaModelloSintetico
     ''' </summary>
     Public Sub CreaFoglio11(ByVal CFSPEZZATO() As String)
 
-        Dim PdfProcessor As New PdfDocumentProcessor
+        Using PdfProcessor As New PdfDocumentProcessor
         PdfProcessor.LoadDocument(PathModelli & "\11.pdf")
-        Dim pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
+        Using pdfGraphics As PdfGraphics = PdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = PdfProcessor.Document.Pages
         Dim page As PdfPage = pages(pages.Count - 1)
         Dim brush As SolidBrush = Brushes.Black
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim pointF As PointF = New PointF
         Dim pointL As PointF = New PointF
 
@@ -510,6 +516,9 @@ Partial Public Class clsStampaModelloSintetico
         pdfGraphics.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        End Using
+        End Using
+        End Using
 
     End Sub
 
