@@ -155,6 +155,9 @@ Partial Public Class clsStampaModelloSintetico
                 SvuotaCampiTest(RLATO, 1, CShort(RLATO.Length))
                 ' The test run ends here after one page of each kind. It never reads AB_AZIENDE,
                 ' AB_FRONTESPIZIO or the recipient tables.
+                Base.Close()
+                Base = Nothing
+                Cursor.Current = Cursors.Default
                 Exit Function
             End If
         End If
@@ -276,6 +279,9 @@ Partial Public Class clsStampaModelloSintetico
             BLANK(11) = COD_SEDE
 
             BLANK(12) = ANAGRAF.Fields("CF").Value
+            For per = 1 To 16
+                CFSPEZZATO(per) = ""
+            Next per
             If Len(ANAGRAF.Fields("CF").Value) > 0 Then
                 For per = 1 To Len(ANAGRAF.Fields("CF").Value)
                     CFSPEZZATO(per) = Mid(ANAGRAF.Fields("CF").Value, per, 1)
@@ -852,6 +858,12 @@ Partial Public Class clsStampaModelloSintetico
                     End If
                     CreaFoglio7(Vis, ANAG2.Fields("PROGRESSIVO").Value, ANAG2.Fields("MODULO").Value, ANAGRAF.Fields("CF").Value)
                 End If
+                RICH1.Close()
+                RICH1 = Nothing
+                RICH3.Close()
+                RICH3 = Nothing
+                RICH4.Close()
+                RICH4 = Nothing
 
                 ANAG2.MoveNext()
             Loop
@@ -1084,10 +1096,22 @@ Partial Public Class clsStampaModelloSintetico
 Errore:
 
         ' When GestioneERRORE returns anything but "N", execution resumes at the statement after
-        ' the one that failed. With "N", the function only resets the cursor and returns.
+        ' the one that failed. With "N", the function closes the open recordsets and the
+        ' database, resets the cursor and returns.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then Resume Next
+        ChiudiSeAperto(RICH1)
+        ChiudiSeAperto(RICH3)
+        ChiudiSeAperto(RICH4)
+        ChiudiSeAperto(ANAG2)
+        ChiudiSeAperto(ANAGRAF)
+        If Not Base Is Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then Base.Close()
+        Base = Nothing
         Cursor.Current = Cursors.Default
     End Function
+
+    Private Sub ChiudiSeAperto(ByVal Rs As ADODB.Recordset)
+        If Not Rs Is Nothing AndAlso Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+    End Sub
 
     ''' <summary>
     ''' Maps the sort name from the caller to a real column of D. The WHERE 1=0 query returns no
