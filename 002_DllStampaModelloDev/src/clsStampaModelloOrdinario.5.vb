@@ -816,6 +816,8 @@ Partial Public Class clsStampaModelloOrdinario
         ' Saving comes after the foreground is added, so the saved document contains the drawn
         ' text.
         SalvaFile(objPdfProcessor)
+        gr.Dispose()
+        font.Dispose()
     End Sub
 
 

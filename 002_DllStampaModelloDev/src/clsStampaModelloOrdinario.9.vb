@@ -307,6 +307,8 @@ Partial Public Class clsStampaModelloOrdinario
         MyGraphics.AddToPageForeground(MyPage)
 
         SalvaFile(MyProcessor)
+        MyGraphics.Dispose()
+        MyFont.Dispose()
 
 
     End Sub

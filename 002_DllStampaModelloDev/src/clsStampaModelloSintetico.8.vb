@@ -94,7 +94,7 @@ ERRORE:
             StrFile = Replace(StrFile, ":", "")
             StrFile = Replace(StrFile, ".", "")
             StrFile = Replace(StrFile, " ", "")
-            StrFile = StrTmp & "\" & Trim(StrFile) & "PDF00.pdf"
+            StrFile = StrTmp & "\" & Trim(StrFile) & "PDF00" & System.Guid.NewGuid().ToString("N") & ".pdf"
             If File.Exists(StrFile) Then
                 Try
                     Kill(StrFile)

@@ -73,6 +73,8 @@ Partial Public Class clsStampaModelloSintetico
         g.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        g.Dispose()
+        font.Dispose()
     End Sub
 
     ''' <summary>
@@ -147,6 +149,8 @@ Partial Public Class clsStampaModelloSintetico
         g.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        g.Dispose()
+        font.Dispose()
     End Sub
 
     ''' <summary>
@@ -170,6 +174,8 @@ Partial Public Class clsStampaModelloSintetico
         g.AddToPageForeground(page)
 
         SalvaFile(PdfProcessor)
+        g.Dispose()
+        font.Dispose()
     End Sub
 
     ''' <summary>
