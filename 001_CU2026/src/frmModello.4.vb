@@ -335,6 +335,7 @@ errore:
         ' 0L asks the row form for a new row rather than an existing one.
         frmcuins.Rigo(False, False, False, False, 0L, TipoModello)
         frmcuins.ShowDialog()
+        frmcuins.Dispose()
 
         SaveSetting("CU2026", "Run", "CUAperta", "")
     End Sub

@@ -28,6 +28,7 @@ Partial Public Class frmModello
         Dim objFrmCU As New frmCU
         objFrmCU.Rigo(True, QH, QG, QL, NPROG, TipoModello)
         objFrmCU.ShowDialog()
+        objFrmCU.Dispose()
 
         SaveSetting("CU2026", "Run", "CUAperta", "")
 
@@ -314,6 +315,7 @@ Prossimo:
 
         Dim objFrmRicercaCU = New frmRicercaCU
         objFrmRicercaCU.ShowDialog()
+        objFrmRicercaCU.Dispose()
 
     End Sub
 
@@ -341,6 +343,7 @@ Prossimo:
             objFrmImportaCSV.chkTipo.Enabled = False
         End If
         objFrmImportaCSV.ShowDialog()
+        objFrmImportaCSV.Dispose()
         TimerAutoSalvataggio.Enabled = True
     End Sub
 

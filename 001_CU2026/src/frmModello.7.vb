@@ -29,6 +29,7 @@ Partial Public Class frmModello
         Dim CU As New frmCU
         CU.Rigo(True, QH, QG, QL, NPROG, TipoModello)
         CU.ShowDialog()
+        CU.Dispose()
         SaveSetting("CU2026", "Run", "CUAperta", "")
 
 
