@@ -73,8 +73,15 @@ Public Class RecipienteTest
             f.txtLB001010.Text = "VIA ROMA 1"
             f.txtLB001019.Text = "500"
             f.txtLB001020.Text = "105"
+            f.chkDB001564.Checked = True
+            ' Withheld IRPEF (field 21) asks for the domicile of 1/1/2025 (fields 20 to 22).
+            f.txtDB001021.Text = "300"
             f.cmdOk.PerformClick()
-            Assert.Empty(R.Testi)
+            Assert.Equal({"Campo 20 - Comune obbligatorio. Continuare?"}, R.Testi)
+            f.txtCOMUNE2025.Text = "ROMA"
+            Evento(f.txtCOMUNE2025, "OnLostFocus", EventArgs.Empty)
+            f.cmdOk.PerformClick()
+            Assert.Single(R.Testi)
             Assert.True(f.IsDisposed)
         End Using
         Dim D As Data.DataRow = Modello.dsD.Tables("D").Rows(0)
@@ -82,7 +89,7 @@ Public Class RecipienteTest
         Assert.Equal({True, True, True, False}, {D("QUADROG"), D("QUADROH"), D("QUADROL"), D("DatoAnomalo")})
         Assert.Equal("ROSSI", Modello.GridViewPercipienti.GetRowCellValue(0, "COGNOME"))
         Assert.Equal(30000D, CDec(Riga(Modello.dsG1, "G1", 1, 1)("DB001001")))
-        Assert.NotNull(Riga(Modello.dsG2, "G2", 1, 1))
+        Assert.True(CBool(Riga(Modello.dsG2, "G2", 1, 1)("DB001564")))
         Assert.NotNull(Riga(Modello.dsG3, "G3", 1, 1))
         Assert.NotNull(Riga(Modello.dsG4, "G4", 1, 1))
         Assert.Equal(1000D, CDec(Riga(Modello.dsH, "H", 1, 1)("AU001004")))
@@ -180,6 +187,11 @@ Public Class RecipienteTest
             Evento(f.cmdNuovoModuloH, "OnClick", EventArgs.Empty)
             f.txtAU001004.Text = "500"
             f.txtAU001008.Text = "500"
+            f.chkQuadroG.Checked = True
+            f.txtDB001001.Text = "30000"
+            f.txtDB001008.Text = "01/01/2025"
+            f.txtDB001009.Text = "31/12/2025"
+            f.chkDB001564.Checked = True
             f.cmdOk.PerformClick()
             Modello.txtDATAFIRMA.Text = "15/03/2026"
             Modello.BarButtonItemSalva.PerformClick()
@@ -194,12 +206,12 @@ Public Class RecipienteTest
             R.AltraFinestra = Sub(Finestra)
                                   Dim c As frmCU = TryCast(Finestra, frmCU)
                                   If c Is Nothing Then Exit Sub
-                                  Visto = String.Join("|", c.txtCOGNOME.Text, c.udNModuliH.Maximum, c.udNModuliH.Value, CDec(c.txtAU001004.Text), GetSetting("CU2026", "Run", "CUAperta", ""))
+                                  Visto = String.Join("|", c.txtCOGNOME.Text, c.udNModuliH.Maximum, c.udNModuliH.Value, CDec(c.txtAU001004.Text), GetSetting("CU2026", "Run", "CUAperta", ""), c.chkDB001564.Checked)
                                   c.Close()
                               End Sub
             Modello.tabModello.SelectedPage = Modello.UiTabPageD
             Modello.BarButtonItemRigoEdit.PerformClick()
-            Assert.Equal("ROSSI|2|2|500,00|Si", Visto)
+            Assert.Equal("ROSSI|2|2|500,00|Si|True", Visto)
             Assert.Equal("", GetSetting("CU2026", "Run", "CUAperta", ""))
             Assert.Empty(R.Testi)
         End Using

@@ -10,6 +10,7 @@ Public Class StampaTest
         Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
         Base.Open()
         Base.Execute("UPDATE G3 SET DC001078=?, DC001081=?", 123.45D, "ABC123")
+        Base.Execute("UPDATE G1 SET DB001442=?, DB001456=?, DB001458=?", 333.33D, 111.11D, 45D)
         Base.Close()
         Dim Desktop As String = NuovaCartella()
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
@@ -27,6 +28,9 @@ Public Class StampaTest
             Assert.Contains("BIANCHI", Testo(Pdf, 3))
             Assert.Contains("ROSSI", Testo(Pdf, 4))
             Assert.Contains("30000,50", Testo(Pdf, 5))
+            ' The template's page 6: fields 442 and 456 keep their own amounts.
+            Assert.Contains("333,33", Testo(Pdf, 7))
+            Assert.Contains("111,11", Testo(Pdf, 7))
             Assert.Contains("RSSMRA80A01H501U", Testo(Pdf, 15))
             ' The template's page 10: G3 fields DC001078 and DC001081, each in its own place.
             Assert.Contains("ABC123", Testo(Pdf, 11))
