@@ -29,6 +29,11 @@ Public Module BasCostanti
         Return Valore.PadLeft(Larghezza)
     End Function
 
+    ''' <summary>Closes a recordset that is open; Nothing or a closed one is left as it is.</summary>
+    Public Sub ChiudiRecordset(ByVal Rs As ADODB.Recordset)
+        If Not Rs Is Nothing AndAlso Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
+    End Sub
+
     ''' <summary>
     ''' The check mark for a yes/no value: "X" for a true flag ("1", "-1", "True"), "" otherwise.
     ''' </summary>

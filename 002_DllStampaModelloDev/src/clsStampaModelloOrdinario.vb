@@ -203,9 +203,8 @@ Partial Public Class clsStampaModelloOrdinario
 
 
             RsStampa = New ADODB.Recordset
-            ' Open arguments 1 and 1 are the ADODB values for a keyset cursor with read-only
-            ' locking. Every query here only reads.
-            RsStampa.Open("SELECT * FROM AB_AZIENDE WHERE CodiceAz='" & CodiceAziendaSql & "'", Base, 1, 1)
+            ' Every query here only reads.
+            RsStampa.Open("SELECT * FROM AB_AZIENDE WHERE CodiceAz='" & CodiceAziendaSql & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             If RsStampa.EOF = False Then
 
                 CFAZINTERO = RsStampa.Fields("CF").Value
@@ -271,7 +270,7 @@ Partial Public Class clsStampaModelloOrdinario
             RsStampa = Nothing
 
             RsStampa = New ADODB.Recordset
-            RsStampa.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, 1, 1)
+            RsStampa.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             ' Without a frontispiece row this array is never filled, yet CreaFoglio1 below still
             ' runs with it.
             If RsStampa.EOF = False Then
@@ -283,7 +282,7 @@ Partial Public Class clsStampaModelloOrdinario
                 RsD = New ADODB.Recordset
                 ' GROUP BY returns each TIPOINVIO once. Both boxes are checked when recipients use
                 ' both types. Value "1" sets index 2 and value "2" sets index 1.
-                RsD.Open("SELECT TIPOINVIO FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "' GROUP BY TIPOINVIO", Base, 1, 1)
+                RsD.Open("SELECT TIPOINVIO FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "' GROUP BY TIPOINVIO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 Do While RsD.EOF = False
 
                     If RsD.Fields("TIPOINVIO").Value = "1" Then
@@ -375,7 +374,7 @@ Partial Public Class clsStampaModelloOrdinario
             ' When CT has no row for this declaration, sheet 2 gets the all-empty array 53 (or the
             ' 0 to 16 values in test mode) in place of the company tax code characters, and array
             ' 3__22 is not filled.
-            RsStampa.Open("SELECT * FROM CT WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, 1, 1)
+            RsStampa.Open("SELECT * FROM CT WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             If RsStampa.EOF = False Then
                 SvuotaCampi(StringMODELLO_730_3__22, 0, StringMODELLO_730_3__22.Length)
 
@@ -424,7 +423,7 @@ Partial Public Class clsStampaModelloOrdinario
 
             ' One iteration per recipient row of D, optionally limited to one PROGRESSIVO and to
             ' one value of the sort column, ordered by that same column.
-            RsStampa.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & FilOrdine & " ORDER BY " & CampoDOrdinamentoSql & "" & "", Base, 1, 1)
+            RsStampa.Open("SELECT * FROM D WHERE ID=" & IdcSql & "  AND CodiceAz='" & CodiceAziendaSql & "'" & FiltroSingoloprogessivo & FilOrdine & " ORDER BY " & CampoDOrdinamentoSql & "" & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             Do While RsStampa.EOF = False
 
                 ' Cleared for each recipient so values from the previous recipient never carry
@@ -528,17 +527,17 @@ Partial Public Class clsStampaModelloOrdinario
                 RsG1 = New ADODB.Recordset
                 ' One G1 row per module for this recipient, ordered by MODULO so the page sets
                 ' print in module order.
-                RsG1.Open("SELECT * FROM G1 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                RsG1.Open("SELECT * FROM G1 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 Do While RsG1.EOF = False
 
                     RsG2 = New ADODB.Recordset
-                    RsG2.Open("SELECT * FROM G2 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, 1, 1)
+                    RsG2.Open("SELECT * FROM G2 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                     RsG3 = New ADODB.Recordset
-                    RsG3.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, 1, 1)
+                    RsG3.Open("SELECT * FROM G3 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                     RsG4 = New ADODB.Recordset
-                    RsG4.Open("SELECT * FROM G4 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, 1, 1)
+                    RsG4.Open("SELECT * FROM G4 WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "'" & " AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG1.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                     ' A module is printed only when G2, G3 and G4 each have a row for the same ID,
                     ' company, PROGRESSIVO and MODULO. If any one is missing, that module's sheets
@@ -1354,7 +1353,7 @@ Partial Public Class clsStampaModelloOrdinario
                 ' H and L pages do not depend on the G2, G3 and G4 check. They print for every row
                 ' found for this recipient.
                 RsH = New ADODB.Recordset
-                RsH.Open("SELECT * FROM H WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                RsH.Open("SELECT * FROM H WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 Do While RsH.EOF = False
 
 
@@ -1520,7 +1519,7 @@ Partial Public Class clsStampaModelloOrdinario
 
 
                 RsL = New ADODB.Recordset
-                RsL.Open("SELECT * FROM L WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, 1, 1)
+                RsL.Open("SELECT * FROM L WHERE ID=" & IdcSql & " AND CodiceAz='" & CodiceAziendaSql & "' AND PROGRESSIVO=" & RsStampa.Fields("PROGRESSIVO").Value & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 Do While RsL.EOF = False
                     SvuotaCampi(StringMODELLO_730_22_Port1_and_Part2, 1, StringMODELLO_730_22_Port1_and_Part2.Length)
 
@@ -1611,17 +1610,11 @@ errFrmSceltaModelliDev_Frame2_Click:
         ChiudiRecordset(RsG4)
         ChiudiRecordset(RsH)
         ChiudiRecordset(RsL)
-        If Not Base Is Nothing AndAlso Base.State <> 0 Then
+        If Not Base Is Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then
             Base.Close()
         End If
         Base = Nothing
     End Function
-
-    Private Sub ChiudiRecordset(ByVal Rs As ADODB.Recordset)
-        If Not Rs Is Nothing AndAlso Rs.State <> 0 Then
-            Rs.Close()
-        End If
-    End Sub
 
     ''' <summary>
     ''' Returns the stored spelling of a column of table D that matches NomeCampo, ignoring case and
@@ -1634,7 +1627,7 @@ errFrmSceltaModelliDev_Frame2_Click:
         Dim RsCampi As New ADODB.Recordset
         ' WHERE 1=0 returns no rows but the full field list, so the columns are read without
         ' loading data.
-        RsCampi.Open("SELECT * FROM D WHERE 1=0", Base, 1, 1)
+        RsCampi.Open("SELECT * FROM D WHERE 1=0", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         Try
             For Each Campo As ADODB.Field In RsCampi.Fields
                 ' Ordinal case-insensitive comparison: "cognome" matches COGNOME and returns

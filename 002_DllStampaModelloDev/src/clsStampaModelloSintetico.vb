@@ -1099,19 +1099,15 @@ Errore:
         ' the one that failed. With "N", the function closes the open recordsets and the
         ' database, resets the cursor and returns.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then Resume Next
-        ChiudiSeAperto(RICH1)
-        ChiudiSeAperto(RICH3)
-        ChiudiSeAperto(RICH4)
-        ChiudiSeAperto(ANAG2)
-        ChiudiSeAperto(ANAGRAF)
+        ChiudiRecordset(RICH1)
+        ChiudiRecordset(RICH3)
+        ChiudiRecordset(RICH4)
+        ChiudiRecordset(ANAG2)
+        ChiudiRecordset(ANAGRAF)
         If Not Base Is Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then Base.Close()
         Base = Nothing
         Cursor.Current = Cursors.Default
     End Function
-
-    Private Sub ChiudiSeAperto(ByVal Rs As ADODB.Recordset)
-        If Not Rs Is Nothing AndAlso Rs.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs.Close()
-    End Sub
 
     ''' <summary>
     ''' Maps the sort name from the caller to a real column of D. The WHERE 1=0 query returns no
