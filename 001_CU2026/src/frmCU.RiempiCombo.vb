@@ -716,32 +716,32 @@ Partial Public Class frmCU
         cmbAU001033.Properties.Items.Add("X - Gestione Separata INPS (Art. 2, comma 26, legge n. 335/95)", "X", -1)
         cmbAU001033.Properties.Items.Add("Z - INPS Gestione ex Enpals", "Z", -1)
 
-        Dim cmbIT6110 As DevExpress.XtraScheduler.UI.ResourcesComboBoxControl
+        Dim MycmbDB602001 As DevExpress.XtraScheduler.UI.ResourcesComboBoxControl
         ' This first assignment keeps the variable from being Nothing. The loop assigns the same
         ' combo again at j = 1.
-        cmbIT6110 = cmbDB602001
+        MycmbDB602001 = cmbDB602001
         Dim j As Integer
         ' Eight combos get the same short code list. For j = 1 (cmbDB602001) the list holds only
         ' the blank entry, F and D.
         For j = 1 To 8
             Select Case j
-                Case 1 : cmbIT6110 = cmbDB602001
-                Case 2 : cmbIT6110 = cmbDB603001
-                Case 3 : cmbIT6110 = cmbDB604001
-                Case 4 : cmbIT6110 = cmbDB605001
-                Case 5 : cmbIT6110 = cmbDB606001
-                Case 6 : cmbIT6110 = cmbDB607001
-                Case 7 : cmbIT6110 = cmbDB608001
-                Case 8 : cmbIT6110 = cmbDB609001
+                Case 1 : MycmbDB602001 = cmbDB602001
+                Case 2 : MycmbDB602001 = cmbDB603001
+                Case 3 : MycmbDB602001 = cmbDB604001
+                Case 4 : MycmbDB602001 = cmbDB605001
+                Case 5 : MycmbDB602001 = cmbDB606001
+                Case 6 : MycmbDB602001 = cmbDB607001
+                Case 7 : MycmbDB602001 = cmbDB608001
+                Case 8 : MycmbDB602001 = cmbDB609001
             End Select
-            cmbIT6110.Properties.Items.Clear()
-            cmbIT6110.Properties.Items.Add("", "", -1)
-            cmbIT6110.Properties.Items.Add("F", "F", -1)
+            MycmbDB602001.Properties.Items.Clear()
+            MycmbDB602001.Properties.Items.Add("", "", -1)
+            MycmbDB602001.Properties.Items.Add("F", "F", -1)
             ' G and P are added between the shared entries so that, for j > 1, the order is blank,
             ' F, G, D, P. Moving these lines would change the order the user sees.
-            If j > 1 Then cmbIT6110.Properties.Items.Add("G", "G", -1)
-            cmbIT6110.Properties.Items.Add("D", "D", -1)
-            If j > 1 Then cmbIT6110.Properties.Items.Add("P", "P", -1)
+            If j > 1 Then MycmbDB602001.Properties.Items.Add("G", "G", -1)
+            MycmbDB602001.Properties.Items.Add("D", "D", -1)
+            If j > 1 Then MycmbDB602001.Properties.Items.Add("P", "P", -1)
         Next
 ' Without this Exit Sub, a successful run would fall through into the handler below and call
 ' GestioneERRORE with Err.Number 0.

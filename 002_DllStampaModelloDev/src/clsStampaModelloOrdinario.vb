@@ -13,7 +13,7 @@ Partial Public Class clsStampaModelloOrdinario
     ''' </summary>
     Public Function IniziaStampa(ByVal Path As String, ByVal Idc As String, ByVal iStringaConnessioneDB As String, ByVal CodiceAzienda As String, ByVal Progressivo As Long, ByVal CampoDOrdinamento As String, ByVal CampoOrdinamentoDaStampare As String) As Boolean
         IniziaStampa = True
-        On Error GoTo errFrmSceltaModelliDev_Frame2_Click
+        On Error GoTo Errore
 
         ' Array indices follow the form's field numbers, not a packed count. Dim x(24) allows
         ' indices 0 to 24, so each upper bound must be at least the highest field number written
@@ -1597,7 +1597,7 @@ Partial Public Class clsStampaModelloOrdinario
 ' Any runtime error in the method, including exceptions thrown by called members, lands here.
 ' Unless GestioneERRORE returns "N", Resume Next continues at the statement after the failing one,
 ' so the remaining fields and pages are still filled from whatever was already read.
-errFrmSceltaModelliDev_Frame2_Click:
+Errore:
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then
             Resume Next
         End If
