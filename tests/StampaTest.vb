@@ -4,6 +4,29 @@ Public Class StampaTest
         Return Pdf.GetPage(Pagina).Text
     End Function
 
+    Private Shared Function Parole(ByVal Pdf As PdfDocument, ByVal Pagina As Integer) As String()
+        Return Pdf.GetPage(Pagina).GetWords().Select(Function(w) w.Text).ToArray()
+    End Function
+
+    ''' <summary>Third and fourth dependants of recipient 1: F code, CF, months and percentage.</summary>
+    Private Shared Sub FamiliariTerzoEQuarto(ByVal Stringa As String)
+        Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
+        Base.Open()
+        Base.Execute("UPDATE G2 SET DB604001=?, DB604005=?, DB604006=?, DB604A07=?, DB605001=?, DB605005=?, DB605006=?",
+                     "F", "RSSLCU10A41H501Z", 11, 50D, "F", "RSSPLA12A01H501K", 9)
+        Base.Close()
+    End Sub
+
+    ''' <summary>The third dependant keeps its months and percentage, and the fourth prints whole.</summary>
+    Private Shared Sub AssertFamiliari(ByVal Pdf As PdfDocument, ByVal Pagina As Integer)
+        Dim Testo As String() = Parole(Pdf, Pagina)
+        Assert.Contains("RSSLCU10A41H501Z", Testo)
+        Assert.Contains("11", Testo)
+        Assert.Contains("50", Testo)
+        Assert.Contains("RSSPLA12A01H501K", Testo)
+        Assert.Contains("9", Testo)
+    End Sub
+
     <Fact>
     Public Sub StampaOrdinarioSulDesktop()
         Dim Stringa As String = CreaDichiarazione()
@@ -12,6 +35,7 @@ Public Class StampaTest
         Base.Execute("UPDATE G3 SET DC001078=?, DC001081=?", 123.45D, "ABC123")
         Base.Execute("UPDATE G1 SET DB001442=?, DB001456=?, DB001458=?", 333.33D, 111.11D, 45D)
         Base.Close()
+        FamiliariTerzoEQuarto(Stringa)
         Dim Desktop As String = NuovaCartella()
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
         Dim Stampa As New clsStampaModelloOrdinario
@@ -31,6 +55,8 @@ Public Class StampaTest
             ' The template's page 6: fields 442 and 456 keep their own amounts.
             Assert.Contains("333,33", Testo(Pdf, 7))
             Assert.Contains("111,11", Testo(Pdf, 7))
+            ' The template's page 8: the dependants' grid.
+            AssertFamiliari(Pdf, 9)
             Assert.Contains("RSSMRA80A01H501U", Testo(Pdf, 15))
             ' The template's page 10: G3 fields DC001078 and DC001081, each in its own place.
             Assert.Contains("ABC123", Testo(Pdf, 11))
@@ -42,6 +68,11 @@ Public Class StampaTest
     <Fact>
     Public Sub StampaSinteticoDiUnPercipienteInCartella()
         Dim Stringa As String = CreaDichiarazione()
+        Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
+        Base.Open()
+        Base.Execute("UPDATE G2 SET DB001536=?, DB001537=?", 250D, "VRDGPP70A01F205X")
+        Base.Close()
+        FamiliariTerzoEQuarto(Stringa)
         Dim Cartella As String = NuovaCartella()
         Dim Stampa As New clsStampaModelloSintetico
         Using Risposte As New RispostaMessaggi
@@ -55,6 +86,10 @@ Public Class StampaTest
             Assert.Contains("ROSSI", Testo(Pdf, 1))
             Assert.DoesNotContain("BIANCHI", String.Join("", Pdf.GetPages().Select(Function(p) p.Text)))
             Assert.Contains("30000,50", Testo(Pdf, 2))
+            ' Fields 536 and 537 on one row, each in its own box.
+            Assert.Contains("250,00", Parole(Pdf, 3))
+            Assert.Contains("VRDGPP70A01F205X", Parole(Pdf, 3))
+            AssertFamiliari(Pdf, 4)
             Assert.Contains("RSSMRA80A01H501U", Testo(Pdf, 6))
         End Using
     End Sub

@@ -821,108 +821,108 @@ Partial Public Class clsStampaModelloOrdinario
                         StringMODELLO_730_14(24) = RsG2.Fields("DB604005").Value
                         StringMODELLO_730_14(25) = RsG2.Fields("DB604006").Value
                         If Len(RsG2.Fields("DB604B07").Value) > 0 Then
-                            StringMODELLO_730_14(25) = RsG2.Fields("DB604B07").Value
+                            StringMODELLO_730_14(26) = RsG2.Fields("DB604B07").Value
                         Else
                             If CDec(RsG2.Fields("DB604A07").Value) > 0 Then
-                                StringMODELLO_730_14(25) = RsG2.Fields("DB604A07").Value
+                                StringMODELLO_730_14(26) = RsG2.Fields("DB604A07").Value
                             End If
                         End If
 
                         If RsG2.Fields("DB604008").Value = True Then
-                            StringMODELLO_730_14(26) = RsG2.Fields("DB604008").Value
+                            StringMODELLO_730_14(27) = RsG2.Fields("DB604008").Value
                         End If
 
-                        StringMODELLO_730_14(27) = RsG4.Fields("DB604010").Value
+                        StringMODELLO_730_14(28) = RsG4.Fields("DB604010").Value
 
                         Select Case RsG2.Fields("DB605001").Value
                             Case "F"
-                                StringMODELLO_730_14(28) = "X"
-                            Case "G"
                                 StringMODELLO_730_14(29) = "X"
-                            Case "D"
+                            Case "G"
                                 StringMODELLO_730_14(30) = "X"
-                            Case "P"
+                            Case "D"
                                 StringMODELLO_730_14(31) = "X"
+                            Case "P"
+                                StringMODELLO_730_14(32) = "X"
                         End Select
-                        StringMODELLO_730_14(32) = RsG2.Fields("DB605005").Value
-                        StringMODELLO_730_14(33) = RsG2.Fields("DB605006").Value
+                        StringMODELLO_730_14(33) = RsG2.Fields("DB605005").Value
+                        StringMODELLO_730_14(34) = RsG2.Fields("DB605006").Value
                         If Len(RsG2.Fields("DB605B07").Value) > 0 Then
-                            StringMODELLO_730_14(34) = RsG2.Fields("DB605B07").Value
+                            StringMODELLO_730_14(35) = RsG2.Fields("DB605B07").Value
                         Else
                             If CDec(RsG2.Fields("DB605A07").Value) > 0 Then
-                                StringMODELLO_730_14(34) = RsG2.Fields("DB605A07").Value
+                                StringMODELLO_730_14(35) = RsG2.Fields("DB605A07").Value
                             End If
                         End If
 
                         If RsG2.Fields("DB605008").Value = True Then
-                            StringMODELLO_730_14(35) = RsG2.Fields("DB605008").Value
+                            StringMODELLO_730_14(36) = RsG2.Fields("DB605008").Value
                         End If
 
 
-                        StringMODELLO_730_14(36) = RsG4.Fields("DB605010").Value
+                        StringMODELLO_730_14(37) = RsG4.Fields("DB605010").Value
 
 
                         Select Case RsG2.Fields("DB606001").Value
                             Case "F"
-                                StringMODELLO_730_14(37) = "X"
-                            Case "G"
                                 StringMODELLO_730_14(38) = "X"
-                            Case "D"
+                            Case "G"
                                 StringMODELLO_730_14(39) = "X"
-                            Case "P"
+                            Case "D"
                                 StringMODELLO_730_14(40) = "X"
+                            Case "P"
+                                StringMODELLO_730_14(41) = "X"
                         End Select
-                        StringMODELLO_730_14(41) = RsG2.Fields("DB606005").Value
-                        StringMODELLO_730_14(42) = RsG2.Fields("DB606006").Value
+                        StringMODELLO_730_14(42) = RsG2.Fields("DB606005").Value
+                        StringMODELLO_730_14(43) = RsG2.Fields("DB606006").Value
                         If Len(RsG2.Fields("DB606B07").Value) > 0 Then
-                            StringMODELLO_730_14(43) = RsG2.Fields("DB606B07").Value
+                            StringMODELLO_730_14(44) = RsG2.Fields("DB606B07").Value
                         Else
                             If CDec(RsG2.Fields("DB606A07").Value) > 0 Then
-                                StringMODELLO_730_14(43) = RsG2.Fields("DB606A07").Value
+                                StringMODELLO_730_14(44) = RsG2.Fields("DB606A07").Value
                             End If
                         End If
                         If RsG2.Fields("DB606008").Value = True Then
-                            StringMODELLO_730_14(44) = RsG2.Fields("DB606008").Value
+                            StringMODELLO_730_14(45) = RsG2.Fields("DB606008").Value
                         End If
 
 
-                        StringMODELLO_730_14(45) = RsG4.Fields("DB606010").Value
+                        StringMODELLO_730_14(46) = RsG4.Fields("DB606010").Value
 
 
                         Select Case RsG2.Fields("DB607001").Value
                             Case "F"
-                                StringMODELLO_730_14(46) = "X"
-                            Case "G"
                                 StringMODELLO_730_14(47) = "X"
-                            Case "D"
+                            Case "G"
                                 StringMODELLO_730_14(48) = "X"
-                            Case "P"
+                            Case "D"
                                 StringMODELLO_730_14(49) = "X"
+                            Case "P"
+                                StringMODELLO_730_14(50) = "X"
 
                         End Select
 
-                        StringMODELLO_730_14(50) = RsG2.Fields("DB607005").Value
-                        StringMODELLO_730_14(51) = RsG2.Fields("DB607006").Value
+                        StringMODELLO_730_14(51) = RsG2.Fields("DB607005").Value
+                        StringMODELLO_730_14(52) = RsG2.Fields("DB607006").Value
                         If Len(RsG2.Fields("DB607B07").Value) > 0 Then
-                            StringMODELLO_730_14(52) = RsG2.Fields("DB607B07").Value
+                            StringMODELLO_730_14(53) = RsG2.Fields("DB607B07").Value
                         Else
                             If CDec(RsG2.Fields("DB607A07").Value) > 0 Then
-                                StringMODELLO_730_14(52) = RsG2.Fields("DB607A07").Value
+                                StringMODELLO_730_14(53) = RsG2.Fields("DB607A07").Value
                             End If
                         End If
                         If RsG2.Fields("DB607008").Value = True Then
-                            StringMODELLO_730_14(53) = RsG2.Fields("DB607008").Value
+                            StringMODELLO_730_14(54) = RsG2.Fields("DB607008").Value
                         End If
 
 
-                        StringMODELLO_730_14(54) = RsG4.Fields("DB607010").Value
+                        StringMODELLO_730_14(55) = RsG4.Fields("DB607010").Value
 
 
                         Select Case RsG2.Fields("DB608001").Value
                             Case "F"
-                                StringMODELLO_730_14(55) = "X"
-                            Case "G"
                                 StringMODELLO_730_14(56) = "X"
+                            Case "G"
+                                StringMODELLO_730_14(57) = "X"
                             Case "D"
                                 StringMODELLO_730_14(58) = "X"
                             Case "P"

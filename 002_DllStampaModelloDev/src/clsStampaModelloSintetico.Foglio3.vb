@@ -390,7 +390,7 @@ Partial Public Class clsStampaModelloSintetico
         textLayoutPosition = ConvertCoordinates(posizione, page, 96, 96)
         gfx.DrawString(FormattaADestra(Dato(536), 10, 2), font, br, textLayoutPosition)
 
-        posizione = New PointF(130, row)
+        posizione = New PointF(219, row)
         textLayoutPosition = ConvertCoordinates(posizione, page, 96, 96)
         gfx.DrawString(Dato(537), font, br, textLayoutPosition)
 

@@ -577,83 +577,83 @@ Partial Public Class clsStampaModelloSintetico
                     CASE1(24) = RICH1.Fields("DB604005").Value
                     CASE1(25) = RICH1.Fields("DB604006").Value
                     If Len(RICH1.Fields("DB604B07").Value) > 0 Then
-                        CASE1(25) = RICH1.Fields("DB604B07").Value
+                        CASE1(26) = RICH1.Fields("DB604B07").Value
                     ElseIf CDec(RICH1.Fields("DB604A07").Value) > 0 Then
-                        CASE1(25) = RICH1.Fields("DB604A07").Value
+                        CASE1(26) = RICH1.Fields("DB604A07").Value
                     End If
                     If RICH1.Fields("DB604008").Value = True Then
-                        CASE1(26) = RICH1.Fields("DB604008").Value
+                        CASE1(27) = RICH1.Fields("DB604008").Value
                     End If
-                    CASE1(27) = RICH4.Fields("DB604010").Value
+                    CASE1(28) = RICH4.Fields("DB604010").Value
                     Select Case RICH1.Fields("DB605001").Value
                         Case "F"
-                            CASE1(28) = "X"
-                        Case "G"
                             CASE1(29) = "X"
-                        Case "D"
+                        Case "G"
                             CASE1(30) = "X"
-                        Case "P"
+                        Case "D"
                             CASE1(31) = "X"
+                        Case "P"
+                            CASE1(32) = "X"
                     End Select
-                    CASE1(32) = RICH1.Fields("DB605005").Value
-                    CASE1(33) = RICH1.Fields("DB605006").Value
+                    CASE1(33) = RICH1.Fields("DB605005").Value
+                    CASE1(34) = RICH1.Fields("DB605006").Value
                     If Len(RICH1.Fields("DB605B07").Value) > 0 Then
-                        CASE1(34) = RICH1.Fields("DB605B07").Value
+                        CASE1(35) = RICH1.Fields("DB605B07").Value
                     ElseIf CDec(RICH1.Fields("DB605A07").Value) > 0 Then
-                        CASE1(34) = RICH1.Fields("DB605A07").Value
+                        CASE1(35) = RICH1.Fields("DB605A07").Value
                     End If
                     If RICH1.Fields("DB605008").Value = True Then
-                        CASE1(35) = RICH1.Fields("DB605008").Value
+                        CASE1(36) = RICH1.Fields("DB605008").Value
                     End If
 
-                    CASE1(36) = RICH4.Fields("DB605010").Value
+                    CASE1(37) = RICH4.Fields("DB605010").Value
                     Select Case RICH1.Fields("DB606001").Value
                         Case "F"
-                            CASE1(37) = "X"
-                        Case "G"
                             CASE1(38) = "X"
-                        Case "D"
+                        Case "G"
                             CASE1(39) = "X"
-                        Case "P"
+                        Case "D"
                             CASE1(40) = "X"
+                        Case "P"
+                            CASE1(41) = "X"
                     End Select
-                    CASE1(41) = RICH1.Fields("DB606005").Value
-                    CASE1(42) = RICH1.Fields("DB606006").Value
+                    CASE1(42) = RICH1.Fields("DB606005").Value
+                    CASE1(43) = RICH1.Fields("DB606006").Value
                     If Len(RICH1.Fields("DB606B07").Value) > 0 Then
-                        CASE1(43) = RICH1.Fields("DB606B07").Value
+                        CASE1(44) = RICH1.Fields("DB606B07").Value
                     ElseIf CDec(RICH1.Fields("DB606A07").Value) > 0 Then
-                        CASE1(43) = RICH1.Fields("DB606A07").Value
+                        CASE1(44) = RICH1.Fields("DB606A07").Value
                     End If
                     If RICH1.Fields("DB606008").Value = True Then
-                        CASE1(44) = RICH1.Fields("DB606008").Value
+                        CASE1(45) = RICH1.Fields("DB606008").Value
                     End If
-                    CASE1(45) = RICH4.Fields("DB606010").Value
+                    CASE1(46) = RICH4.Fields("DB606010").Value
                     Select Case RICH1.Fields("DB607001").Value
                         Case "F"
-                            CASE1(46) = "X"
-                        Case "G"
                             CASE1(47) = "X"
-                        Case "D"
+                        Case "G"
                             CASE1(48) = "X"
-                        Case "P"
+                        Case "D"
                             CASE1(49) = "X"
+                        Case "P"
+                            CASE1(50) = "X"
                     End Select
-                    CASE1(50) = RICH1.Fields("DB607005").Value
-                    CASE1(51) = RICH1.Fields("DB607006").Value
+                    CASE1(51) = RICH1.Fields("DB607005").Value
+                    CASE1(52) = RICH1.Fields("DB607006").Value
                     If Len(RICH1.Fields("DB607B07").Value) > 0 Then
-                        CASE1(52) = RICH1.Fields("DB607B07").Value
+                        CASE1(53) = RICH1.Fields("DB607B07").Value
                     ElseIf CDec(RICH1.Fields("DB607A07").Value) > 0 Then
-                        CASE1(52) = RICH1.Fields("DB607A07").Value
+                        CASE1(53) = RICH1.Fields("DB607A07").Value
                     End If
                     If RICH1.Fields("DB607008").Value = True Then
-                        CASE1(53) = RICH1.Fields("DB607008").Value
+                        CASE1(54) = RICH1.Fields("DB607008").Value
                     End If
-                    CASE1(54) = RICH4.Fields("DB607010").Value
+                    CASE1(55) = RICH4.Fields("DB607010").Value
                     Select Case RICH1.Fields("DB608001").Value
                         Case "F"
-                            CASE1(55) = "X"
-                        Case "G"
                             CASE1(56) = "X"
+                        Case "G"
+                            CASE1(57) = "X"
                         Case "D"
                             CASE1(58) = "X"
                         Case "P"
