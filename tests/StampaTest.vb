@@ -8,23 +8,20 @@ Public Class StampaTest
         Return Pdf.GetPage(Pagina).GetWords().Select(Function(w) w.Text).ToArray()
     End Function
 
-    ''' <summary>Third and fourth dependants of recipient 1: F code, CF, months and percentage.</summary>
-    Private Shared Sub FamiliariTerzoEQuarto(ByVal Stringa As String)
-        Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
-        Base.Open()
+    ''' <summary>Rows 604 and 605 of recipient 1's dependants: F code, CF, months and percentage.</summary>
+    Private Shared Sub FamiliariRighe604E605(ByVal Base As ADODB.Connection)
         Base.Execute("UPDATE G2 SET DB604001=?, DB604005=?, DB604006=?, DB604A07=?, DB605001=?, DB605005=?, DB605006=?",
                      "F", "RSSLCU10A41H501Z", 11, 50D, "F", "RSSPLA12A01H501K", 9)
-        Base.Close()
     End Sub
 
-    ''' <summary>The third dependant keeps its months and percentage, and the fourth prints whole.</summary>
+    ''' <summary>Row 604 keeps its months and percentage, and row 605 prints whole.</summary>
     Private Shared Sub AssertFamiliari(ByVal Pdf As PdfDocument, ByVal Pagina As Integer)
-        Dim Testo As String() = Parole(Pdf, Pagina)
-        Assert.Contains("RSSLCU10A41H501Z", Testo)
-        Assert.Contains("11", Testo)
-        Assert.Contains("50", Testo)
-        Assert.Contains("RSSPLA12A01H501K", Testo)
-        Assert.Contains("9", Testo)
+        Dim Griglia As String() = Parole(Pdf, Pagina)
+        Assert.Contains("RSSLCU10A41H501Z", Griglia)
+        Assert.Contains("11", Griglia)
+        Assert.Contains("50", Griglia)
+        Assert.Contains("RSSPLA12A01H501K", Griglia)
+        Assert.Contains("9", Griglia)
     End Sub
 
     <Fact>
@@ -34,8 +31,8 @@ Public Class StampaTest
         Base.Open()
         Base.Execute("UPDATE G3 SET DC001078=?, DC001081=?", 123.45D, "ABC123")
         Base.Execute("UPDATE G1 SET DB001442=?, DB001456=?, DB001458=?", 333.33D, 111.11D, 45D)
+        FamiliariRighe604E605(Base)
         Base.Close()
-        FamiliariTerzoEQuarto(Stringa)
         Dim Desktop As String = NuovaCartella()
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
         Dim Stampa As New clsStampaModelloOrdinario
@@ -71,8 +68,8 @@ Public Class StampaTest
         Dim Base As New ADODB.Connection With {.ConnectionString = Stringa}
         Base.Open()
         Base.Execute("UPDATE G2 SET DB001536=?, DB001537=?", 250D, "VRDGPP70A01F205X")
+        FamiliariRighe604E605(Base)
         Base.Close()
-        FamiliariTerzoEQuarto(Stringa)
         Dim Cartella As String = NuovaCartella()
         Dim Stampa As New clsStampaModelloSintetico
         Using Risposte As New RispostaMessaggi
